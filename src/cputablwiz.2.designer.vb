@@ -1,0 +1,4 @@
+Partial Class cputablwiz
+    Inherits System.Windows.Forms.Form
+
+End Class

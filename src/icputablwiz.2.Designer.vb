@@ -1,0 +1,53 @@
+Partial Class icputablwiz
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents _cpunum_0 As System.Windows.Forms.TextBox
+    Public WithEvents _label1_2 As System.Windows.Forms.TextBox
+    Public WithEvents _label1_1 As System.Windows.Forms.TextBox
+    Public WithEvents _label1_4 As System.Windows.Forms.TextBox
+    Public WithEvents _sel_7 As System.Windows.Forms.Button
+    Public WithEvents _NUMCPUS_7 As System.Windows.Forms.TextBox
+    Public WithEvents _CPUSPEED_7 As System.Windows.Forms.TextBox
+    Public WithEvents _CPUDESCR_7 As System.Windows.Forms.TextBox
+    Public WithEvents _sel_6 As System.Windows.Forms.Button
+    Public WithEvents _NUMCPUS_6 As System.Windows.Forms.TextBox
+    Public WithEvents _CPUSPEED_6 As System.Windows.Forms.TextBox
+    Public WithEvents _CPUDESCR_6 As System.Windows.Forms.TextBox
+    Public WithEvents _sel_5 As System.Windows.Forms.Button
+    Public WithEvents _NUMCPUS_5 As System.Windows.Forms.TextBox
+    Public WithEvents _CPUSPEED_5 As System.Windows.Forms.TextBox
+    Public WithEvents _CPUDESCR_5 As System.Windows.Forms.TextBox
+    Public WithEvents _sel_4 As System.Windows.Forms.Button
+    Public WithEvents _NUMCPUS_4 As System.Windows.Forms.TextBox
+    Public WithEvents _CPUSPEED_4 As System.Windows.Forms.TextBox
+    Public WithEvents _CPUDESCR_4 As System.Windows.Forms.TextBox
+    Public WithEvents _sel_3 As System.Windows.Forms.Button
+    Public WithEvents _NUMCPUS_3 As System.Windows.Forms.TextBox
+    Public WithEvents _CPUSPEED_3 As System.Windows.Forms.TextBox
+    Public WithEvents _CPUDESCR_3 As System.Windows.Forms.TextBox
+    Public WithEvents _sel_2 As System.Windows.Forms.Button
+    Public WithEvents _NUMCPUS_2 As System.Windows.Forms.TextBox
+    Public WithEvents _CPUSPEED_2 As System.Windows.Forms.TextBox
+    Public WithEvents _CPUDESCR_2 As System.Windows.Forms.TextBox
+    Public WithEvents _sel_1 As System.Windows.Forms.Button
+    Public WithEvents _NUMCPUS_1 As System.Windows.Forms.TextBox
+    Public WithEvents _CPUSPEED_1 As System.Windows.Forms.TextBox
+    Public WithEvents _CPUDESCR_1 As System.Windows.Forms.TextBox
+    Public WithEvents _sel_0 As System.Windows.Forms.Button
+    Public WithEvents _NUMCPUS_0 As System.Windows.Forms.TextBox
+    Public WithEvents _CPUSPEED_0 As System.Windows.Forms.TextBox
+    Public WithEvents _CPUDESCR_0 As System.Windows.Forms.TextBox
+    Public WithEvents OK As System.Windows.Forms.Button
+    Public WithEvents _label1_3 As System.Windows.Forms.TextBox
+    Public WithEvents _label1_0 As System.Windows.Forms.TextBox
+    Public WithEvents CPUDESCR As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents CPUSPEED As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents NUMCPUS As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents Option1 As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+    Public WithEvents Option2 As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+    Public WithEvents Picture1 As Microsoft.VisualBasic.Compatibility.VB6.PanelArray
+    Public WithEvents cpunum As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents label1 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents sel As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents zAAPonzIIPCB As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+End Class

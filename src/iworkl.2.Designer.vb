@@ -1,0 +1,61 @@
+Partial Friend Class iworkl
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    Public WithEvents _wklname_5 As TextBox
+    Public WithEvents _plnth_5 As TextBox
+    Public WithEvents _arriv_5 As TextBox
+    Public WithEvents _iorate_5 As TextBox
+    Public WithEvents _numterm_5 As TextBox
+    Public WithEvents _type_5 As TextBox
+    Public WithEvents _wklnum_5 As TextBox
+    Public WithEvents _wklname_4 As TextBox
+    Public WithEvents _plnth_4 As TextBox
+    Public WithEvents _arriv_4 As TextBox
+    Public WithEvents _iorate_4 As TextBox
+    Public WithEvents _numterm_4 As TextBox
+    Public WithEvents _type_4 As TextBox
+    Public WithEvents _wklnum_4 As TextBox
+    Public WithEvents _wklname_3 As TextBox
+    Public WithEvents _plnth_3 As TextBox
+    Public WithEvents _arriv_3 As TextBox
+    Public WithEvents _iorate_3 As TextBox
+    Public WithEvents _numterm_3 As TextBox
+    Public WithEvents _type_3 As TextBox
+    Public WithEvents _wklnum_3 As TextBox
+    Public WithEvents _wklname_2 As TextBox
+    Public WithEvents _plnth_2 As TextBox
+    Public WithEvents _arriv_2 As TextBox
+    Public WithEvents _iorate_2 As TextBox
+    Public WithEvents _numterm_2 As TextBox
+    Public WithEvents _type_2 As TextBox
+    Public WithEvents _wklnum_2 As TextBox
+    Public WithEvents _wklname_1 As TextBox
+    Public WithEvents _plnth_1 As TextBox
+    Public WithEvents _arriv_1 As TextBox
+    Public WithEvents _iorate_1 As TextBox
+    Public WithEvents _numterm_1 As TextBox
+    Public WithEvents _type_1 As TextBox
+    Public WithEvents _wklnum_1 As TextBox
+    Public WithEvents _wklnum_0 As TextBox
+    Public WithEvents _label1_5 As TextBox
+    Public WithEvents _label1_4 As TextBox
+    Public WithEvents _label1_3 As TextBox
+    Public WithEvents _label1_6 As TextBox
+    Public WithEvents _label1_1 As TextBox
+    Public WithEvents _label1_0 As TextBox
+    Public WithEvents _type_0 As TextBox
+    Public WithEvents _numterm_0 As TextBox
+    Public WithEvents _iorate_0 As TextBox
+    Public WithEvents _arriv_0 As TextBox
+    Public WithEvents _plnth_0 As TextBox
+    Public WithEvents _wklname_0 As TextBox
+    Public WithEvents arriv As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents iorate As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents label1 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents numterm As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents plnth As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents type As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents wklname As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents wklnum As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+#End Region 
+End Class

@@ -1,0 +1,3189 @@
+Partial Class lparscr
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+		Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(lparscr))
+		Me.components = New System.ComponentModel.Container()
+		Me.ToolTip1 = New System.Windows.Forms.ToolTip(components)
+		Me.Next_Renamed = New System.Windows.Forms.Button
+		Me.back = New System.Windows.Forms.Button
+		Me._label1_2 = New System.Windows.Forms.TextBox
+		Me._lpnm_0 = New System.Windows.Forms.TextBox
+		Me._lpnm_1 = New System.Windows.Forms.TextBox
+		Me._lpnm_2 = New System.Windows.Forms.TextBox
+		Me._lpnm_3 = New System.Windows.Forms.TextBox
+		Me._lpnm_4 = New System.Windows.Forms.TextBox
+		Me._lpnm_5 = New System.Windows.Forms.TextBox
+		Me._lpnm_6 = New System.Windows.Forms.TextBox
+		Me._lpnm_7 = New System.Windows.Forms.TextBox
+		Me._lpnm_8 = New System.Windows.Forms.TextBox
+		Me._lpnm_9 = New System.Windows.Forms.TextBox
+		Me._lpnm_10 = New System.Windows.Forms.TextBox
+		Me._lpnm_11 = New System.Windows.Forms.TextBox
+		Me._lpnm_12 = New System.Windows.Forms.TextBox
+		Me._lpnm_13 = New System.Windows.Forms.TextBox
+		Me._lpnm_14 = New System.Windows.Forms.TextBox
+		Me._LCPUNUM_0 = New System.Windows.Forms.TextBox
+		Me._lpwt_0 = New System.Windows.Forms.TextBox
+		Me._LPMIPS_1 = New System.Windows.Forms.TextBox
+		Me.lpohper = New System.Windows.Forms.TextBox
+		Me._LCPUNUM_1 = New System.Windows.Forms.TextBox
+		Me._LCPUNUM_2 = New System.Windows.Forms.TextBox
+		Me._LCPUNUM_3 = New System.Windows.Forms.TextBox
+		Me._LCPUNUM_4 = New System.Windows.Forms.TextBox
+		Me._LCPUNUM_5 = New System.Windows.Forms.TextBox
+		Me._lpwt_1 = New System.Windows.Forms.TextBox
+		Me._lpwt_2 = New System.Windows.Forms.TextBox
+		Me._lpwt_3 = New System.Windows.Forms.TextBox
+		Me._lpwt_4 = New System.Windows.Forms.TextBox
+		Me._lpwt_5 = New System.Windows.Forms.TextBox
+		Me._LPMIPS_2 = New System.Windows.Forms.TextBox
+		Me._LPMIPS_3 = New System.Windows.Forms.TextBox
+		Me._LPMIPS_4 = New System.Windows.Forms.TextBox
+		Me._LPMIPS_5 = New System.Windows.Forms.TextBox
+		Me._LPMIPS_0 = New System.Windows.Forms.TextBox
+		Me._LPMIPS_6 = New System.Windows.Forms.TextBox
+		Me._lpwt_6 = New System.Windows.Forms.TextBox
+		Me._LCPUNUM_6 = New System.Windows.Forms.TextBox
+		Me._LPMIPS_7 = New System.Windows.Forms.TextBox
+		Me._lpwt_7 = New System.Windows.Forms.TextBox
+		Me._LCPUNUM_7 = New System.Windows.Forms.TextBox
+		Me._LPMIPS_8 = New System.Windows.Forms.TextBox
+		Me._lpwt_8 = New System.Windows.Forms.TextBox
+		Me._LCPUNUM_8 = New System.Windows.Forms.TextBox
+		Me._LPMIPS_9 = New System.Windows.Forms.TextBox
+		Me._lpwt_9 = New System.Windows.Forms.TextBox
+		Me._LCPUNUM_9 = New System.Windows.Forms.TextBox
+		Me._LPMIPS_10 = New System.Windows.Forms.TextBox
+		Me._lpwt_10 = New System.Windows.Forms.TextBox
+		Me._LCPUNUM_10 = New System.Windows.Forms.TextBox
+		Me._LPMIPS_11 = New System.Windows.Forms.TextBox
+		Me._lpwt_11 = New System.Windows.Forms.TextBox
+		Me._LCPUNUM_11 = New System.Windows.Forms.TextBox
+		Me._LPMIPS_12 = New System.Windows.Forms.TextBox
+		Me._lpwt_12 = New System.Windows.Forms.TextBox
+		Me._LCPUNUM_12 = New System.Windows.Forms.TextBox
+		Me._LPMIPS_13 = New System.Windows.Forms.TextBox
+		Me._lpwt_13 = New System.Windows.Forms.TextBox
+		Me._LCPUNUM_13 = New System.Windows.Forms.TextBox
+		Me._LPMIPS_14 = New System.Windows.Forms.TextBox
+		Me._lpwt_14 = New System.Windows.Forms.TextBox
+		Me._LCPUNUM_14 = New System.Windows.Forms.TextBox
+		Me._label1_0 = New System.Windows.Forms.TextBox
+		Me._label1_3 = New System.Windows.Forms.TextBox
+		Me._label1_4 = New System.Windows.Forms.TextBox
+		Me._label1_5 = New System.Windows.Forms.TextBox
+		Me._label1_1 = New System.Windows.Forms.TextBox
+		Me._LPNUM_0 = New System.Windows.Forms.TextBox
+		Me._LPNUM_1 = New System.Windows.Forms.TextBox
+		Me._LPNUM_2 = New System.Windows.Forms.TextBox
+		Me._LPNUM_3 = New System.Windows.Forms.TextBox
+		Me._LPNUM_4 = New System.Windows.Forms.TextBox
+		Me._LPNUM_5 = New System.Windows.Forms.TextBox
+		Me._LPNUM_6 = New System.Windows.Forms.TextBox
+		Me._LPNUM_7 = New System.Windows.Forms.TextBox
+		Me._LPNUM_8 = New System.Windows.Forms.TextBox
+		Me._LPNUM_9 = New System.Windows.Forms.TextBox
+		Me._LPNUM_10 = New System.Windows.Forms.TextBox
+		Me._LPNUM_11 = New System.Windows.Forms.TextBox
+		Me._LPNUM_12 = New System.Windows.Forms.TextBox
+		Me._LPNUM_13 = New System.Windows.Forms.TextBox
+		Me._LPNUM_14 = New System.Windows.Forms.TextBox
+		Me._Picture1_0 = New System.Windows.Forms.Panel
+		Me._Option1_0 = New System.Windows.Forms.RadioButton
+		Me._Option2_0 = New System.Windows.Forms.RadioButton
+		Me._Picture1_1 = New System.Windows.Forms.Panel
+		Me._Option2_1 = New System.Windows.Forms.RadioButton
+		Me._Option1_1 = New System.Windows.Forms.RadioButton
+		Me._Picture1_2 = New System.Windows.Forms.Panel
+		Me._Option2_2 = New System.Windows.Forms.RadioButton
+		Me._Option1_2 = New System.Windows.Forms.RadioButton
+		Me._Picture1_3 = New System.Windows.Forms.Panel
+		Me._Option2_3 = New System.Windows.Forms.RadioButton
+		Me._Option1_3 = New System.Windows.Forms.RadioButton
+		Me._Picture1_4 = New System.Windows.Forms.Panel
+		Me._Option2_4 = New System.Windows.Forms.RadioButton
+		Me._Option1_4 = New System.Windows.Forms.RadioButton
+		Me._Picture1_5 = New System.Windows.Forms.Panel
+		Me._Option2_5 = New System.Windows.Forms.RadioButton
+		Me._Option1_5 = New System.Windows.Forms.RadioButton
+		Me._Picture1_6 = New System.Windows.Forms.Panel
+		Me._Option2_6 = New System.Windows.Forms.RadioButton
+		Me._Option1_6 = New System.Windows.Forms.RadioButton
+		Me._Picture1_7 = New System.Windows.Forms.Panel
+		Me._Option2_7 = New System.Windows.Forms.RadioButton
+		Me._Option1_7 = New System.Windows.Forms.RadioButton
+		Me._Picture1_8 = New System.Windows.Forms.Panel
+		Me._Option2_8 = New System.Windows.Forms.RadioButton
+		Me._Option1_8 = New System.Windows.Forms.RadioButton
+		Me._Picture1_9 = New System.Windows.Forms.Panel
+		Me._Option2_9 = New System.Windows.Forms.RadioButton
+		Me._Option1_9 = New System.Windows.Forms.RadioButton
+		Me._Picture1_10 = New System.Windows.Forms.Panel
+		Me._Option2_10 = New System.Windows.Forms.RadioButton
+		Me._Option1_10 = New System.Windows.Forms.RadioButton
+		Me._Picture1_11 = New System.Windows.Forms.Panel
+		Me._Option2_11 = New System.Windows.Forms.RadioButton
+		Me._Option1_11 = New System.Windows.Forms.RadioButton
+		Me._Picture1_12 = New System.Windows.Forms.Panel
+		Me._Option2_12 = New System.Windows.Forms.RadioButton
+		Me._Option1_12 = New System.Windows.Forms.RadioButton
+		Me._Picture1_13 = New System.Windows.Forms.Panel
+		Me._Option2_13 = New System.Windows.Forms.RadioButton
+		Me._Option1_13 = New System.Windows.Forms.RadioButton
+		Me._Picture1_14 = New System.Windows.Forms.Panel
+		Me._Option2_14 = New System.Windows.Forms.RadioButton
+		Me._Option1_14 = New System.Windows.Forms.RadioButton
+		Me.help = New System.Windows.Forms.Button
+		Me.Command1 = New System.Windows.Forms.Button
+		Me.LCPUNUM = New Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray(components)
+		Me.LPMIPS = New Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray(components)
+		Me.LPNUM = New Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray(components)
+		Me.Option1 = New Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray(components)
+		Me.Option2 = New Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray(components)
+		Me.Picture1 = New Microsoft.VisualBasic.Compatibility.VB6.PanelArray(components)
+		Me.label1 = New Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray(components)
+		Me.lpnm = New Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray(components)
+		Me.lpwt = New Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray(components)
+		Me._Picture1_0.SuspendLayout()
+		Me._Picture1_1.SuspendLayout()
+		Me._Picture1_2.SuspendLayout()
+		Me._Picture1_3.SuspendLayout()
+		Me._Picture1_4.SuspendLayout()
+		Me._Picture1_5.SuspendLayout()
+		Me._Picture1_6.SuspendLayout()
+		Me._Picture1_7.SuspendLayout()
+		Me._Picture1_8.SuspendLayout()
+		Me._Picture1_9.SuspendLayout()
+		Me._Picture1_10.SuspendLayout()
+		Me._Picture1_11.SuspendLayout()
+		Me._Picture1_12.SuspendLayout()
+		Me._Picture1_13.SuspendLayout()
+		Me._Picture1_14.SuspendLayout()
+		Me.SuspendLayout()
+		'
+		'ToolTip1
+		'
+		Me.ToolTip1.Active = True
+		CType(Me.LCPUNUM, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.LPMIPS, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.LPNUM, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Option1, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Option2, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Picture1, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.label1, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.lpnm, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.lpwt, System.ComponentModel.ISupportInitialize).BeginInit()
+		Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+		Me.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me.Text = "LPAR Definition Screen for General Purpose CPs"
+		Me.ClientSize = New System.Drawing.Size(683, 559)
+		Me.Location = New System.Drawing.Point(9, 22)
+		Me.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
+		Me.ControlBox = True
+		Me.Enabled = True
+		Me.KeyPreview = False
+		Me.MaximizeBox = True
+		Me.MinimizeBox = True
+		Me.Cursor = System.Windows.Forms.Cursors.Default
+		Me.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.ShowInTaskbar = True
+		Me.HelpButton = False
+		Me.Name = "lparscr"
+		Me.Next_Renamed.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+		Me.Next_Renamed.BackColor = System.Drawing.SystemColors.Control
+		Me.Next_Renamed.Text = "Next"
+		Me.Next_Renamed.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Next_Renamed.Size = New System.Drawing.Size(57, 17)
+		Me.Next_Renamed.Location = New System.Drawing.Point(208, 472)
+		Me.Next_Renamed.TabIndex = 130
+		Me.Next_Renamed.CausesValidation = True
+		Me.Next_Renamed.Enabled = True
+		Me.Next_Renamed.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.Next_Renamed.Cursor = System.Windows.Forms.Cursors.Default
+		Me.Next_Renamed.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.Next_Renamed.TabStop = True
+		Me.Next_Renamed.Name = "Next_Renamed"
+		Me.back.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+		Me.back.BackColor = System.Drawing.SystemColors.Control
+		Me.back.Text = "Back"
+		Me.back.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.back.Size = New System.Drawing.Size(57, 17)
+		Me.back.Location = New System.Drawing.Point(144, 472)
+		Me.back.TabIndex = 129
+		Me.back.CausesValidation = True
+		Me.back.Enabled = True
+		Me.back.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.back.Cursor = System.Windows.Forms.Cursors.Default
+		Me.back.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.back.TabStop = True
+		Me.back.Name = "back"
+		Me._label1_2.AutoSize = False
+		Me._label1_2.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._label1_2.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._label1_2.ForeColor = System.Drawing.Color.Black
+		Me._label1_2.Size = New System.Drawing.Size(121, 43)
+		Me._label1_2.Location = New System.Drawing.Point(144, 56)
+		Me._label1_2.ReadOnly = True
+		Me._label1_2.MaxLength = 80
+		Me._label1_2.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._label1_2.Multiline = True
+		Me._label1_2.TabIndex = 2
+		Me._label1_2.TabStop = False
+		Me._label1_2.Text = " " & Microsoft.VisualBasic.ChrW(13) & Microsoft.VisualBasic.ChrW(10) & "LPAR Name" & Microsoft.VisualBasic.ChrW(13) & Microsoft.VisualBasic.ChrW(10)
+		Me._label1_2.AcceptsReturn = True
+		Me._label1_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._label1_2.CausesValidation = True
+		Me._label1_2.Enabled = True
+		Me._label1_2.HideSelection = True
+		Me._label1_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._label1_2.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._label1_2.Visible = True
+		Me._label1_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._label1_2.Name = "_label1_2"
+		Me._lpnm_0.AutoSize = False
+		Me._lpnm_0.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpnm_0.ForeColor = System.Drawing.Color.Blue
+		Me._lpnm_0.Size = New System.Drawing.Size(121, 25)
+		Me._lpnm_0.Location = New System.Drawing.Point(144, 112)
+		Me._lpnm_0.MaxLength = 16
+		Me._lpnm_0.TabIndex = 128
+		Me._lpnm_0.Text = "lpar5678"
+		Me._lpnm_0.AcceptsReturn = True
+		Me._lpnm_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._lpnm_0.BackColor = System.Drawing.SystemColors.Window
+		Me._lpnm_0.CausesValidation = True
+		Me._lpnm_0.Enabled = True
+		Me._lpnm_0.HideSelection = True
+		Me._lpnm_0.ReadOnly = False
+		Me._lpnm_0.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpnm_0.Multiline = False
+		Me._lpnm_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpnm_0.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpnm_0.TabStop = True
+		Me._lpnm_0.Visible = True
+		Me._lpnm_0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpnm_0.Name = "_lpnm_0"
+		Me._lpnm_1.AutoSize = False
+		Me._lpnm_1.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpnm_1.ForeColor = System.Drawing.Color.Blue
+		Me._lpnm_1.Size = New System.Drawing.Size(121, 25)
+		Me._lpnm_1.Location = New System.Drawing.Point(144, 136)
+		Me._lpnm_1.MaxLength = 16
+		Me._lpnm_1.TabIndex = 127
+		Me._lpnm_1.Text = "lparnm"
+		Me._lpnm_1.AcceptsReturn = True
+		Me._lpnm_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._lpnm_1.BackColor = System.Drawing.SystemColors.Window
+		Me._lpnm_1.CausesValidation = True
+		Me._lpnm_1.Enabled = True
+		Me._lpnm_1.HideSelection = True
+		Me._lpnm_1.ReadOnly = False
+		Me._lpnm_1.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpnm_1.Multiline = False
+		Me._lpnm_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpnm_1.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpnm_1.TabStop = True
+		Me._lpnm_1.Visible = True
+		Me._lpnm_1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpnm_1.Name = "_lpnm_1"
+		Me._lpnm_2.AutoSize = False
+		Me._lpnm_2.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpnm_2.ForeColor = System.Drawing.Color.Blue
+		Me._lpnm_2.Size = New System.Drawing.Size(121, 25)
+		Me._lpnm_2.Location = New System.Drawing.Point(144, 160)
+		Me._lpnm_2.MaxLength = 16
+		Me._lpnm_2.TabIndex = 126
+		Me._lpnm_2.Text = "lparnm"
+		Me._lpnm_2.AcceptsReturn = True
+		Me._lpnm_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._lpnm_2.BackColor = System.Drawing.SystemColors.Window
+		Me._lpnm_2.CausesValidation = True
+		Me._lpnm_2.Enabled = True
+		Me._lpnm_2.HideSelection = True
+		Me._lpnm_2.ReadOnly = False
+		Me._lpnm_2.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpnm_2.Multiline = False
+		Me._lpnm_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpnm_2.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpnm_2.TabStop = True
+		Me._lpnm_2.Visible = True
+		Me._lpnm_2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpnm_2.Name = "_lpnm_2"
+		Me._lpnm_3.AutoSize = False
+		Me._lpnm_3.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpnm_3.ForeColor = System.Drawing.Color.Blue
+		Me._lpnm_3.Size = New System.Drawing.Size(121, 25)
+		Me._lpnm_3.Location = New System.Drawing.Point(144, 184)
+		Me._lpnm_3.MaxLength = 16
+		Me._lpnm_3.TabIndex = 125
+		Me._lpnm_3.Text = "lparnm"
+		Me._lpnm_3.AcceptsReturn = True
+		Me._lpnm_3.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._lpnm_3.BackColor = System.Drawing.SystemColors.Window
+		Me._lpnm_3.CausesValidation = True
+		Me._lpnm_3.Enabled = True
+		Me._lpnm_3.HideSelection = True
+		Me._lpnm_3.ReadOnly = False
+		Me._lpnm_3.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpnm_3.Multiline = False
+		Me._lpnm_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpnm_3.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpnm_3.TabStop = True
+		Me._lpnm_3.Visible = True
+		Me._lpnm_3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpnm_3.Name = "_lpnm_3"
+		Me._lpnm_4.AutoSize = False
+		Me._lpnm_4.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpnm_4.ForeColor = System.Drawing.Color.Blue
+		Me._lpnm_4.Size = New System.Drawing.Size(121, 25)
+		Me._lpnm_4.Location = New System.Drawing.Point(144, 208)
+		Me._lpnm_4.MaxLength = 16
+		Me._lpnm_4.TabIndex = 124
+		Me._lpnm_4.Text = "lparnm"
+		Me._lpnm_4.AcceptsReturn = True
+		Me._lpnm_4.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._lpnm_4.BackColor = System.Drawing.SystemColors.Window
+		Me._lpnm_4.CausesValidation = True
+		Me._lpnm_4.Enabled = True
+		Me._lpnm_4.HideSelection = True
+		Me._lpnm_4.ReadOnly = False
+		Me._lpnm_4.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpnm_4.Multiline = False
+		Me._lpnm_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpnm_4.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpnm_4.TabStop = True
+		Me._lpnm_4.Visible = True
+		Me._lpnm_4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpnm_4.Name = "_lpnm_4"
+		Me._lpnm_5.AutoSize = False
+		Me._lpnm_5.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpnm_5.ForeColor = System.Drawing.Color.Blue
+		Me._lpnm_5.Size = New System.Drawing.Size(121, 25)
+		Me._lpnm_5.Location = New System.Drawing.Point(144, 232)
+		Me._lpnm_5.MaxLength = 16
+		Me._lpnm_5.TabIndex = 123
+		Me._lpnm_5.Text = "lparnm"
+		Me._lpnm_5.AcceptsReturn = True
+		Me._lpnm_5.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._lpnm_5.BackColor = System.Drawing.SystemColors.Window
+		Me._lpnm_5.CausesValidation = True
+		Me._lpnm_5.Enabled = True
+		Me._lpnm_5.HideSelection = True
+		Me._lpnm_5.ReadOnly = False
+		Me._lpnm_5.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpnm_5.Multiline = False
+		Me._lpnm_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpnm_5.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpnm_5.TabStop = True
+		Me._lpnm_5.Visible = True
+		Me._lpnm_5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpnm_5.Name = "_lpnm_5"
+		Me._lpnm_6.AutoSize = False
+		Me._lpnm_6.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpnm_6.ForeColor = System.Drawing.Color.Blue
+		Me._lpnm_6.Size = New System.Drawing.Size(121, 25)
+		Me._lpnm_6.Location = New System.Drawing.Point(144, 256)
+		Me._lpnm_6.MaxLength = 16
+		Me._lpnm_6.TabIndex = 122
+		Me._lpnm_6.Text = "lparnm"
+		Me._lpnm_6.AcceptsReturn = True
+		Me._lpnm_6.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._lpnm_6.BackColor = System.Drawing.SystemColors.Window
+		Me._lpnm_6.CausesValidation = True
+		Me._lpnm_6.Enabled = True
+		Me._lpnm_6.HideSelection = True
+		Me._lpnm_6.ReadOnly = False
+		Me._lpnm_6.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpnm_6.Multiline = False
+		Me._lpnm_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpnm_6.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpnm_6.TabStop = True
+		Me._lpnm_6.Visible = True
+		Me._lpnm_6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpnm_6.Name = "_lpnm_6"
+		Me._lpnm_7.AutoSize = False
+		Me._lpnm_7.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpnm_7.ForeColor = System.Drawing.Color.Blue
+		Me._lpnm_7.Size = New System.Drawing.Size(121, 25)
+		Me._lpnm_7.Location = New System.Drawing.Point(144, 280)
+		Me._lpnm_7.MaxLength = 16
+		Me._lpnm_7.TabIndex = 121
+		Me._lpnm_7.Text = "lparnm"
+		Me._lpnm_7.AcceptsReturn = True
+		Me._lpnm_7.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._lpnm_7.BackColor = System.Drawing.SystemColors.Window
+		Me._lpnm_7.CausesValidation = True
+		Me._lpnm_7.Enabled = True
+		Me._lpnm_7.HideSelection = True
+		Me._lpnm_7.ReadOnly = False
+		Me._lpnm_7.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpnm_7.Multiline = False
+		Me._lpnm_7.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpnm_7.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpnm_7.TabStop = True
+		Me._lpnm_7.Visible = True
+		Me._lpnm_7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpnm_7.Name = "_lpnm_7"
+		Me._lpnm_8.AutoSize = False
+		Me._lpnm_8.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpnm_8.ForeColor = System.Drawing.Color.Blue
+		Me._lpnm_8.Size = New System.Drawing.Size(121, 25)
+		Me._lpnm_8.Location = New System.Drawing.Point(144, 304)
+		Me._lpnm_8.MaxLength = 16
+		Me._lpnm_8.TabIndex = 120
+		Me._lpnm_8.Text = "lparnm"
+		Me._lpnm_8.AcceptsReturn = True
+		Me._lpnm_8.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._lpnm_8.BackColor = System.Drawing.SystemColors.Window
+		Me._lpnm_8.CausesValidation = True
+		Me._lpnm_8.Enabled = True
+		Me._lpnm_8.HideSelection = True
+		Me._lpnm_8.ReadOnly = False
+		Me._lpnm_8.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpnm_8.Multiline = False
+		Me._lpnm_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpnm_8.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpnm_8.TabStop = True
+		Me._lpnm_8.Visible = True
+		Me._lpnm_8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpnm_8.Name = "_lpnm_8"
+		Me._lpnm_9.AutoSize = False
+		Me._lpnm_9.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpnm_9.ForeColor = System.Drawing.Color.Blue
+		Me._lpnm_9.Size = New System.Drawing.Size(121, 25)
+		Me._lpnm_9.Location = New System.Drawing.Point(144, 328)
+		Me._lpnm_9.MaxLength = 16
+		Me._lpnm_9.TabIndex = 119
+		Me._lpnm_9.Text = "lparnm"
+		Me._lpnm_9.AcceptsReturn = True
+		Me._lpnm_9.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._lpnm_9.BackColor = System.Drawing.SystemColors.Window
+		Me._lpnm_9.CausesValidation = True
+		Me._lpnm_9.Enabled = True
+		Me._lpnm_9.HideSelection = True
+		Me._lpnm_9.ReadOnly = False
+		Me._lpnm_9.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpnm_9.Multiline = False
+		Me._lpnm_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpnm_9.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpnm_9.TabStop = True
+		Me._lpnm_9.Visible = True
+		Me._lpnm_9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpnm_9.Name = "_lpnm_9"
+		Me._lpnm_10.AutoSize = False
+		Me._lpnm_10.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpnm_10.ForeColor = System.Drawing.Color.Blue
+		Me._lpnm_10.Size = New System.Drawing.Size(121, 25)
+		Me._lpnm_10.Location = New System.Drawing.Point(144, 352)
+		Me._lpnm_10.MaxLength = 16
+		Me._lpnm_10.TabIndex = 118
+		Me._lpnm_10.Text = "lparnm"
+		Me._lpnm_10.AcceptsReturn = True
+		Me._lpnm_10.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._lpnm_10.BackColor = System.Drawing.SystemColors.Window
+		Me._lpnm_10.CausesValidation = True
+		Me._lpnm_10.Enabled = True
+		Me._lpnm_10.HideSelection = True
+		Me._lpnm_10.ReadOnly = False
+		Me._lpnm_10.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpnm_10.Multiline = False
+		Me._lpnm_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpnm_10.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpnm_10.TabStop = True
+		Me._lpnm_10.Visible = True
+		Me._lpnm_10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpnm_10.Name = "_lpnm_10"
+		Me._lpnm_11.AutoSize = False
+		Me._lpnm_11.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpnm_11.ForeColor = System.Drawing.Color.Blue
+		Me._lpnm_11.Size = New System.Drawing.Size(121, 25)
+		Me._lpnm_11.Location = New System.Drawing.Point(144, 376)
+		Me._lpnm_11.MaxLength = 16
+		Me._lpnm_11.TabIndex = 117
+		Me._lpnm_11.Text = "lparnm"
+		Me._lpnm_11.AcceptsReturn = True
+		Me._lpnm_11.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._lpnm_11.BackColor = System.Drawing.SystemColors.Window
+		Me._lpnm_11.CausesValidation = True
+		Me._lpnm_11.Enabled = True
+		Me._lpnm_11.HideSelection = True
+		Me._lpnm_11.ReadOnly = False
+		Me._lpnm_11.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpnm_11.Multiline = False
+		Me._lpnm_11.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpnm_11.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpnm_11.TabStop = True
+		Me._lpnm_11.Visible = True
+		Me._lpnm_11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpnm_11.Name = "_lpnm_11"
+		Me._lpnm_12.AutoSize = False
+		Me._lpnm_12.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpnm_12.ForeColor = System.Drawing.Color.Blue
+		Me._lpnm_12.Size = New System.Drawing.Size(121, 25)
+		Me._lpnm_12.Location = New System.Drawing.Point(144, 400)
+		Me._lpnm_12.MaxLength = 16
+		Me._lpnm_12.TabIndex = 116
+		Me._lpnm_12.Text = "lparnm"
+		Me._lpnm_12.AcceptsReturn = True
+		Me._lpnm_12.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._lpnm_12.BackColor = System.Drawing.SystemColors.Window
+		Me._lpnm_12.CausesValidation = True
+		Me._lpnm_12.Enabled = True
+		Me._lpnm_12.HideSelection = True
+		Me._lpnm_12.ReadOnly = False
+		Me._lpnm_12.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpnm_12.Multiline = False
+		Me._lpnm_12.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpnm_12.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpnm_12.TabStop = True
+		Me._lpnm_12.Visible = True
+		Me._lpnm_12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpnm_12.Name = "_lpnm_12"
+		Me._lpnm_13.AutoSize = False
+		Me._lpnm_13.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpnm_13.ForeColor = System.Drawing.Color.Blue
+		Me._lpnm_13.Size = New System.Drawing.Size(121, 25)
+		Me._lpnm_13.Location = New System.Drawing.Point(144, 424)
+		Me._lpnm_13.MaxLength = 16
+		Me._lpnm_13.TabIndex = 115
+		Me._lpnm_13.Text = "lparnm"
+		Me._lpnm_13.AcceptsReturn = True
+		Me._lpnm_13.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._lpnm_13.BackColor = System.Drawing.SystemColors.Window
+		Me._lpnm_13.CausesValidation = True
+		Me._lpnm_13.Enabled = True
+		Me._lpnm_13.HideSelection = True
+		Me._lpnm_13.ReadOnly = False
+		Me._lpnm_13.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpnm_13.Multiline = False
+		Me._lpnm_13.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpnm_13.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpnm_13.TabStop = True
+		Me._lpnm_13.Visible = True
+		Me._lpnm_13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpnm_13.Name = "_lpnm_13"
+		Me._lpnm_14.AutoSize = False
+		Me._lpnm_14.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpnm_14.ForeColor = System.Drawing.Color.Blue
+		Me._lpnm_14.Size = New System.Drawing.Size(121, 25)
+		Me._lpnm_14.Location = New System.Drawing.Point(144, 448)
+		Me._lpnm_14.MaxLength = 16
+		Me._lpnm_14.TabIndex = 114
+		Me._lpnm_14.Text = "lparnm"
+		Me._lpnm_14.AcceptsReturn = True
+		Me._lpnm_14.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._lpnm_14.BackColor = System.Drawing.SystemColors.Window
+		Me._lpnm_14.CausesValidation = True
+		Me._lpnm_14.Enabled = True
+		Me._lpnm_14.HideSelection = True
+		Me._lpnm_14.ReadOnly = False
+		Me._lpnm_14.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpnm_14.Multiline = False
+		Me._lpnm_14.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpnm_14.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpnm_14.TabStop = True
+		Me._lpnm_14.Visible = True
+		Me._lpnm_14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpnm_14.Name = "_lpnm_14"
+		Me._LCPUNUM_0.AutoSize = False
+		Me._LCPUNUM_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LCPUNUM_0.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LCPUNUM_0.ForeColor = System.Drawing.Color.Blue
+		Me._LCPUNUM_0.Size = New System.Drawing.Size(49, 25)
+		Me._LCPUNUM_0.Location = New System.Drawing.Point(296, 112)
+		Me._LCPUNUM_0.MaxLength = 5
+		Me._LCPUNUM_0.Multiline = True
+		Me._LCPUNUM_0.TabIndex = 113
+		Me._LCPUNUM_0.Text = " 6"
+		Me._LCPUNUM_0.AcceptsReturn = True
+		Me._LCPUNUM_0.BackColor = System.Drawing.SystemColors.Window
+		Me._LCPUNUM_0.CausesValidation = True
+		Me._LCPUNUM_0.Enabled = True
+		Me._LCPUNUM_0.HideSelection = True
+		Me._LCPUNUM_0.ReadOnly = False
+		Me._LCPUNUM_0.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LCPUNUM_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LCPUNUM_0.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LCPUNUM_0.TabStop = True
+		Me._LCPUNUM_0.Visible = True
+		Me._LCPUNUM_0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LCPUNUM_0.Name = "_LCPUNUM_0"
+		Me._lpwt_0.AutoSize = False
+		Me._lpwt_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._lpwt_0.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpwt_0.ForeColor = System.Drawing.Color.Blue
+		Me._lpwt_0.Size = New System.Drawing.Size(57, 25)
+		Me._lpwt_0.Location = New System.Drawing.Point(384, 112)
+		Me._lpwt_0.MaxLength = 7
+		Me._lpwt_0.Multiline = True
+		Me._lpwt_0.TabIndex = 112
+		Me._lpwt_0.Text = " 1000"
+		Me._lpwt_0.AcceptsReturn = True
+		Me._lpwt_0.BackColor = System.Drawing.SystemColors.Window
+		Me._lpwt_0.CausesValidation = True
+		Me._lpwt_0.Enabled = True
+		Me._lpwt_0.HideSelection = True
+		Me._lpwt_0.ReadOnly = False
+		Me._lpwt_0.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpwt_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpwt_0.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpwt_0.TabStop = True
+		Me._lpwt_0.Visible = True
+		Me._lpwt_0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpwt_0.Name = "_lpwt_0"
+		Me._LPMIPS_1.AutoSize = False
+		Me._LPMIPS_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPMIPS_1.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPMIPS_1.ForeColor = System.Drawing.Color.Blue
+		Me._LPMIPS_1.Size = New System.Drawing.Size(65, 25)
+		Me._LPMIPS_1.Location = New System.Drawing.Point(480, 136)
+		Me._LPMIPS_1.MaxLength = 8
+		Me._LPMIPS_1.Multiline = True
+		Me._LPMIPS_1.TabIndex = 111
+		Me._LPMIPS_1.Text = "300.0"
+		Me._LPMIPS_1.AcceptsReturn = True
+		Me._LPMIPS_1.BackColor = System.Drawing.SystemColors.Window
+		Me._LPMIPS_1.CausesValidation = True
+		Me._LPMIPS_1.Enabled = True
+		Me._LPMIPS_1.HideSelection = True
+		Me._LPMIPS_1.ReadOnly = False
+		Me._LPMIPS_1.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LPMIPS_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPMIPS_1.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPMIPS_1.TabStop = True
+		Me._LPMIPS_1.Visible = True
+		Me._LPMIPS_1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LPMIPS_1.Name = "_LPMIPS_1"
+		Me.lpohper.AutoSize = False
+		Me.lpohper.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me.lpohper.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.lpohper.ForeColor = System.Drawing.Color.Blue
+		Me.lpohper.Size = New System.Drawing.Size(41, 25)
+		Me.lpohper.Location = New System.Drawing.Point(184, 16)
+		Me.lpohper.MaxLength = 3
+		Me.lpohper.Multiline = True
+		Me.lpohper.TabIndex = 1
+		Me.lpohper.Text = "5"
+		Me.lpohper.AcceptsReturn = True
+		Me.lpohper.BackColor = System.Drawing.SystemColors.Window
+		Me.lpohper.CausesValidation = True
+		Me.lpohper.Enabled = True
+		Me.lpohper.HideSelection = True
+		Me.lpohper.ReadOnly = False
+		Me.lpohper.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me.lpohper.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.lpohper.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me.lpohper.TabStop = True
+		Me.lpohper.Visible = True
+		Me.lpohper.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me.lpohper.Name = "lpohper"
+		Me._LCPUNUM_1.AutoSize = False
+		Me._LCPUNUM_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LCPUNUM_1.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LCPUNUM_1.ForeColor = System.Drawing.Color.Blue
+		Me._LCPUNUM_1.Size = New System.Drawing.Size(49, 25)
+		Me._LCPUNUM_1.Location = New System.Drawing.Point(296, 136)
+		Me._LCPUNUM_1.MaxLength = 5
+		Me._LCPUNUM_1.Multiline = True
+		Me._LCPUNUM_1.TabIndex = 110
+		Me._LCPUNUM_1.Text = " 6"
+		Me._LCPUNUM_1.AcceptsReturn = True
+		Me._LCPUNUM_1.BackColor = System.Drawing.SystemColors.Window
+		Me._LCPUNUM_1.CausesValidation = True
+		Me._LCPUNUM_1.Enabled = True
+		Me._LCPUNUM_1.HideSelection = True
+		Me._LCPUNUM_1.ReadOnly = False
+		Me._LCPUNUM_1.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LCPUNUM_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LCPUNUM_1.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LCPUNUM_1.TabStop = True
+		Me._LCPUNUM_1.Visible = True
+		Me._LCPUNUM_1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LCPUNUM_1.Name = "_LCPUNUM_1"
+		Me._LCPUNUM_2.AutoSize = False
+		Me._LCPUNUM_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LCPUNUM_2.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LCPUNUM_2.ForeColor = System.Drawing.Color.Blue
+		Me._LCPUNUM_2.Size = New System.Drawing.Size(49, 25)
+		Me._LCPUNUM_2.Location = New System.Drawing.Point(296, 160)
+		Me._LCPUNUM_2.MaxLength = 5
+		Me._LCPUNUM_2.Multiline = True
+		Me._LCPUNUM_2.TabIndex = 109
+		Me._LCPUNUM_2.Text = " 6"
+		Me._LCPUNUM_2.AcceptsReturn = True
+		Me._LCPUNUM_2.BackColor = System.Drawing.SystemColors.Window
+		Me._LCPUNUM_2.CausesValidation = True
+		Me._LCPUNUM_2.Enabled = True
+		Me._LCPUNUM_2.HideSelection = True
+		Me._LCPUNUM_2.ReadOnly = False
+		Me._LCPUNUM_2.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LCPUNUM_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LCPUNUM_2.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LCPUNUM_2.TabStop = True
+		Me._LCPUNUM_2.Visible = True
+		Me._LCPUNUM_2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LCPUNUM_2.Name = "_LCPUNUM_2"
+		Me._LCPUNUM_3.AutoSize = False
+		Me._LCPUNUM_3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LCPUNUM_3.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LCPUNUM_3.ForeColor = System.Drawing.Color.Blue
+		Me._LCPUNUM_3.Size = New System.Drawing.Size(49, 25)
+		Me._LCPUNUM_3.Location = New System.Drawing.Point(296, 184)
+		Me._LCPUNUM_3.MaxLength = 5
+		Me._LCPUNUM_3.Multiline = True
+		Me._LCPUNUM_3.TabIndex = 108
+		Me._LCPUNUM_3.Text = " 6"
+		Me._LCPUNUM_3.AcceptsReturn = True
+		Me._LCPUNUM_3.BackColor = System.Drawing.SystemColors.Window
+		Me._LCPUNUM_3.CausesValidation = True
+		Me._LCPUNUM_3.Enabled = True
+		Me._LCPUNUM_3.HideSelection = True
+		Me._LCPUNUM_3.ReadOnly = False
+		Me._LCPUNUM_3.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LCPUNUM_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LCPUNUM_3.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LCPUNUM_3.TabStop = True
+		Me._LCPUNUM_3.Visible = True
+		Me._LCPUNUM_3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LCPUNUM_3.Name = "_LCPUNUM_3"
+		Me._LCPUNUM_4.AutoSize = False
+		Me._LCPUNUM_4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LCPUNUM_4.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LCPUNUM_4.ForeColor = System.Drawing.Color.Blue
+		Me._LCPUNUM_4.Size = New System.Drawing.Size(49, 25)
+		Me._LCPUNUM_4.Location = New System.Drawing.Point(296, 208)
+		Me._LCPUNUM_4.MaxLength = 5
+		Me._LCPUNUM_4.Multiline = True
+		Me._LCPUNUM_4.TabIndex = 107
+		Me._LCPUNUM_4.Text = " 6"
+		Me._LCPUNUM_4.AcceptsReturn = True
+		Me._LCPUNUM_4.BackColor = System.Drawing.SystemColors.Window
+		Me._LCPUNUM_4.CausesValidation = True
+		Me._LCPUNUM_4.Enabled = True
+		Me._LCPUNUM_4.HideSelection = True
+		Me._LCPUNUM_4.ReadOnly = False
+		Me._LCPUNUM_4.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LCPUNUM_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LCPUNUM_4.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LCPUNUM_4.TabStop = True
+		Me._LCPUNUM_4.Visible = True
+		Me._LCPUNUM_4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LCPUNUM_4.Name = "_LCPUNUM_4"
+		Me._LCPUNUM_5.AutoSize = False
+		Me._LCPUNUM_5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LCPUNUM_5.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LCPUNUM_5.ForeColor = System.Drawing.Color.Blue
+		Me._LCPUNUM_5.Size = New System.Drawing.Size(49, 25)
+		Me._LCPUNUM_5.Location = New System.Drawing.Point(296, 232)
+		Me._LCPUNUM_5.MaxLength = 5
+		Me._LCPUNUM_5.Multiline = True
+		Me._LCPUNUM_5.TabIndex = 106
+		Me._LCPUNUM_5.Text = " 6"
+		Me._LCPUNUM_5.AcceptsReturn = True
+		Me._LCPUNUM_5.BackColor = System.Drawing.SystemColors.Window
+		Me._LCPUNUM_5.CausesValidation = True
+		Me._LCPUNUM_5.Enabled = True
+		Me._LCPUNUM_5.HideSelection = True
+		Me._LCPUNUM_5.ReadOnly = False
+		Me._LCPUNUM_5.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LCPUNUM_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LCPUNUM_5.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LCPUNUM_5.TabStop = True
+		Me._LCPUNUM_5.Visible = True
+		Me._LCPUNUM_5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LCPUNUM_5.Name = "_LCPUNUM_5"
+		Me._lpwt_1.AutoSize = False
+		Me._lpwt_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._lpwt_1.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpwt_1.ForeColor = System.Drawing.Color.Blue
+		Me._lpwt_1.Size = New System.Drawing.Size(57, 25)
+		Me._lpwt_1.Location = New System.Drawing.Point(384, 136)
+		Me._lpwt_1.MaxLength = 7
+		Me._lpwt_1.Multiline = True
+		Me._lpwt_1.TabIndex = 105
+		Me._lpwt_1.Text = " 1000"
+		Me._lpwt_1.AcceptsReturn = True
+		Me._lpwt_1.BackColor = System.Drawing.SystemColors.Window
+		Me._lpwt_1.CausesValidation = True
+		Me._lpwt_1.Enabled = True
+		Me._lpwt_1.HideSelection = True
+		Me._lpwt_1.ReadOnly = False
+		Me._lpwt_1.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpwt_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpwt_1.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpwt_1.TabStop = True
+		Me._lpwt_1.Visible = True
+		Me._lpwt_1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpwt_1.Name = "_lpwt_1"
+		Me._lpwt_2.AutoSize = False
+		Me._lpwt_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._lpwt_2.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpwt_2.ForeColor = System.Drawing.Color.Blue
+		Me._lpwt_2.Size = New System.Drawing.Size(57, 25)
+		Me._lpwt_2.Location = New System.Drawing.Point(384, 160)
+		Me._lpwt_2.MaxLength = 7
+		Me._lpwt_2.Multiline = True
+		Me._lpwt_2.TabIndex = 104
+		Me._lpwt_2.Text = " 1000"
+		Me._lpwt_2.AcceptsReturn = True
+		Me._lpwt_2.BackColor = System.Drawing.SystemColors.Window
+		Me._lpwt_2.CausesValidation = True
+		Me._lpwt_2.Enabled = True
+		Me._lpwt_2.HideSelection = True
+		Me._lpwt_2.ReadOnly = False
+		Me._lpwt_2.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpwt_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpwt_2.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpwt_2.TabStop = True
+		Me._lpwt_2.Visible = True
+		Me._lpwt_2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpwt_2.Name = "_lpwt_2"
+		Me._lpwt_3.AutoSize = False
+		Me._lpwt_3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._lpwt_3.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpwt_3.ForeColor = System.Drawing.Color.Blue
+		Me._lpwt_3.Size = New System.Drawing.Size(57, 25)
+		Me._lpwt_3.Location = New System.Drawing.Point(384, 184)
+		Me._lpwt_3.MaxLength = 7
+		Me._lpwt_3.Multiline = True
+		Me._lpwt_3.TabIndex = 103
+		Me._lpwt_3.Text = " 1000"
+		Me._lpwt_3.AcceptsReturn = True
+		Me._lpwt_3.BackColor = System.Drawing.SystemColors.Window
+		Me._lpwt_3.CausesValidation = True
+		Me._lpwt_3.Enabled = True
+		Me._lpwt_3.HideSelection = True
+		Me._lpwt_3.ReadOnly = False
+		Me._lpwt_3.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpwt_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpwt_3.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpwt_3.TabStop = True
+		Me._lpwt_3.Visible = True
+		Me._lpwt_3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpwt_3.Name = "_lpwt_3"
+		Me._lpwt_4.AutoSize = False
+		Me._lpwt_4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._lpwt_4.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpwt_4.ForeColor = System.Drawing.Color.Blue
+		Me._lpwt_4.Size = New System.Drawing.Size(57, 25)
+		Me._lpwt_4.Location = New System.Drawing.Point(384, 208)
+		Me._lpwt_4.MaxLength = 7
+		Me._lpwt_4.Multiline = True
+		Me._lpwt_4.TabIndex = 102
+		Me._lpwt_4.Text = " 1000"
+		Me._lpwt_4.AcceptsReturn = True
+		Me._lpwt_4.BackColor = System.Drawing.SystemColors.Window
+		Me._lpwt_4.CausesValidation = True
+		Me._lpwt_4.Enabled = True
+		Me._lpwt_4.HideSelection = True
+		Me._lpwt_4.ReadOnly = False
+		Me._lpwt_4.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpwt_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpwt_4.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpwt_4.TabStop = True
+		Me._lpwt_4.Visible = True
+		Me._lpwt_4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpwt_4.Name = "_lpwt_4"
+		Me._lpwt_5.AutoSize = False
+		Me._lpwt_5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._lpwt_5.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpwt_5.ForeColor = System.Drawing.Color.Blue
+		Me._lpwt_5.Size = New System.Drawing.Size(57, 25)
+		Me._lpwt_5.Location = New System.Drawing.Point(384, 232)
+		Me._lpwt_5.MaxLength = 7
+		Me._lpwt_5.Multiline = True
+		Me._lpwt_5.TabIndex = 101
+		Me._lpwt_5.Text = " 1000"
+		Me._lpwt_5.AcceptsReturn = True
+		Me._lpwt_5.BackColor = System.Drawing.SystemColors.Window
+		Me._lpwt_5.CausesValidation = True
+		Me._lpwt_5.Enabled = True
+		Me._lpwt_5.HideSelection = True
+		Me._lpwt_5.ReadOnly = False
+		Me._lpwt_5.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpwt_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpwt_5.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpwt_5.TabStop = True
+		Me._lpwt_5.Visible = True
+		Me._lpwt_5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpwt_5.Name = "_lpwt_5"
+		Me._LPMIPS_2.AutoSize = False
+		Me._LPMIPS_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPMIPS_2.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPMIPS_2.ForeColor = System.Drawing.Color.Blue
+		Me._LPMIPS_2.Size = New System.Drawing.Size(65, 25)
+		Me._LPMIPS_2.Location = New System.Drawing.Point(480, 160)
+		Me._LPMIPS_2.MaxLength = 8
+		Me._LPMIPS_2.Multiline = True
+		Me._LPMIPS_2.TabIndex = 100
+		Me._LPMIPS_2.Text = "300.0"
+		Me._LPMIPS_2.AcceptsReturn = True
+		Me._LPMIPS_2.BackColor = System.Drawing.SystemColors.Window
+		Me._LPMIPS_2.CausesValidation = True
+		Me._LPMIPS_2.Enabled = True
+		Me._LPMIPS_2.HideSelection = True
+		Me._LPMIPS_2.ReadOnly = False
+		Me._LPMIPS_2.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LPMIPS_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPMIPS_2.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPMIPS_2.TabStop = True
+		Me._LPMIPS_2.Visible = True
+		Me._LPMIPS_2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LPMIPS_2.Name = "_LPMIPS_2"
+		Me._LPMIPS_3.AutoSize = False
+		Me._LPMIPS_3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPMIPS_3.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPMIPS_3.ForeColor = System.Drawing.Color.Blue
+		Me._LPMIPS_3.Size = New System.Drawing.Size(65, 25)
+		Me._LPMIPS_3.Location = New System.Drawing.Point(480, 184)
+		Me._LPMIPS_3.MaxLength = 8
+		Me._LPMIPS_3.Multiline = True
+		Me._LPMIPS_3.TabIndex = 99
+		Me._LPMIPS_3.Text = "300.0"
+		Me._LPMIPS_3.AcceptsReturn = True
+		Me._LPMIPS_3.BackColor = System.Drawing.SystemColors.Window
+		Me._LPMIPS_3.CausesValidation = True
+		Me._LPMIPS_3.Enabled = True
+		Me._LPMIPS_3.HideSelection = True
+		Me._LPMIPS_3.ReadOnly = False
+		Me._LPMIPS_3.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LPMIPS_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPMIPS_3.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPMIPS_3.TabStop = True
+		Me._LPMIPS_3.Visible = True
+		Me._LPMIPS_3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LPMIPS_3.Name = "_LPMIPS_3"
+		Me._LPMIPS_4.AutoSize = False
+		Me._LPMIPS_4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPMIPS_4.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPMIPS_4.ForeColor = System.Drawing.Color.Blue
+		Me._LPMIPS_4.Size = New System.Drawing.Size(65, 25)
+		Me._LPMIPS_4.Location = New System.Drawing.Point(480, 208)
+		Me._LPMIPS_4.MaxLength = 8
+		Me._LPMIPS_4.Multiline = True
+		Me._LPMIPS_4.TabIndex = 98
+		Me._LPMIPS_4.Text = "300.0"
+		Me._LPMIPS_4.AcceptsReturn = True
+		Me._LPMIPS_4.BackColor = System.Drawing.SystemColors.Window
+		Me._LPMIPS_4.CausesValidation = True
+		Me._LPMIPS_4.Enabled = True
+		Me._LPMIPS_4.HideSelection = True
+		Me._LPMIPS_4.ReadOnly = False
+		Me._LPMIPS_4.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LPMIPS_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPMIPS_4.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPMIPS_4.TabStop = True
+		Me._LPMIPS_4.Visible = True
+		Me._LPMIPS_4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LPMIPS_4.Name = "_LPMIPS_4"
+		Me._LPMIPS_5.AutoSize = False
+		Me._LPMIPS_5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPMIPS_5.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPMIPS_5.ForeColor = System.Drawing.Color.Blue
+		Me._LPMIPS_5.Size = New System.Drawing.Size(65, 25)
+		Me._LPMIPS_5.Location = New System.Drawing.Point(480, 232)
+		Me._LPMIPS_5.MaxLength = 8
+		Me._LPMIPS_5.Multiline = True
+		Me._LPMIPS_5.TabIndex = 97
+		Me._LPMIPS_5.Text = "300.0"
+		Me._LPMIPS_5.AcceptsReturn = True
+		Me._LPMIPS_5.BackColor = System.Drawing.SystemColors.Window
+		Me._LPMIPS_5.CausesValidation = True
+		Me._LPMIPS_5.Enabled = True
+		Me._LPMIPS_5.HideSelection = True
+		Me._LPMIPS_5.ReadOnly = False
+		Me._LPMIPS_5.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LPMIPS_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPMIPS_5.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPMIPS_5.TabStop = True
+		Me._LPMIPS_5.Visible = True
+		Me._LPMIPS_5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LPMIPS_5.Name = "_LPMIPS_5"
+		Me._LPMIPS_0.AutoSize = False
+		Me._LPMIPS_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPMIPS_0.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPMIPS_0.ForeColor = System.Drawing.Color.Blue
+		Me._LPMIPS_0.Size = New System.Drawing.Size(65, 25)
+		Me._LPMIPS_0.Location = New System.Drawing.Point(480, 112)
+		Me._LPMIPS_0.MaxLength = 8
+		Me._LPMIPS_0.Multiline = True
+		Me._LPMIPS_0.TabIndex = 96
+		Me._LPMIPS_0.Text = "300.0"
+		Me._LPMIPS_0.Visible = False
+		Me._LPMIPS_0.AcceptsReturn = True
+		Me._LPMIPS_0.BackColor = System.Drawing.SystemColors.Window
+		Me._LPMIPS_0.CausesValidation = True
+		Me._LPMIPS_0.Enabled = True
+		Me._LPMIPS_0.HideSelection = True
+		Me._LPMIPS_0.ReadOnly = False
+		Me._LPMIPS_0.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LPMIPS_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPMIPS_0.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPMIPS_0.TabStop = True
+		Me._LPMIPS_0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LPMIPS_0.Name = "_LPMIPS_0"
+		Me._LPMIPS_6.AutoSize = False
+		Me._LPMIPS_6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPMIPS_6.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPMIPS_6.ForeColor = System.Drawing.Color.Blue
+		Me._LPMIPS_6.Size = New System.Drawing.Size(65, 25)
+		Me._LPMIPS_6.Location = New System.Drawing.Point(480, 256)
+		Me._LPMIPS_6.MaxLength = 8
+		Me._LPMIPS_6.Multiline = True
+		Me._LPMIPS_6.TabIndex = 95
+		Me._LPMIPS_6.Text = "300.0"
+		Me._LPMIPS_6.AcceptsReturn = True
+		Me._LPMIPS_6.BackColor = System.Drawing.SystemColors.Window
+		Me._LPMIPS_6.CausesValidation = True
+		Me._LPMIPS_6.Enabled = True
+		Me._LPMIPS_6.HideSelection = True
+		Me._LPMIPS_6.ReadOnly = False
+		Me._LPMIPS_6.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LPMIPS_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPMIPS_6.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPMIPS_6.TabStop = True
+		Me._LPMIPS_6.Visible = True
+		Me._LPMIPS_6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LPMIPS_6.Name = "_LPMIPS_6"
+		Me._lpwt_6.AutoSize = False
+		Me._lpwt_6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._lpwt_6.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpwt_6.ForeColor = System.Drawing.Color.Blue
+		Me._lpwt_6.Size = New System.Drawing.Size(57, 25)
+		Me._lpwt_6.Location = New System.Drawing.Point(384, 256)
+		Me._lpwt_6.MaxLength = 7
+		Me._lpwt_6.Multiline = True
+		Me._lpwt_6.TabIndex = 94
+		Me._lpwt_6.Text = " 1000"
+		Me._lpwt_6.AcceptsReturn = True
+		Me._lpwt_6.BackColor = System.Drawing.SystemColors.Window
+		Me._lpwt_6.CausesValidation = True
+		Me._lpwt_6.Enabled = True
+		Me._lpwt_6.HideSelection = True
+		Me._lpwt_6.ReadOnly = False
+		Me._lpwt_6.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpwt_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpwt_6.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpwt_6.TabStop = True
+		Me._lpwt_6.Visible = True
+		Me._lpwt_6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpwt_6.Name = "_lpwt_6"
+		Me._LCPUNUM_6.AutoSize = False
+		Me._LCPUNUM_6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LCPUNUM_6.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LCPUNUM_6.ForeColor = System.Drawing.Color.Blue
+		Me._LCPUNUM_6.Size = New System.Drawing.Size(49, 25)
+		Me._LCPUNUM_6.Location = New System.Drawing.Point(296, 256)
+		Me._LCPUNUM_6.MaxLength = 5
+		Me._LCPUNUM_6.Multiline = True
+		Me._LCPUNUM_6.TabIndex = 93
+		Me._LCPUNUM_6.Text = " 6"
+		Me._LCPUNUM_6.AcceptsReturn = True
+		Me._LCPUNUM_6.BackColor = System.Drawing.SystemColors.Window
+		Me._LCPUNUM_6.CausesValidation = True
+		Me._LCPUNUM_6.Enabled = True
+		Me._LCPUNUM_6.HideSelection = True
+		Me._LCPUNUM_6.ReadOnly = False
+		Me._LCPUNUM_6.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LCPUNUM_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LCPUNUM_6.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LCPUNUM_6.TabStop = True
+		Me._LCPUNUM_6.Visible = True
+		Me._LCPUNUM_6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LCPUNUM_6.Name = "_LCPUNUM_6"
+		Me._LPMIPS_7.AutoSize = False
+		Me._LPMIPS_7.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPMIPS_7.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPMIPS_7.ForeColor = System.Drawing.Color.Blue
+		Me._LPMIPS_7.Size = New System.Drawing.Size(65, 25)
+		Me._LPMIPS_7.Location = New System.Drawing.Point(480, 280)
+		Me._LPMIPS_7.MaxLength = 8
+		Me._LPMIPS_7.Multiline = True
+		Me._LPMIPS_7.TabIndex = 92
+		Me._LPMIPS_7.Text = "300.0"
+		Me._LPMIPS_7.AcceptsReturn = True
+		Me._LPMIPS_7.BackColor = System.Drawing.SystemColors.Window
+		Me._LPMIPS_7.CausesValidation = True
+		Me._LPMIPS_7.Enabled = True
+		Me._LPMIPS_7.HideSelection = True
+		Me._LPMIPS_7.ReadOnly = False
+		Me._LPMIPS_7.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LPMIPS_7.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPMIPS_7.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPMIPS_7.TabStop = True
+		Me._LPMIPS_7.Visible = True
+		Me._LPMIPS_7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LPMIPS_7.Name = "_LPMIPS_7"
+		Me._lpwt_7.AutoSize = False
+		Me._lpwt_7.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._lpwt_7.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpwt_7.ForeColor = System.Drawing.Color.Blue
+		Me._lpwt_7.Size = New System.Drawing.Size(57, 25)
+		Me._lpwt_7.Location = New System.Drawing.Point(384, 280)
+		Me._lpwt_7.MaxLength = 7
+		Me._lpwt_7.Multiline = True
+		Me._lpwt_7.TabIndex = 91
+		Me._lpwt_7.Text = " 1000"
+		Me._lpwt_7.AcceptsReturn = True
+		Me._lpwt_7.BackColor = System.Drawing.SystemColors.Window
+		Me._lpwt_7.CausesValidation = True
+		Me._lpwt_7.Enabled = True
+		Me._lpwt_7.HideSelection = True
+		Me._lpwt_7.ReadOnly = False
+		Me._lpwt_7.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpwt_7.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpwt_7.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpwt_7.TabStop = True
+		Me._lpwt_7.Visible = True
+		Me._lpwt_7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpwt_7.Name = "_lpwt_7"
+		Me._LCPUNUM_7.AutoSize = False
+		Me._LCPUNUM_7.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LCPUNUM_7.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LCPUNUM_7.ForeColor = System.Drawing.Color.Blue
+		Me._LCPUNUM_7.Size = New System.Drawing.Size(49, 25)
+		Me._LCPUNUM_7.Location = New System.Drawing.Point(296, 280)
+		Me._LCPUNUM_7.MaxLength = 5
+		Me._LCPUNUM_7.Multiline = True
+		Me._LCPUNUM_7.TabIndex = 90
+		Me._LCPUNUM_7.Text = " 6"
+		Me._LCPUNUM_7.AcceptsReturn = True
+		Me._LCPUNUM_7.BackColor = System.Drawing.SystemColors.Window
+		Me._LCPUNUM_7.CausesValidation = True
+		Me._LCPUNUM_7.Enabled = True
+		Me._LCPUNUM_7.HideSelection = True
+		Me._LCPUNUM_7.ReadOnly = False
+		Me._LCPUNUM_7.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LCPUNUM_7.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LCPUNUM_7.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LCPUNUM_7.TabStop = True
+		Me._LCPUNUM_7.Visible = True
+		Me._LCPUNUM_7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LCPUNUM_7.Name = "_LCPUNUM_7"
+		Me._LPMIPS_8.AutoSize = False
+		Me._LPMIPS_8.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPMIPS_8.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPMIPS_8.ForeColor = System.Drawing.Color.Blue
+		Me._LPMIPS_8.Size = New System.Drawing.Size(65, 25)
+		Me._LPMIPS_8.Location = New System.Drawing.Point(480, 304)
+		Me._LPMIPS_8.MaxLength = 8
+		Me._LPMIPS_8.Multiline = True
+		Me._LPMIPS_8.TabIndex = 89
+		Me._LPMIPS_8.Text = "300.0"
+		Me._LPMIPS_8.AcceptsReturn = True
+		Me._LPMIPS_8.BackColor = System.Drawing.SystemColors.Window
+		Me._LPMIPS_8.CausesValidation = True
+		Me._LPMIPS_8.Enabled = True
+		Me._LPMIPS_8.HideSelection = True
+		Me._LPMIPS_8.ReadOnly = False
+		Me._LPMIPS_8.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LPMIPS_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPMIPS_8.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPMIPS_8.TabStop = True
+		Me._LPMIPS_8.Visible = True
+		Me._LPMIPS_8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LPMIPS_8.Name = "_LPMIPS_8"
+		Me._lpwt_8.AutoSize = False
+		Me._lpwt_8.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._lpwt_8.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpwt_8.ForeColor = System.Drawing.Color.Blue
+		Me._lpwt_8.Size = New System.Drawing.Size(57, 25)
+		Me._lpwt_8.Location = New System.Drawing.Point(384, 304)
+		Me._lpwt_8.MaxLength = 7
+		Me._lpwt_8.Multiline = True
+		Me._lpwt_8.TabIndex = 88
+		Me._lpwt_8.Text = " 1000"
+		Me._lpwt_8.AcceptsReturn = True
+		Me._lpwt_8.BackColor = System.Drawing.SystemColors.Window
+		Me._lpwt_8.CausesValidation = True
+		Me._lpwt_8.Enabled = True
+		Me._lpwt_8.HideSelection = True
+		Me._lpwt_8.ReadOnly = False
+		Me._lpwt_8.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpwt_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpwt_8.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpwt_8.TabStop = True
+		Me._lpwt_8.Visible = True
+		Me._lpwt_8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpwt_8.Name = "_lpwt_8"
+		Me._LCPUNUM_8.AutoSize = False
+		Me._LCPUNUM_8.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LCPUNUM_8.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LCPUNUM_8.ForeColor = System.Drawing.Color.Blue
+		Me._LCPUNUM_8.Size = New System.Drawing.Size(49, 25)
+		Me._LCPUNUM_8.Location = New System.Drawing.Point(296, 304)
+		Me._LCPUNUM_8.MaxLength = 5
+		Me._LCPUNUM_8.Multiline = True
+		Me._LCPUNUM_8.TabIndex = 87
+		Me._LCPUNUM_8.Text = " 6"
+		Me._LCPUNUM_8.AcceptsReturn = True
+		Me._LCPUNUM_8.BackColor = System.Drawing.SystemColors.Window
+		Me._LCPUNUM_8.CausesValidation = True
+		Me._LCPUNUM_8.Enabled = True
+		Me._LCPUNUM_8.HideSelection = True
+		Me._LCPUNUM_8.ReadOnly = False
+		Me._LCPUNUM_8.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LCPUNUM_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LCPUNUM_8.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LCPUNUM_8.TabStop = True
+		Me._LCPUNUM_8.Visible = True
+		Me._LCPUNUM_8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LCPUNUM_8.Name = "_LCPUNUM_8"
+		Me._LPMIPS_9.AutoSize = False
+		Me._LPMIPS_9.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPMIPS_9.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPMIPS_9.ForeColor = System.Drawing.Color.Blue
+		Me._LPMIPS_9.Size = New System.Drawing.Size(65, 25)
+		Me._LPMIPS_9.Location = New System.Drawing.Point(480, 328)
+		Me._LPMIPS_9.MaxLength = 8
+		Me._LPMIPS_9.Multiline = True
+		Me._LPMIPS_9.TabIndex = 86
+		Me._LPMIPS_9.Text = "300.0"
+		Me._LPMIPS_9.AcceptsReturn = True
+		Me._LPMIPS_9.BackColor = System.Drawing.SystemColors.Window
+		Me._LPMIPS_9.CausesValidation = True
+		Me._LPMIPS_9.Enabled = True
+		Me._LPMIPS_9.HideSelection = True
+		Me._LPMIPS_9.ReadOnly = False
+		Me._LPMIPS_9.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LPMIPS_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPMIPS_9.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPMIPS_9.TabStop = True
+		Me._LPMIPS_9.Visible = True
+		Me._LPMIPS_9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LPMIPS_9.Name = "_LPMIPS_9"
+		Me._lpwt_9.AutoSize = False
+		Me._lpwt_9.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._lpwt_9.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpwt_9.ForeColor = System.Drawing.Color.Blue
+		Me._lpwt_9.Size = New System.Drawing.Size(57, 25)
+		Me._lpwt_9.Location = New System.Drawing.Point(384, 328)
+		Me._lpwt_9.MaxLength = 7
+		Me._lpwt_9.Multiline = True
+		Me._lpwt_9.TabIndex = 85
+		Me._lpwt_9.Text = " 1000"
+		Me._lpwt_9.AcceptsReturn = True
+		Me._lpwt_9.BackColor = System.Drawing.SystemColors.Window
+		Me._lpwt_9.CausesValidation = True
+		Me._lpwt_9.Enabled = True
+		Me._lpwt_9.HideSelection = True
+		Me._lpwt_9.ReadOnly = False
+		Me._lpwt_9.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpwt_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpwt_9.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpwt_9.TabStop = True
+		Me._lpwt_9.Visible = True
+		Me._lpwt_9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpwt_9.Name = "_lpwt_9"
+		Me._LCPUNUM_9.AutoSize = False
+		Me._LCPUNUM_9.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LCPUNUM_9.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LCPUNUM_9.ForeColor = System.Drawing.Color.Blue
+		Me._LCPUNUM_9.Size = New System.Drawing.Size(49, 25)
+		Me._LCPUNUM_9.Location = New System.Drawing.Point(296, 328)
+		Me._LCPUNUM_9.MaxLength = 5
+		Me._LCPUNUM_9.Multiline = True
+		Me._LCPUNUM_9.TabIndex = 84
+		Me._LCPUNUM_9.Text = " 6"
+		Me._LCPUNUM_9.AcceptsReturn = True
+		Me._LCPUNUM_9.BackColor = System.Drawing.SystemColors.Window
+		Me._LCPUNUM_9.CausesValidation = True
+		Me._LCPUNUM_9.Enabled = True
+		Me._LCPUNUM_9.HideSelection = True
+		Me._LCPUNUM_9.ReadOnly = False
+		Me._LCPUNUM_9.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LCPUNUM_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LCPUNUM_9.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LCPUNUM_9.TabStop = True
+		Me._LCPUNUM_9.Visible = True
+		Me._LCPUNUM_9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LCPUNUM_9.Name = "_LCPUNUM_9"
+		Me._LPMIPS_10.AutoSize = False
+		Me._LPMIPS_10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPMIPS_10.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPMIPS_10.ForeColor = System.Drawing.Color.Blue
+		Me._LPMIPS_10.Size = New System.Drawing.Size(65, 25)
+		Me._LPMIPS_10.Location = New System.Drawing.Point(480, 352)
+		Me._LPMIPS_10.MaxLength = 8
+		Me._LPMIPS_10.Multiline = True
+		Me._LPMIPS_10.TabIndex = 83
+		Me._LPMIPS_10.Text = "300.0"
+		Me._LPMIPS_10.AcceptsReturn = True
+		Me._LPMIPS_10.BackColor = System.Drawing.SystemColors.Window
+		Me._LPMIPS_10.CausesValidation = True
+		Me._LPMIPS_10.Enabled = True
+		Me._LPMIPS_10.HideSelection = True
+		Me._LPMIPS_10.ReadOnly = False
+		Me._LPMIPS_10.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LPMIPS_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPMIPS_10.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPMIPS_10.TabStop = True
+		Me._LPMIPS_10.Visible = True
+		Me._LPMIPS_10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LPMIPS_10.Name = "_LPMIPS_10"
+		Me._lpwt_10.AutoSize = False
+		Me._lpwt_10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._lpwt_10.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpwt_10.ForeColor = System.Drawing.Color.Blue
+		Me._lpwt_10.Size = New System.Drawing.Size(57, 25)
+		Me._lpwt_10.Location = New System.Drawing.Point(384, 352)
+		Me._lpwt_10.MaxLength = 7
+		Me._lpwt_10.Multiline = True
+		Me._lpwt_10.TabIndex = 82
+		Me._lpwt_10.Text = " 1000"
+		Me._lpwt_10.AcceptsReturn = True
+		Me._lpwt_10.BackColor = System.Drawing.SystemColors.Window
+		Me._lpwt_10.CausesValidation = True
+		Me._lpwt_10.Enabled = True
+		Me._lpwt_10.HideSelection = True
+		Me._lpwt_10.ReadOnly = False
+		Me._lpwt_10.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpwt_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpwt_10.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpwt_10.TabStop = True
+		Me._lpwt_10.Visible = True
+		Me._lpwt_10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpwt_10.Name = "_lpwt_10"
+		Me._LCPUNUM_10.AutoSize = False
+		Me._LCPUNUM_10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LCPUNUM_10.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LCPUNUM_10.ForeColor = System.Drawing.Color.Blue
+		Me._LCPUNUM_10.Size = New System.Drawing.Size(49, 25)
+		Me._LCPUNUM_10.Location = New System.Drawing.Point(296, 352)
+		Me._LCPUNUM_10.MaxLength = 5
+		Me._LCPUNUM_10.Multiline = True
+		Me._LCPUNUM_10.TabIndex = 81
+		Me._LCPUNUM_10.Text = " 6"
+		Me._LCPUNUM_10.AcceptsReturn = True
+		Me._LCPUNUM_10.BackColor = System.Drawing.SystemColors.Window
+		Me._LCPUNUM_10.CausesValidation = True
+		Me._LCPUNUM_10.Enabled = True
+		Me._LCPUNUM_10.HideSelection = True
+		Me._LCPUNUM_10.ReadOnly = False
+		Me._LCPUNUM_10.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LCPUNUM_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LCPUNUM_10.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LCPUNUM_10.TabStop = True
+		Me._LCPUNUM_10.Visible = True
+		Me._LCPUNUM_10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LCPUNUM_10.Name = "_LCPUNUM_10"
+		Me._LPMIPS_11.AutoSize = False
+		Me._LPMIPS_11.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPMIPS_11.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPMIPS_11.ForeColor = System.Drawing.Color.Blue
+		Me._LPMIPS_11.Size = New System.Drawing.Size(65, 25)
+		Me._LPMIPS_11.Location = New System.Drawing.Point(480, 376)
+		Me._LPMIPS_11.MaxLength = 8
+		Me._LPMIPS_11.Multiline = True
+		Me._LPMIPS_11.TabIndex = 80
+		Me._LPMIPS_11.Text = "300.0"
+		Me._LPMIPS_11.AcceptsReturn = True
+		Me._LPMIPS_11.BackColor = System.Drawing.SystemColors.Window
+		Me._LPMIPS_11.CausesValidation = True
+		Me._LPMIPS_11.Enabled = True
+		Me._LPMIPS_11.HideSelection = True
+		Me._LPMIPS_11.ReadOnly = False
+		Me._LPMIPS_11.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LPMIPS_11.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPMIPS_11.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPMIPS_11.TabStop = True
+		Me._LPMIPS_11.Visible = True
+		Me._LPMIPS_11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LPMIPS_11.Name = "_LPMIPS_11"
+		Me._lpwt_11.AutoSize = False
+		Me._lpwt_11.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._lpwt_11.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpwt_11.ForeColor = System.Drawing.Color.Blue
+		Me._lpwt_11.Size = New System.Drawing.Size(57, 25)
+		Me._lpwt_11.Location = New System.Drawing.Point(384, 376)
+		Me._lpwt_11.MaxLength = 7
+		Me._lpwt_11.Multiline = True
+		Me._lpwt_11.TabIndex = 79
+		Me._lpwt_11.Text = " 1000"
+		Me._lpwt_11.AcceptsReturn = True
+		Me._lpwt_11.BackColor = System.Drawing.SystemColors.Window
+		Me._lpwt_11.CausesValidation = True
+		Me._lpwt_11.Enabled = True
+		Me._lpwt_11.HideSelection = True
+		Me._lpwt_11.ReadOnly = False
+		Me._lpwt_11.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpwt_11.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpwt_11.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpwt_11.TabStop = True
+		Me._lpwt_11.Visible = True
+		Me._lpwt_11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpwt_11.Name = "_lpwt_11"
+		Me._LCPUNUM_11.AutoSize = False
+		Me._LCPUNUM_11.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LCPUNUM_11.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LCPUNUM_11.ForeColor = System.Drawing.Color.Blue
+		Me._LCPUNUM_11.Size = New System.Drawing.Size(49, 25)
+		Me._LCPUNUM_11.Location = New System.Drawing.Point(296, 376)
+		Me._LCPUNUM_11.MaxLength = 5
+		Me._LCPUNUM_11.Multiline = True
+		Me._LCPUNUM_11.TabIndex = 78
+		Me._LCPUNUM_11.Text = " 6"
+		Me._LCPUNUM_11.AcceptsReturn = True
+		Me._LCPUNUM_11.BackColor = System.Drawing.SystemColors.Window
+		Me._LCPUNUM_11.CausesValidation = True
+		Me._LCPUNUM_11.Enabled = True
+		Me._LCPUNUM_11.HideSelection = True
+		Me._LCPUNUM_11.ReadOnly = False
+		Me._LCPUNUM_11.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LCPUNUM_11.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LCPUNUM_11.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LCPUNUM_11.TabStop = True
+		Me._LCPUNUM_11.Visible = True
+		Me._LCPUNUM_11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LCPUNUM_11.Name = "_LCPUNUM_11"
+		Me._LPMIPS_12.AutoSize = False
+		Me._LPMIPS_12.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPMIPS_12.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPMIPS_12.ForeColor = System.Drawing.Color.Blue
+		Me._LPMIPS_12.Size = New System.Drawing.Size(65, 25)
+		Me._LPMIPS_12.Location = New System.Drawing.Point(480, 400)
+		Me._LPMIPS_12.MaxLength = 8
+		Me._LPMIPS_12.Multiline = True
+		Me._LPMIPS_12.TabIndex = 77
+		Me._LPMIPS_12.Text = "300.0"
+		Me._LPMIPS_12.AcceptsReturn = True
+		Me._LPMIPS_12.BackColor = System.Drawing.SystemColors.Window
+		Me._LPMIPS_12.CausesValidation = True
+		Me._LPMIPS_12.Enabled = True
+		Me._LPMIPS_12.HideSelection = True
+		Me._LPMIPS_12.ReadOnly = False
+		Me._LPMIPS_12.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LPMIPS_12.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPMIPS_12.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPMIPS_12.TabStop = True
+		Me._LPMIPS_12.Visible = True
+		Me._LPMIPS_12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LPMIPS_12.Name = "_LPMIPS_12"
+		Me._lpwt_12.AutoSize = False
+		Me._lpwt_12.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._lpwt_12.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpwt_12.ForeColor = System.Drawing.Color.Blue
+		Me._lpwt_12.Size = New System.Drawing.Size(57, 25)
+		Me._lpwt_12.Location = New System.Drawing.Point(384, 400)
+		Me._lpwt_12.MaxLength = 7
+		Me._lpwt_12.Multiline = True
+		Me._lpwt_12.TabIndex = 76
+		Me._lpwt_12.Text = " 1000"
+		Me._lpwt_12.AcceptsReturn = True
+		Me._lpwt_12.BackColor = System.Drawing.SystemColors.Window
+		Me._lpwt_12.CausesValidation = True
+		Me._lpwt_12.Enabled = True
+		Me._lpwt_12.HideSelection = True
+		Me._lpwt_12.ReadOnly = False
+		Me._lpwt_12.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpwt_12.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpwt_12.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpwt_12.TabStop = True
+		Me._lpwt_12.Visible = True
+		Me._lpwt_12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpwt_12.Name = "_lpwt_12"
+		Me._LCPUNUM_12.AutoSize = False
+		Me._LCPUNUM_12.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LCPUNUM_12.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LCPUNUM_12.ForeColor = System.Drawing.Color.Blue
+		Me._LCPUNUM_12.Size = New System.Drawing.Size(49, 25)
+		Me._LCPUNUM_12.Location = New System.Drawing.Point(296, 400)
+		Me._LCPUNUM_12.MaxLength = 5
+		Me._LCPUNUM_12.Multiline = True
+		Me._LCPUNUM_12.TabIndex = 75
+		Me._LCPUNUM_12.Text = " 6"
+		Me._LCPUNUM_12.AcceptsReturn = True
+		Me._LCPUNUM_12.BackColor = System.Drawing.SystemColors.Window
+		Me._LCPUNUM_12.CausesValidation = True
+		Me._LCPUNUM_12.Enabled = True
+		Me._LCPUNUM_12.HideSelection = True
+		Me._LCPUNUM_12.ReadOnly = False
+		Me._LCPUNUM_12.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LCPUNUM_12.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LCPUNUM_12.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LCPUNUM_12.TabStop = True
+		Me._LCPUNUM_12.Visible = True
+		Me._LCPUNUM_12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LCPUNUM_12.Name = "_LCPUNUM_12"
+		Me._LPMIPS_13.AutoSize = False
+		Me._LPMIPS_13.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPMIPS_13.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPMIPS_13.ForeColor = System.Drawing.Color.Blue
+		Me._LPMIPS_13.Size = New System.Drawing.Size(65, 25)
+		Me._LPMIPS_13.Location = New System.Drawing.Point(480, 424)
+		Me._LPMIPS_13.MaxLength = 8
+		Me._LPMIPS_13.Multiline = True
+		Me._LPMIPS_13.TabIndex = 74
+		Me._LPMIPS_13.Text = "300.0"
+		Me._LPMIPS_13.AcceptsReturn = True
+		Me._LPMIPS_13.BackColor = System.Drawing.SystemColors.Window
+		Me._LPMIPS_13.CausesValidation = True
+		Me._LPMIPS_13.Enabled = True
+		Me._LPMIPS_13.HideSelection = True
+		Me._LPMIPS_13.ReadOnly = False
+		Me._LPMIPS_13.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LPMIPS_13.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPMIPS_13.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPMIPS_13.TabStop = True
+		Me._LPMIPS_13.Visible = True
+		Me._LPMIPS_13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LPMIPS_13.Name = "_LPMIPS_13"
+		Me._lpwt_13.AutoSize = False
+		Me._lpwt_13.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._lpwt_13.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpwt_13.ForeColor = System.Drawing.Color.Blue
+		Me._lpwt_13.Size = New System.Drawing.Size(57, 25)
+		Me._lpwt_13.Location = New System.Drawing.Point(384, 424)
+		Me._lpwt_13.MaxLength = 7
+		Me._lpwt_13.Multiline = True
+		Me._lpwt_13.TabIndex = 73
+		Me._lpwt_13.Text = " 1000"
+		Me._lpwt_13.AcceptsReturn = True
+		Me._lpwt_13.BackColor = System.Drawing.SystemColors.Window
+		Me._lpwt_13.CausesValidation = True
+		Me._lpwt_13.Enabled = True
+		Me._lpwt_13.HideSelection = True
+		Me._lpwt_13.ReadOnly = False
+		Me._lpwt_13.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpwt_13.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpwt_13.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpwt_13.TabStop = True
+		Me._lpwt_13.Visible = True
+		Me._lpwt_13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpwt_13.Name = "_lpwt_13"
+		Me._LCPUNUM_13.AutoSize = False
+		Me._LCPUNUM_13.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LCPUNUM_13.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LCPUNUM_13.ForeColor = System.Drawing.Color.Blue
+		Me._LCPUNUM_13.Size = New System.Drawing.Size(49, 25)
+		Me._LCPUNUM_13.Location = New System.Drawing.Point(296, 424)
+		Me._LCPUNUM_13.MaxLength = 5
+		Me._LCPUNUM_13.Multiline = True
+		Me._LCPUNUM_13.TabIndex = 72
+		Me._LCPUNUM_13.Text = " 6"
+		Me._LCPUNUM_13.AcceptsReturn = True
+		Me._LCPUNUM_13.BackColor = System.Drawing.SystemColors.Window
+		Me._LCPUNUM_13.CausesValidation = True
+		Me._LCPUNUM_13.Enabled = True
+		Me._LCPUNUM_13.HideSelection = True
+		Me._LCPUNUM_13.ReadOnly = False
+		Me._LCPUNUM_13.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LCPUNUM_13.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LCPUNUM_13.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LCPUNUM_13.TabStop = True
+		Me._LCPUNUM_13.Visible = True
+		Me._LCPUNUM_13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LCPUNUM_13.Name = "_LCPUNUM_13"
+		Me._LPMIPS_14.AutoSize = False
+		Me._LPMIPS_14.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPMIPS_14.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPMIPS_14.ForeColor = System.Drawing.Color.Blue
+		Me._LPMIPS_14.Size = New System.Drawing.Size(65, 25)
+		Me._LPMIPS_14.Location = New System.Drawing.Point(480, 448)
+		Me._LPMIPS_14.MaxLength = 8
+		Me._LPMIPS_14.Multiline = True
+		Me._LPMIPS_14.TabIndex = 71
+		Me._LPMIPS_14.Text = "300.0"
+		Me._LPMIPS_14.AcceptsReturn = True
+		Me._LPMIPS_14.BackColor = System.Drawing.SystemColors.Window
+		Me._LPMIPS_14.CausesValidation = True
+		Me._LPMIPS_14.Enabled = True
+		Me._LPMIPS_14.HideSelection = True
+		Me._LPMIPS_14.ReadOnly = False
+		Me._LPMIPS_14.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LPMIPS_14.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPMIPS_14.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPMIPS_14.TabStop = True
+		Me._LPMIPS_14.Visible = True
+		Me._LPMIPS_14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LPMIPS_14.Name = "_LPMIPS_14"
+		Me._lpwt_14.AutoSize = False
+		Me._lpwt_14.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._lpwt_14.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._lpwt_14.ForeColor = System.Drawing.Color.Blue
+		Me._lpwt_14.Size = New System.Drawing.Size(57, 25)
+		Me._lpwt_14.Location = New System.Drawing.Point(384, 448)
+		Me._lpwt_14.MaxLength = 7
+		Me._lpwt_14.Multiline = True
+		Me._lpwt_14.TabIndex = 70
+		Me._lpwt_14.Text = " 1000"
+		Me._lpwt_14.AcceptsReturn = True
+		Me._lpwt_14.BackColor = System.Drawing.SystemColors.Window
+		Me._lpwt_14.CausesValidation = True
+		Me._lpwt_14.Enabled = True
+		Me._lpwt_14.HideSelection = True
+		Me._lpwt_14.ReadOnly = False
+		Me._lpwt_14.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._lpwt_14.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._lpwt_14.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._lpwt_14.TabStop = True
+		Me._lpwt_14.Visible = True
+		Me._lpwt_14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._lpwt_14.Name = "_lpwt_14"
+		Me._LCPUNUM_14.AutoSize = False
+		Me._LCPUNUM_14.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LCPUNUM_14.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LCPUNUM_14.ForeColor = System.Drawing.Color.Blue
+		Me._LCPUNUM_14.Size = New System.Drawing.Size(49, 25)
+		Me._LCPUNUM_14.Location = New System.Drawing.Point(296, 448)
+		Me._LCPUNUM_14.MaxLength = 5
+		Me._LCPUNUM_14.Multiline = True
+		Me._LCPUNUM_14.TabIndex = 69
+		Me._LCPUNUM_14.Text = " 6"
+		Me._LCPUNUM_14.AcceptsReturn = True
+		Me._LCPUNUM_14.BackColor = System.Drawing.SystemColors.Window
+		Me._LCPUNUM_14.CausesValidation = True
+		Me._LCPUNUM_14.Enabled = True
+		Me._LCPUNUM_14.HideSelection = True
+		Me._LCPUNUM_14.ReadOnly = False
+		Me._LCPUNUM_14.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me._LCPUNUM_14.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LCPUNUM_14.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LCPUNUM_14.TabStop = True
+		Me._LCPUNUM_14.Visible = True
+		Me._LCPUNUM_14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._LCPUNUM_14.Name = "_LCPUNUM_14"
+		Me._label1_0.AutoSize = False
+		Me._label1_0.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._label1_0.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._label1_0.ForeColor = System.Drawing.Color.Black
+		Me._label1_0.Size = New System.Drawing.Size(161, 20)
+		Me._label1_0.Location = New System.Drawing.Point(16, 16)
+		Me._label1_0.ReadOnly = True
+		Me._label1_0.MaxLength = 80
+		Me._label1_0.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._label1_0.TabIndex = 0
+		Me._label1_0.TabStop = False
+		Me._label1_0.Text = "LPAR Overhead (%):"
+		Me._label1_0.AcceptsReturn = True
+		Me._label1_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._label1_0.CausesValidation = True
+		Me._label1_0.Enabled = True
+		Me._label1_0.HideSelection = True
+		Me._label1_0.Multiline = False
+		Me._label1_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._label1_0.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._label1_0.Visible = True
+		Me._label1_0.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._label1_0.Name = "_label1_0"
+		Me._label1_3.AutoSize = False
+		Me._label1_3.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._label1_3.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._label1_3.ForeColor = System.Drawing.Color.Black
+		Me._label1_3.Size = New System.Drawing.Size(73, 36)
+		Me._label1_3.Location = New System.Drawing.Point(296, 56)
+		Me._label1_3.ReadOnly = True
+		Me._label1_3.MaxLength = 80
+		Me._label1_3.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._label1_3.Multiline = True
+		Me._label1_3.TabIndex = 3
+		Me._label1_3.TabStop = False
+		Me._label1_3.Text = " " & Microsoft.VisualBasic.ChrW(13) & Microsoft.VisualBasic.ChrW(10) & "#  LCPUs" & Microsoft.VisualBasic.ChrW(13) & Microsoft.VisualBasic.ChrW(10)
+		Me._label1_3.AcceptsReturn = True
+		Me._label1_3.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._label1_3.CausesValidation = True
+		Me._label1_3.Enabled = True
+		Me._label1_3.HideSelection = True
+		Me._label1_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._label1_3.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._label1_3.Visible = True
+		Me._label1_3.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._label1_3.Name = "_label1_3"
+		Me._label1_4.AutoSize = False
+		Me._label1_4.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._label1_4.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._label1_4.ForeColor = System.Drawing.Color.Black
+		Me._label1_4.Size = New System.Drawing.Size(97, 57)
+		Me._label1_4.Location = New System.Drawing.Point(384, 56)
+		Me._label1_4.ReadOnly = True
+		Me._label1_4.MaxLength = 80
+		Me._label1_4.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._label1_4.Multiline = True
+		Me._label1_4.TabIndex = 4
+		Me._label1_4.TabStop = False
+		Me._label1_4.Text = "Weighting" & Microsoft.VisualBasic.ChrW(13) & Microsoft.VisualBasic.ChrW(10) & "Factor" & Microsoft.VisualBasic.ChrW(13) & Microsoft.VisualBasic.ChrW(10)
+		Me._label1_4.AcceptsReturn = True
+		Me._label1_4.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._label1_4.CausesValidation = True
+		Me._label1_4.Enabled = True
+		Me._label1_4.HideSelection = True
+		Me._label1_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._label1_4.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._label1_4.Visible = True
+		Me._label1_4.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._label1_4.Name = "_label1_4"
+		Me._label1_5.AutoSize = False
+		Me._label1_5.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._label1_5.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._label1_5.ForeColor = System.Drawing.Color.Black
+		Me._label1_5.Size = New System.Drawing.Size(57, 36)
+		Me._label1_5.Location = New System.Drawing.Point(488, 56)
+		Me._label1_5.ReadOnly = True
+		Me._label1_5.MaxLength = 80
+		Me._label1_5.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._label1_5.Multiline = True
+		Me._label1_5.TabIndex = 5
+		Me._label1_5.TabStop = False
+		Me._label1_5.Text = " " & Microsoft.VisualBasic.ChrW(13) & Microsoft.VisualBasic.ChrW(10) & "MIPS" & Microsoft.VisualBasic.ChrW(13) & Microsoft.VisualBasic.ChrW(10)
+		Me._label1_5.AcceptsReturn = True
+		Me._label1_5.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._label1_5.CausesValidation = True
+		Me._label1_5.Enabled = True
+		Me._label1_5.HideSelection = True
+		Me._label1_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._label1_5.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._label1_5.Visible = True
+		Me._label1_5.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._label1_5.Name = "_label1_5"
+		Me._label1_1.AutoSize = False
+		Me._label1_1.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._label1_1.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._label1_1.ForeColor = System.Drawing.Color.Black
+		Me._label1_1.Size = New System.Drawing.Size(81, 41)
+		Me._label1_1.Location = New System.Drawing.Point(584, 56)
+		Me._label1_1.ReadOnly = True
+		Me._label1_1.MaxLength = 80
+		Me._label1_1.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._label1_1.Multiline = True
+		Me._label1_1.TabIndex = 6
+		Me._label1_1.TabStop = False
+		Me._label1_1.Text = "Capping" & Microsoft.VisualBasic.ChrW(13) & Microsoft.VisualBasic.ChrW(10) & "Yes    No" & Microsoft.VisualBasic.ChrW(13) & Microsoft.VisualBasic.ChrW(10)
+		Me._label1_1.AcceptsReturn = True
+		Me._label1_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+		Me._label1_1.CausesValidation = True
+		Me._label1_1.Enabled = True
+		Me._label1_1.HideSelection = True
+		Me._label1_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._label1_1.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._label1_1.Visible = True
+		Me._label1_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._label1_1.Name = "_label1_1"
+		Me._LPNUM_0.AutoSize = False
+		Me._LPNUM_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPNUM_0.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._LPNUM_0.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPNUM_0.ForeColor = System.Drawing.Color.Black
+		Me._LPNUM_0.Size = New System.Drawing.Size(33, 20)
+		Me._LPNUM_0.Location = New System.Drawing.Point(96, 120)
+		Me._LPNUM_0.ReadOnly = True
+		Me._LPNUM_0.MaxLength = 80
+		Me._LPNUM_0.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._LPNUM_0.TabIndex = 68
+		Me._LPNUM_0.TabStop = False
+		Me._LPNUM_0.Text = "# 1"
+		Me._LPNUM_0.AcceptsReturn = True
+		Me._LPNUM_0.CausesValidation = True
+		Me._LPNUM_0.Enabled = True
+		Me._LPNUM_0.HideSelection = True
+		Me._LPNUM_0.Multiline = False
+		Me._LPNUM_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPNUM_0.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPNUM_0.Visible = True
+		Me._LPNUM_0.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._LPNUM_0.Name = "_LPNUM_0"
+		Me._LPNUM_1.AutoSize = False
+		Me._LPNUM_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPNUM_1.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._LPNUM_1.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPNUM_1.ForeColor = System.Drawing.Color.Black
+		Me._LPNUM_1.Size = New System.Drawing.Size(33, 20)
+		Me._LPNUM_1.Location = New System.Drawing.Point(96, 144)
+		Me._LPNUM_1.ReadOnly = True
+		Me._LPNUM_1.MaxLength = 80
+		Me._LPNUM_1.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._LPNUM_1.TabIndex = 67
+		Me._LPNUM_1.TabStop = False
+		Me._LPNUM_1.Text = "# 2"
+		Me._LPNUM_1.AcceptsReturn = True
+		Me._LPNUM_1.CausesValidation = True
+		Me._LPNUM_1.Enabled = True
+		Me._LPNUM_1.HideSelection = True
+		Me._LPNUM_1.Multiline = False
+		Me._LPNUM_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPNUM_1.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPNUM_1.Visible = True
+		Me._LPNUM_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._LPNUM_1.Name = "_LPNUM_1"
+		Me._LPNUM_2.AutoSize = False
+		Me._LPNUM_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPNUM_2.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._LPNUM_2.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPNUM_2.ForeColor = System.Drawing.Color.Black
+		Me._LPNUM_2.Size = New System.Drawing.Size(33, 20)
+		Me._LPNUM_2.Location = New System.Drawing.Point(96, 168)
+		Me._LPNUM_2.ReadOnly = True
+		Me._LPNUM_2.MaxLength = 80
+		Me._LPNUM_2.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._LPNUM_2.TabIndex = 66
+		Me._LPNUM_2.TabStop = False
+		Me._LPNUM_2.Text = "# 3"
+		Me._LPNUM_2.AcceptsReturn = True
+		Me._LPNUM_2.CausesValidation = True
+		Me._LPNUM_2.Enabled = True
+		Me._LPNUM_2.HideSelection = True
+		Me._LPNUM_2.Multiline = False
+		Me._LPNUM_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPNUM_2.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPNUM_2.Visible = True
+		Me._LPNUM_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._LPNUM_2.Name = "_LPNUM_2"
+		Me._LPNUM_3.AutoSize = False
+		Me._LPNUM_3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPNUM_3.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._LPNUM_3.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPNUM_3.ForeColor = System.Drawing.Color.Black
+		Me._LPNUM_3.Size = New System.Drawing.Size(33, 20)
+		Me._LPNUM_3.Location = New System.Drawing.Point(96, 192)
+		Me._LPNUM_3.ReadOnly = True
+		Me._LPNUM_3.MaxLength = 80
+		Me._LPNUM_3.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._LPNUM_3.TabIndex = 65
+		Me._LPNUM_3.TabStop = False
+		Me._LPNUM_3.Text = "# 4"
+		Me._LPNUM_3.AcceptsReturn = True
+		Me._LPNUM_3.CausesValidation = True
+		Me._LPNUM_3.Enabled = True
+		Me._LPNUM_3.HideSelection = True
+		Me._LPNUM_3.Multiline = False
+		Me._LPNUM_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPNUM_3.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPNUM_3.Visible = True
+		Me._LPNUM_3.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._LPNUM_3.Name = "_LPNUM_3"
+		Me._LPNUM_4.AutoSize = False
+		Me._LPNUM_4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPNUM_4.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._LPNUM_4.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPNUM_4.ForeColor = System.Drawing.Color.Black
+		Me._LPNUM_4.Size = New System.Drawing.Size(33, 20)
+		Me._LPNUM_4.Location = New System.Drawing.Point(96, 216)
+		Me._LPNUM_4.ReadOnly = True
+		Me._LPNUM_4.MaxLength = 80
+		Me._LPNUM_4.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._LPNUM_4.TabIndex = 64
+		Me._LPNUM_4.TabStop = False
+		Me._LPNUM_4.Text = "# 5"
+		Me._LPNUM_4.AcceptsReturn = True
+		Me._LPNUM_4.CausesValidation = True
+		Me._LPNUM_4.Enabled = True
+		Me._LPNUM_4.HideSelection = True
+		Me._LPNUM_4.Multiline = False
+		Me._LPNUM_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPNUM_4.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPNUM_4.Visible = True
+		Me._LPNUM_4.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._LPNUM_4.Name = "_LPNUM_4"
+		Me._LPNUM_5.AutoSize = False
+		Me._LPNUM_5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPNUM_5.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._LPNUM_5.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPNUM_5.ForeColor = System.Drawing.Color.Black
+		Me._LPNUM_5.Size = New System.Drawing.Size(33, 20)
+		Me._LPNUM_5.Location = New System.Drawing.Point(96, 240)
+		Me._LPNUM_5.ReadOnly = True
+		Me._LPNUM_5.MaxLength = 80
+		Me._LPNUM_5.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._LPNUM_5.TabIndex = 63
+		Me._LPNUM_5.TabStop = False
+		Me._LPNUM_5.Text = "# 6"
+		Me._LPNUM_5.AcceptsReturn = True
+		Me._LPNUM_5.CausesValidation = True
+		Me._LPNUM_5.Enabled = True
+		Me._LPNUM_5.HideSelection = True
+		Me._LPNUM_5.Multiline = False
+		Me._LPNUM_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPNUM_5.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPNUM_5.Visible = True
+		Me._LPNUM_5.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._LPNUM_5.Name = "_LPNUM_5"
+		Me._LPNUM_6.AutoSize = False
+		Me._LPNUM_6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPNUM_6.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._LPNUM_6.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPNUM_6.ForeColor = System.Drawing.Color.Black
+		Me._LPNUM_6.Size = New System.Drawing.Size(33, 20)
+		Me._LPNUM_6.Location = New System.Drawing.Point(96, 264)
+		Me._LPNUM_6.ReadOnly = True
+		Me._LPNUM_6.MaxLength = 80
+		Me._LPNUM_6.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._LPNUM_6.TabIndex = 62
+		Me._LPNUM_6.TabStop = False
+		Me._LPNUM_6.Text = "# 7"
+		Me._LPNUM_6.AcceptsReturn = True
+		Me._LPNUM_6.CausesValidation = True
+		Me._LPNUM_6.Enabled = True
+		Me._LPNUM_6.HideSelection = True
+		Me._LPNUM_6.Multiline = False
+		Me._LPNUM_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPNUM_6.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPNUM_6.Visible = True
+		Me._LPNUM_6.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._LPNUM_6.Name = "_LPNUM_6"
+		Me._LPNUM_7.AutoSize = False
+		Me._LPNUM_7.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPNUM_7.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._LPNUM_7.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPNUM_7.ForeColor = System.Drawing.Color.Black
+		Me._LPNUM_7.Size = New System.Drawing.Size(33, 20)
+		Me._LPNUM_7.Location = New System.Drawing.Point(96, 288)
+		Me._LPNUM_7.ReadOnly = True
+		Me._LPNUM_7.MaxLength = 80
+		Me._LPNUM_7.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._LPNUM_7.TabIndex = 61
+		Me._LPNUM_7.TabStop = False
+		Me._LPNUM_7.Text = "# 8"
+		Me._LPNUM_7.AcceptsReturn = True
+		Me._LPNUM_7.CausesValidation = True
+		Me._LPNUM_7.Enabled = True
+		Me._LPNUM_7.HideSelection = True
+		Me._LPNUM_7.Multiline = False
+		Me._LPNUM_7.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPNUM_7.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPNUM_7.Visible = True
+		Me._LPNUM_7.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._LPNUM_7.Name = "_LPNUM_7"
+		Me._LPNUM_8.AutoSize = False
+		Me._LPNUM_8.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPNUM_8.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._LPNUM_8.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPNUM_8.ForeColor = System.Drawing.Color.Black
+		Me._LPNUM_8.Size = New System.Drawing.Size(33, 20)
+		Me._LPNUM_8.Location = New System.Drawing.Point(96, 312)
+		Me._LPNUM_8.ReadOnly = True
+		Me._LPNUM_8.MaxLength = 80
+		Me._LPNUM_8.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._LPNUM_8.TabIndex = 60
+		Me._LPNUM_8.TabStop = False
+		Me._LPNUM_8.Text = "# 9"
+		Me._LPNUM_8.AcceptsReturn = True
+		Me._LPNUM_8.CausesValidation = True
+		Me._LPNUM_8.Enabled = True
+		Me._LPNUM_8.HideSelection = True
+		Me._LPNUM_8.Multiline = False
+		Me._LPNUM_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPNUM_8.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPNUM_8.Visible = True
+		Me._LPNUM_8.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._LPNUM_8.Name = "_LPNUM_8"
+		Me._LPNUM_9.AutoSize = False
+		Me._LPNUM_9.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPNUM_9.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._LPNUM_9.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPNUM_9.ForeColor = System.Drawing.Color.Black
+		Me._LPNUM_9.Size = New System.Drawing.Size(33, 20)
+		Me._LPNUM_9.Location = New System.Drawing.Point(96, 336)
+		Me._LPNUM_9.ReadOnly = True
+		Me._LPNUM_9.MaxLength = 80
+		Me._LPNUM_9.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._LPNUM_9.TabIndex = 59
+		Me._LPNUM_9.TabStop = False
+		Me._LPNUM_9.Text = "# 10"
+		Me._LPNUM_9.AcceptsReturn = True
+		Me._LPNUM_9.CausesValidation = True
+		Me._LPNUM_9.Enabled = True
+		Me._LPNUM_9.HideSelection = True
+		Me._LPNUM_9.Multiline = False
+		Me._LPNUM_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPNUM_9.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPNUM_9.Visible = True
+		Me._LPNUM_9.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._LPNUM_9.Name = "_LPNUM_9"
+		Me._LPNUM_10.AutoSize = False
+		Me._LPNUM_10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPNUM_10.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._LPNUM_10.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPNUM_10.ForeColor = System.Drawing.Color.Black
+		Me._LPNUM_10.Size = New System.Drawing.Size(33, 20)
+		Me._LPNUM_10.Location = New System.Drawing.Point(96, 360)
+		Me._LPNUM_10.ReadOnly = True
+		Me._LPNUM_10.MaxLength = 80
+		Me._LPNUM_10.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._LPNUM_10.TabIndex = 58
+		Me._LPNUM_10.TabStop = False
+		Me._LPNUM_10.Text = "# 11"
+		Me._LPNUM_10.AcceptsReturn = True
+		Me._LPNUM_10.CausesValidation = True
+		Me._LPNUM_10.Enabled = True
+		Me._LPNUM_10.HideSelection = True
+		Me._LPNUM_10.Multiline = False
+		Me._LPNUM_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPNUM_10.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPNUM_10.Visible = True
+		Me._LPNUM_10.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._LPNUM_10.Name = "_LPNUM_10"
+		Me._LPNUM_11.AutoSize = False
+		Me._LPNUM_11.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPNUM_11.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._LPNUM_11.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPNUM_11.ForeColor = System.Drawing.Color.Black
+		Me._LPNUM_11.Size = New System.Drawing.Size(33, 20)
+		Me._LPNUM_11.Location = New System.Drawing.Point(96, 384)
+		Me._LPNUM_11.ReadOnly = True
+		Me._LPNUM_11.MaxLength = 80
+		Me._LPNUM_11.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._LPNUM_11.TabIndex = 57
+		Me._LPNUM_11.TabStop = False
+		Me._LPNUM_11.Text = "# 12"
+		Me._LPNUM_11.AcceptsReturn = True
+		Me._LPNUM_11.CausesValidation = True
+		Me._LPNUM_11.Enabled = True
+		Me._LPNUM_11.HideSelection = True
+		Me._LPNUM_11.Multiline = False
+		Me._LPNUM_11.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPNUM_11.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPNUM_11.Visible = True
+		Me._LPNUM_11.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._LPNUM_11.Name = "_LPNUM_11"
+		Me._LPNUM_12.AutoSize = False
+		Me._LPNUM_12.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPNUM_12.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._LPNUM_12.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPNUM_12.ForeColor = System.Drawing.Color.Black
+		Me._LPNUM_12.Size = New System.Drawing.Size(33, 20)
+		Me._LPNUM_12.Location = New System.Drawing.Point(96, 408)
+		Me._LPNUM_12.ReadOnly = True
+		Me._LPNUM_12.MaxLength = 80
+		Me._LPNUM_12.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._LPNUM_12.TabIndex = 56
+		Me._LPNUM_12.TabStop = False
+		Me._LPNUM_12.Text = "# 13"
+		Me._LPNUM_12.AcceptsReturn = True
+		Me._LPNUM_12.CausesValidation = True
+		Me._LPNUM_12.Enabled = True
+		Me._LPNUM_12.HideSelection = True
+		Me._LPNUM_12.Multiline = False
+		Me._LPNUM_12.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPNUM_12.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPNUM_12.Visible = True
+		Me._LPNUM_12.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._LPNUM_12.Name = "_LPNUM_12"
+		Me._LPNUM_13.AutoSize = False
+		Me._LPNUM_13.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPNUM_13.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._LPNUM_13.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPNUM_13.ForeColor = System.Drawing.Color.Black
+		Me._LPNUM_13.Size = New System.Drawing.Size(33, 20)
+		Me._LPNUM_13.Location = New System.Drawing.Point(96, 432)
+		Me._LPNUM_13.ReadOnly = True
+		Me._LPNUM_13.MaxLength = 80
+		Me._LPNUM_13.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._LPNUM_13.TabIndex = 55
+		Me._LPNUM_13.TabStop = False
+		Me._LPNUM_13.Text = "# 14"
+		Me._LPNUM_13.AcceptsReturn = True
+		Me._LPNUM_13.CausesValidation = True
+		Me._LPNUM_13.Enabled = True
+		Me._LPNUM_13.HideSelection = True
+		Me._LPNUM_13.Multiline = False
+		Me._LPNUM_13.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPNUM_13.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPNUM_13.Visible = True
+		Me._LPNUM_13.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._LPNUM_13.Name = "_LPNUM_13"
+		Me._LPNUM_14.AutoSize = False
+		Me._LPNUM_14.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		Me._LPNUM_14.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._LPNUM_14.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._LPNUM_14.ForeColor = System.Drawing.Color.Black
+		Me._LPNUM_14.Size = New System.Drawing.Size(33, 20)
+		Me._LPNUM_14.Location = New System.Drawing.Point(96, 456)
+		Me._LPNUM_14.ReadOnly = True
+		Me._LPNUM_14.MaxLength = 80
+		Me._LPNUM_14.Cursor = System.Windows.Forms.Cursors.Arrow
+		Me._LPNUM_14.TabIndex = 54
+		Me._LPNUM_14.TabStop = False
+		Me._LPNUM_14.Text = "# 15"
+		Me._LPNUM_14.AcceptsReturn = True
+		Me._LPNUM_14.CausesValidation = True
+		Me._LPNUM_14.Enabled = True
+		Me._LPNUM_14.HideSelection = True
+		Me._LPNUM_14.Multiline = False
+		Me._LPNUM_14.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._LPNUM_14.ScrollBars = System.Windows.Forms.ScrollBars.None
+		Me._LPNUM_14.Visible = True
+		Me._LPNUM_14.BorderStyle = System.Windows.Forms.BorderStyle.None
+		Me._LPNUM_14.Name = "_LPNUM_14"
+		Me._Picture1_0.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Picture1_0.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Picture1_0.Size = New System.Drawing.Size(81, 25)
+		Me._Picture1_0.Location = New System.Drawing.Point(576, 112)
+		Me._Picture1_0.TabIndex = 51
+		Me._Picture1_0.TabStop = False
+		Me._Picture1_0.Dock = System.Windows.Forms.DockStyle.None
+		Me._Picture1_0.CausesValidation = True
+		Me._Picture1_0.Enabled = True
+		Me._Picture1_0.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Picture1_0.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Picture1_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Picture1_0.Visible = True
+		Me._Picture1_0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._Picture1_0.Name = "_Picture1_0"
+		Me._Option1_0.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_0.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option1_0.Text = "Y"
+		Me._Option1_0.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option1_0.Size = New System.Drawing.Size(25, 13)
+		Me._Option1_0.Location = New System.Drawing.Point(16, 8)
+		Me._Option1_0.TabIndex = 53
+		Me._Option1_0.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_0.CausesValidation = True
+		Me._Option1_0.Enabled = True
+		Me._Option1_0.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option1_0.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option1_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option1_0.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option1_0.TabStop = True
+		Me._Option1_0.Checked = False
+		Me._Option1_0.Visible = True
+		Me._Option1_0.Name = "_Option1_0"
+		Me._Option2_0.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_0.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option2_0.Text = "N"
+		Me._Option2_0.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option2_0.Size = New System.Drawing.Size(33, 13)
+		Me._Option2_0.Location = New System.Drawing.Point(48, 8)
+		Me._Option2_0.TabIndex = 52
+		Me._Option2_0.Checked = True
+		Me._Option2_0.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_0.CausesValidation = True
+		Me._Option2_0.Enabled = True
+		Me._Option2_0.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option2_0.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option2_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option2_0.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option2_0.TabStop = True
+		Me._Option2_0.Visible = True
+		Me._Option2_0.Name = "_Option2_0"
+		Me._Picture1_1.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Picture1_1.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Picture1_1.Size = New System.Drawing.Size(81, 25)
+		Me._Picture1_1.Location = New System.Drawing.Point(576, 136)
+		Me._Picture1_1.TabIndex = 48
+		Me._Picture1_1.TabStop = False
+		Me._Picture1_1.Dock = System.Windows.Forms.DockStyle.None
+		Me._Picture1_1.CausesValidation = True
+		Me._Picture1_1.Enabled = True
+		Me._Picture1_1.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Picture1_1.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Picture1_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Picture1_1.Visible = True
+		Me._Picture1_1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._Picture1_1.Name = "_Picture1_1"
+		Me._Option2_1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_1.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option2_1.Text = "N"
+		Me._Option2_1.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option2_1.Size = New System.Drawing.Size(33, 13)
+		Me._Option2_1.Location = New System.Drawing.Point(48, 8)
+		Me._Option2_1.TabIndex = 50
+		Me._Option2_1.Checked = True
+		Me._Option2_1.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_1.CausesValidation = True
+		Me._Option2_1.Enabled = True
+		Me._Option2_1.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option2_1.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option2_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option2_1.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option2_1.TabStop = True
+		Me._Option2_1.Visible = True
+		Me._Option2_1.Name = "_Option2_1"
+		Me._Option1_1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_1.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option1_1.Text = "Y"
+		Me._Option1_1.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option1_1.Size = New System.Drawing.Size(25, 13)
+		Me._Option1_1.Location = New System.Drawing.Point(16, 8)
+		Me._Option1_1.TabIndex = 49
+		Me._Option1_1.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_1.CausesValidation = True
+		Me._Option1_1.Enabled = True
+		Me._Option1_1.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option1_1.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option1_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option1_1.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option1_1.TabStop = True
+		Me._Option1_1.Checked = False
+		Me._Option1_1.Visible = True
+		Me._Option1_1.Name = "_Option1_1"
+		Me._Picture1_2.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Picture1_2.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Picture1_2.Size = New System.Drawing.Size(81, 25)
+		Me._Picture1_2.Location = New System.Drawing.Point(576, 160)
+		Me._Picture1_2.TabIndex = 45
+		Me._Picture1_2.TabStop = False
+		Me._Picture1_2.Dock = System.Windows.Forms.DockStyle.None
+		Me._Picture1_2.CausesValidation = True
+		Me._Picture1_2.Enabled = True
+		Me._Picture1_2.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Picture1_2.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Picture1_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Picture1_2.Visible = True
+		Me._Picture1_2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._Picture1_2.Name = "_Picture1_2"
+		Me._Option2_2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_2.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option2_2.Text = "N"
+		Me._Option2_2.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option2_2.Size = New System.Drawing.Size(33, 13)
+		Me._Option2_2.Location = New System.Drawing.Point(48, 8)
+		Me._Option2_2.TabIndex = 47
+		Me._Option2_2.Checked = True
+		Me._Option2_2.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_2.CausesValidation = True
+		Me._Option2_2.Enabled = True
+		Me._Option2_2.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option2_2.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option2_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option2_2.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option2_2.TabStop = True
+		Me._Option2_2.Visible = True
+		Me._Option2_2.Name = "_Option2_2"
+		Me._Option1_2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_2.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option1_2.Text = "Y"
+		Me._Option1_2.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option1_2.Size = New System.Drawing.Size(25, 13)
+		Me._Option1_2.Location = New System.Drawing.Point(16, 8)
+		Me._Option1_2.TabIndex = 46
+		Me._Option1_2.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_2.CausesValidation = True
+		Me._Option1_2.Enabled = True
+		Me._Option1_2.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option1_2.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option1_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option1_2.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option1_2.TabStop = True
+		Me._Option1_2.Checked = False
+		Me._Option1_2.Visible = True
+		Me._Option1_2.Name = "_Option1_2"
+		Me._Picture1_3.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Picture1_3.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Picture1_3.Size = New System.Drawing.Size(81, 25)
+		Me._Picture1_3.Location = New System.Drawing.Point(576, 184)
+		Me._Picture1_3.TabIndex = 42
+		Me._Picture1_3.TabStop = False
+		Me._Picture1_3.Dock = System.Windows.Forms.DockStyle.None
+		Me._Picture1_3.CausesValidation = True
+		Me._Picture1_3.Enabled = True
+		Me._Picture1_3.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Picture1_3.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Picture1_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Picture1_3.Visible = True
+		Me._Picture1_3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._Picture1_3.Name = "_Picture1_3"
+		Me._Option2_3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_3.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option2_3.Text = "N"
+		Me._Option2_3.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option2_3.Size = New System.Drawing.Size(33, 13)
+		Me._Option2_3.Location = New System.Drawing.Point(48, 8)
+		Me._Option2_3.TabIndex = 44
+		Me._Option2_3.Checked = True
+		Me._Option2_3.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_3.CausesValidation = True
+		Me._Option2_3.Enabled = True
+		Me._Option2_3.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option2_3.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option2_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option2_3.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option2_3.TabStop = True
+		Me._Option2_3.Visible = True
+		Me._Option2_3.Name = "_Option2_3"
+		Me._Option1_3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_3.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option1_3.Text = "Y"
+		Me._Option1_3.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option1_3.Size = New System.Drawing.Size(25, 13)
+		Me._Option1_3.Location = New System.Drawing.Point(16, 8)
+		Me._Option1_3.TabIndex = 43
+		Me._Option1_3.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_3.CausesValidation = True
+		Me._Option1_3.Enabled = True
+		Me._Option1_3.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option1_3.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option1_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option1_3.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option1_3.TabStop = True
+		Me._Option1_3.Checked = False
+		Me._Option1_3.Visible = True
+		Me._Option1_3.Name = "_Option1_3"
+		Me._Picture1_4.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Picture1_4.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Picture1_4.Size = New System.Drawing.Size(81, 25)
+		Me._Picture1_4.Location = New System.Drawing.Point(576, 208)
+		Me._Picture1_4.TabIndex = 39
+		Me._Picture1_4.TabStop = False
+		Me._Picture1_4.Dock = System.Windows.Forms.DockStyle.None
+		Me._Picture1_4.CausesValidation = True
+		Me._Picture1_4.Enabled = True
+		Me._Picture1_4.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Picture1_4.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Picture1_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Picture1_4.Visible = True
+		Me._Picture1_4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._Picture1_4.Name = "_Picture1_4"
+		Me._Option2_4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_4.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option2_4.Text = "N"
+		Me._Option2_4.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option2_4.Size = New System.Drawing.Size(33, 13)
+		Me._Option2_4.Location = New System.Drawing.Point(48, 8)
+		Me._Option2_4.TabIndex = 41
+		Me._Option2_4.Checked = True
+		Me._Option2_4.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_4.CausesValidation = True
+		Me._Option2_4.Enabled = True
+		Me._Option2_4.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option2_4.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option2_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option2_4.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option2_4.TabStop = True
+		Me._Option2_4.Visible = True
+		Me._Option2_4.Name = "_Option2_4"
+		Me._Option1_4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_4.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option1_4.Text = "Y"
+		Me._Option1_4.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option1_4.Size = New System.Drawing.Size(25, 13)
+		Me._Option1_4.Location = New System.Drawing.Point(16, 8)
+		Me._Option1_4.TabIndex = 40
+		Me._Option1_4.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_4.CausesValidation = True
+		Me._Option1_4.Enabled = True
+		Me._Option1_4.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option1_4.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option1_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option1_4.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option1_4.TabStop = True
+		Me._Option1_4.Checked = False
+		Me._Option1_4.Visible = True
+		Me._Option1_4.Name = "_Option1_4"
+		Me._Picture1_5.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Picture1_5.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Picture1_5.Size = New System.Drawing.Size(81, 25)
+		Me._Picture1_5.Location = New System.Drawing.Point(576, 232)
+		Me._Picture1_5.TabIndex = 36
+		Me._Picture1_5.TabStop = False
+		Me._Picture1_5.Dock = System.Windows.Forms.DockStyle.None
+		Me._Picture1_5.CausesValidation = True
+		Me._Picture1_5.Enabled = True
+		Me._Picture1_5.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Picture1_5.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Picture1_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Picture1_5.Visible = True
+		Me._Picture1_5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._Picture1_5.Name = "_Picture1_5"
+		Me._Option2_5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_5.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option2_5.Text = "N"
+		Me._Option2_5.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option2_5.Size = New System.Drawing.Size(33, 13)
+		Me._Option2_5.Location = New System.Drawing.Point(48, 8)
+		Me._Option2_5.TabIndex = 38
+		Me._Option2_5.Checked = True
+		Me._Option2_5.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_5.CausesValidation = True
+		Me._Option2_5.Enabled = True
+		Me._Option2_5.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option2_5.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option2_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option2_5.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option2_5.TabStop = True
+		Me._Option2_5.Visible = True
+		Me._Option2_5.Name = "_Option2_5"
+		Me._Option1_5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_5.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option1_5.Text = "Y"
+		Me._Option1_5.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option1_5.Size = New System.Drawing.Size(25, 13)
+		Me._Option1_5.Location = New System.Drawing.Point(16, 8)
+		Me._Option1_5.TabIndex = 37
+		Me._Option1_5.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_5.CausesValidation = True
+		Me._Option1_5.Enabled = True
+		Me._Option1_5.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option1_5.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option1_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option1_5.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option1_5.TabStop = True
+		Me._Option1_5.Checked = False
+		Me._Option1_5.Visible = True
+		Me._Option1_5.Name = "_Option1_5"
+		Me._Picture1_6.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Picture1_6.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Picture1_6.Size = New System.Drawing.Size(81, 25)
+		Me._Picture1_6.Location = New System.Drawing.Point(576, 256)
+		Me._Picture1_6.TabIndex = 33
+		Me._Picture1_6.TabStop = False
+		Me._Picture1_6.Dock = System.Windows.Forms.DockStyle.None
+		Me._Picture1_6.CausesValidation = True
+		Me._Picture1_6.Enabled = True
+		Me._Picture1_6.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Picture1_6.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Picture1_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Picture1_6.Visible = True
+		Me._Picture1_6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._Picture1_6.Name = "_Picture1_6"
+		Me._Option2_6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_6.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option2_6.Text = "N"
+		Me._Option2_6.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option2_6.Size = New System.Drawing.Size(33, 13)
+		Me._Option2_6.Location = New System.Drawing.Point(48, 8)
+		Me._Option2_6.TabIndex = 35
+		Me._Option2_6.Checked = True
+		Me._Option2_6.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_6.CausesValidation = True
+		Me._Option2_6.Enabled = True
+		Me._Option2_6.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option2_6.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option2_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option2_6.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option2_6.TabStop = True
+		Me._Option2_6.Visible = True
+		Me._Option2_6.Name = "_Option2_6"
+		Me._Option1_6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_6.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option1_6.Text = "Y"
+		Me._Option1_6.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option1_6.Size = New System.Drawing.Size(25, 13)
+		Me._Option1_6.Location = New System.Drawing.Point(16, 8)
+		Me._Option1_6.TabIndex = 34
+		Me._Option1_6.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_6.CausesValidation = True
+		Me._Option1_6.Enabled = True
+		Me._Option1_6.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option1_6.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option1_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option1_6.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option1_6.TabStop = True
+		Me._Option1_6.Checked = False
+		Me._Option1_6.Visible = True
+		Me._Option1_6.Name = "_Option1_6"
+		Me._Picture1_7.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Picture1_7.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Picture1_7.Size = New System.Drawing.Size(81, 25)
+		Me._Picture1_7.Location = New System.Drawing.Point(576, 280)
+		Me._Picture1_7.TabIndex = 30
+		Me._Picture1_7.TabStop = False
+		Me._Picture1_7.Dock = System.Windows.Forms.DockStyle.None
+		Me._Picture1_7.CausesValidation = True
+		Me._Picture1_7.Enabled = True
+		Me._Picture1_7.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Picture1_7.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Picture1_7.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Picture1_7.Visible = True
+		Me._Picture1_7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._Picture1_7.Name = "_Picture1_7"
+		Me._Option2_7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_7.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option2_7.Text = "N"
+		Me._Option2_7.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option2_7.Size = New System.Drawing.Size(33, 13)
+		Me._Option2_7.Location = New System.Drawing.Point(48, 8)
+		Me._Option2_7.TabIndex = 32
+		Me._Option2_7.Checked = True
+		Me._Option2_7.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_7.CausesValidation = True
+		Me._Option2_7.Enabled = True
+		Me._Option2_7.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option2_7.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option2_7.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option2_7.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option2_7.TabStop = True
+		Me._Option2_7.Visible = True
+		Me._Option2_7.Name = "_Option2_7"
+		Me._Option1_7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_7.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option1_7.Text = "Y"
+		Me._Option1_7.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option1_7.Size = New System.Drawing.Size(25, 13)
+		Me._Option1_7.Location = New System.Drawing.Point(16, 8)
+		Me._Option1_7.TabIndex = 31
+		Me._Option1_7.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_7.CausesValidation = True
+		Me._Option1_7.Enabled = True
+		Me._Option1_7.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option1_7.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option1_7.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option1_7.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option1_7.TabStop = True
+		Me._Option1_7.Checked = False
+		Me._Option1_7.Visible = True
+		Me._Option1_7.Name = "_Option1_7"
+		Me._Picture1_8.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Picture1_8.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Picture1_8.Size = New System.Drawing.Size(81, 25)
+		Me._Picture1_8.Location = New System.Drawing.Point(576, 304)
+		Me._Picture1_8.TabIndex = 27
+		Me._Picture1_8.TabStop = False
+		Me._Picture1_8.Dock = System.Windows.Forms.DockStyle.None
+		Me._Picture1_8.CausesValidation = True
+		Me._Picture1_8.Enabled = True
+		Me._Picture1_8.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Picture1_8.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Picture1_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Picture1_8.Visible = True
+		Me._Picture1_8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._Picture1_8.Name = "_Picture1_8"
+		Me._Option2_8.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_8.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option2_8.Text = "N"
+		Me._Option2_8.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option2_8.Size = New System.Drawing.Size(33, 13)
+		Me._Option2_8.Location = New System.Drawing.Point(48, 8)
+		Me._Option2_8.TabIndex = 29
+		Me._Option2_8.Checked = True
+		Me._Option2_8.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_8.CausesValidation = True
+		Me._Option2_8.Enabled = True
+		Me._Option2_8.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option2_8.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option2_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option2_8.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option2_8.TabStop = True
+		Me._Option2_8.Visible = True
+		Me._Option2_8.Name = "_Option2_8"
+		Me._Option1_8.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_8.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option1_8.Text = "Y"
+		Me._Option1_8.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option1_8.Size = New System.Drawing.Size(25, 13)
+		Me._Option1_8.Location = New System.Drawing.Point(16, 8)
+		Me._Option1_8.TabIndex = 28
+		Me._Option1_8.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_8.CausesValidation = True
+		Me._Option1_8.Enabled = True
+		Me._Option1_8.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option1_8.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option1_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option1_8.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option1_8.TabStop = True
+		Me._Option1_8.Checked = False
+		Me._Option1_8.Visible = True
+		Me._Option1_8.Name = "_Option1_8"
+		Me._Picture1_9.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Picture1_9.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Picture1_9.Size = New System.Drawing.Size(81, 25)
+		Me._Picture1_9.Location = New System.Drawing.Point(576, 328)
+		Me._Picture1_9.TabIndex = 24
+		Me._Picture1_9.TabStop = False
+		Me._Picture1_9.Dock = System.Windows.Forms.DockStyle.None
+		Me._Picture1_9.CausesValidation = True
+		Me._Picture1_9.Enabled = True
+		Me._Picture1_9.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Picture1_9.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Picture1_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Picture1_9.Visible = True
+		Me._Picture1_9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._Picture1_9.Name = "_Picture1_9"
+		Me._Option2_9.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_9.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option2_9.Text = "N"
+		Me._Option2_9.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option2_9.Size = New System.Drawing.Size(33, 13)
+		Me._Option2_9.Location = New System.Drawing.Point(48, 8)
+		Me._Option2_9.TabIndex = 26
+		Me._Option2_9.Checked = True
+		Me._Option2_9.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_9.CausesValidation = True
+		Me._Option2_9.Enabled = True
+		Me._Option2_9.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option2_9.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option2_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option2_9.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option2_9.TabStop = True
+		Me._Option2_9.Visible = True
+		Me._Option2_9.Name = "_Option2_9"
+		Me._Option1_9.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_9.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option1_9.Text = "Y"
+		Me._Option1_9.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option1_9.Size = New System.Drawing.Size(25, 13)
+		Me._Option1_9.Location = New System.Drawing.Point(16, 8)
+		Me._Option1_9.TabIndex = 25
+		Me._Option1_9.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_9.CausesValidation = True
+		Me._Option1_9.Enabled = True
+		Me._Option1_9.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option1_9.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option1_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option1_9.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option1_9.TabStop = True
+		Me._Option1_9.Checked = False
+		Me._Option1_9.Visible = True
+		Me._Option1_9.Name = "_Option1_9"
+		Me._Picture1_10.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Picture1_10.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Picture1_10.Size = New System.Drawing.Size(81, 25)
+		Me._Picture1_10.Location = New System.Drawing.Point(576, 352)
+		Me._Picture1_10.TabIndex = 21
+		Me._Picture1_10.TabStop = False
+		Me._Picture1_10.Dock = System.Windows.Forms.DockStyle.None
+		Me._Picture1_10.CausesValidation = True
+		Me._Picture1_10.Enabled = True
+		Me._Picture1_10.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Picture1_10.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Picture1_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Picture1_10.Visible = True
+		Me._Picture1_10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._Picture1_10.Name = "_Picture1_10"
+		Me._Option2_10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_10.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option2_10.Text = "N"
+		Me._Option2_10.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option2_10.Size = New System.Drawing.Size(33, 13)
+		Me._Option2_10.Location = New System.Drawing.Point(48, 8)
+		Me._Option2_10.TabIndex = 23
+		Me._Option2_10.Checked = True
+		Me._Option2_10.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_10.CausesValidation = True
+		Me._Option2_10.Enabled = True
+		Me._Option2_10.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option2_10.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option2_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option2_10.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option2_10.TabStop = True
+		Me._Option2_10.Visible = True
+		Me._Option2_10.Name = "_Option2_10"
+		Me._Option1_10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_10.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option1_10.Text = "Y"
+		Me._Option1_10.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option1_10.Size = New System.Drawing.Size(25, 13)
+		Me._Option1_10.Location = New System.Drawing.Point(16, 8)
+		Me._Option1_10.TabIndex = 22
+		Me._Option1_10.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_10.CausesValidation = True
+		Me._Option1_10.Enabled = True
+		Me._Option1_10.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option1_10.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option1_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option1_10.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option1_10.TabStop = True
+		Me._Option1_10.Checked = False
+		Me._Option1_10.Visible = True
+		Me._Option1_10.Name = "_Option1_10"
+		Me._Picture1_11.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Picture1_11.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Picture1_11.Size = New System.Drawing.Size(81, 25)
+		Me._Picture1_11.Location = New System.Drawing.Point(576, 376)
+		Me._Picture1_11.TabIndex = 18
+		Me._Picture1_11.TabStop = False
+		Me._Picture1_11.Dock = System.Windows.Forms.DockStyle.None
+		Me._Picture1_11.CausesValidation = True
+		Me._Picture1_11.Enabled = True
+		Me._Picture1_11.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Picture1_11.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Picture1_11.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Picture1_11.Visible = True
+		Me._Picture1_11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._Picture1_11.Name = "_Picture1_11"
+		Me._Option2_11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_11.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option2_11.Text = "N"
+		Me._Option2_11.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option2_11.Size = New System.Drawing.Size(33, 13)
+		Me._Option2_11.Location = New System.Drawing.Point(48, 8)
+		Me._Option2_11.TabIndex = 20
+		Me._Option2_11.Checked = True
+		Me._Option2_11.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_11.CausesValidation = True
+		Me._Option2_11.Enabled = True
+		Me._Option2_11.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option2_11.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option2_11.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option2_11.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option2_11.TabStop = True
+		Me._Option2_11.Visible = True
+		Me._Option2_11.Name = "_Option2_11"
+		Me._Option1_11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_11.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option1_11.Text = "Y"
+		Me._Option1_11.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option1_11.Size = New System.Drawing.Size(25, 13)
+		Me._Option1_11.Location = New System.Drawing.Point(16, 8)
+		Me._Option1_11.TabIndex = 19
+		Me._Option1_11.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_11.CausesValidation = True
+		Me._Option1_11.Enabled = True
+		Me._Option1_11.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option1_11.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option1_11.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option1_11.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option1_11.TabStop = True
+		Me._Option1_11.Checked = False
+		Me._Option1_11.Visible = True
+		Me._Option1_11.Name = "_Option1_11"
+		Me._Picture1_12.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Picture1_12.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Picture1_12.Size = New System.Drawing.Size(81, 25)
+		Me._Picture1_12.Location = New System.Drawing.Point(576, 400)
+		Me._Picture1_12.TabIndex = 15
+		Me._Picture1_12.TabStop = False
+		Me._Picture1_12.Dock = System.Windows.Forms.DockStyle.None
+		Me._Picture1_12.CausesValidation = True
+		Me._Picture1_12.Enabled = True
+		Me._Picture1_12.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Picture1_12.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Picture1_12.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Picture1_12.Visible = True
+		Me._Picture1_12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._Picture1_12.Name = "_Picture1_12"
+		Me._Option2_12.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_12.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option2_12.Text = "N"
+		Me._Option2_12.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option2_12.Size = New System.Drawing.Size(33, 13)
+		Me._Option2_12.Location = New System.Drawing.Point(48, 8)
+		Me._Option2_12.TabIndex = 17
+		Me._Option2_12.Checked = True
+		Me._Option2_12.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_12.CausesValidation = True
+		Me._Option2_12.Enabled = True
+		Me._Option2_12.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option2_12.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option2_12.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option2_12.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option2_12.TabStop = True
+		Me._Option2_12.Visible = True
+		Me._Option2_12.Name = "_Option2_12"
+		Me._Option1_12.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_12.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option1_12.Text = "Y"
+		Me._Option1_12.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option1_12.Size = New System.Drawing.Size(25, 13)
+		Me._Option1_12.Location = New System.Drawing.Point(16, 8)
+		Me._Option1_12.TabIndex = 16
+		Me._Option1_12.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_12.CausesValidation = True
+		Me._Option1_12.Enabled = True
+		Me._Option1_12.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option1_12.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option1_12.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option1_12.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option1_12.TabStop = True
+		Me._Option1_12.Checked = False
+		Me._Option1_12.Visible = True
+		Me._Option1_12.Name = "_Option1_12"
+		Me._Picture1_13.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Picture1_13.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Picture1_13.Size = New System.Drawing.Size(81, 25)
+		Me._Picture1_13.Location = New System.Drawing.Point(576, 424)
+		Me._Picture1_13.TabIndex = 12
+		Me._Picture1_13.TabStop = False
+		Me._Picture1_13.Dock = System.Windows.Forms.DockStyle.None
+		Me._Picture1_13.CausesValidation = True
+		Me._Picture1_13.Enabled = True
+		Me._Picture1_13.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Picture1_13.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Picture1_13.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Picture1_13.Visible = True
+		Me._Picture1_13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._Picture1_13.Name = "_Picture1_13"
+		Me._Option2_13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_13.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option2_13.Text = "N"
+		Me._Option2_13.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option2_13.Size = New System.Drawing.Size(33, 13)
+		Me._Option2_13.Location = New System.Drawing.Point(48, 8)
+		Me._Option2_13.TabIndex = 14
+		Me._Option2_13.Checked = True
+		Me._Option2_13.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_13.CausesValidation = True
+		Me._Option2_13.Enabled = True
+		Me._Option2_13.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option2_13.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option2_13.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option2_13.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option2_13.TabStop = True
+		Me._Option2_13.Visible = True
+		Me._Option2_13.Name = "_Option2_13"
+		Me._Option1_13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_13.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option1_13.Text = "Y"
+		Me._Option1_13.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option1_13.Size = New System.Drawing.Size(25, 13)
+		Me._Option1_13.Location = New System.Drawing.Point(16, 8)
+		Me._Option1_13.TabIndex = 13
+		Me._Option1_13.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_13.CausesValidation = True
+		Me._Option1_13.Enabled = True
+		Me._Option1_13.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option1_13.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option1_13.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option1_13.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option1_13.TabStop = True
+		Me._Option1_13.Checked = False
+		Me._Option1_13.Visible = True
+		Me._Option1_13.Name = "_Option1_13"
+		Me._Picture1_14.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Picture1_14.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Picture1_14.Size = New System.Drawing.Size(81, 25)
+		Me._Picture1_14.Location = New System.Drawing.Point(576, 448)
+		Me._Picture1_14.TabIndex = 9
+		Me._Picture1_14.TabStop = False
+		Me._Picture1_14.Dock = System.Windows.Forms.DockStyle.None
+		Me._Picture1_14.CausesValidation = True
+		Me._Picture1_14.Enabled = True
+		Me._Picture1_14.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Picture1_14.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Picture1_14.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Picture1_14.Visible = True
+		Me._Picture1_14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me._Picture1_14.Name = "_Picture1_14"
+		Me._Option2_14.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_14.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option2_14.Text = "N"
+		Me._Option2_14.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option2_14.Size = New System.Drawing.Size(33, 13)
+		Me._Option2_14.Location = New System.Drawing.Point(48, 8)
+		Me._Option2_14.TabIndex = 11
+		Me._Option2_14.Checked = True
+		Me._Option2_14.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option2_14.CausesValidation = True
+		Me._Option2_14.Enabled = True
+		Me._Option2_14.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option2_14.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option2_14.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option2_14.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option2_14.TabStop = True
+		Me._Option2_14.Visible = True
+		Me._Option2_14.Name = "_Option2_14"
+		Me._Option1_14.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_14.BackColor = System.Drawing.Color.FromARGB(224, 224, 224)
+		Me._Option1_14.Text = "Y"
+		Me._Option1_14.Font = New System.Drawing.Font("Arial", 7.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me._Option1_14.Size = New System.Drawing.Size(25, 13)
+		Me._Option1_14.Location = New System.Drawing.Point(16, 8)
+		Me._Option1_14.TabIndex = 10
+		Me._Option1_14.CheckAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me._Option1_14.CausesValidation = True
+		Me._Option1_14.Enabled = True
+		Me._Option1_14.ForeColor = System.Drawing.SystemColors.ControlText
+		Me._Option1_14.Cursor = System.Windows.Forms.Cursors.Default
+		Me._Option1_14.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me._Option1_14.Appearance = System.Windows.Forms.Appearance.Normal
+		Me._Option1_14.TabStop = True
+		Me._Option1_14.Checked = False
+		Me._Option1_14.Visible = True
+		Me._Option1_14.Name = "_Option1_14"
+		Me.help.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+		Me.help.Text = "Help"
+		Me.help.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.help.Size = New System.Drawing.Size(73, 33)
+		Me.help.Location = New System.Drawing.Point(416, 488)
+		Me.help.TabIndex = 8
+		Me.help.BackColor = System.Drawing.SystemColors.Control
+		Me.help.CausesValidation = True
+		Me.help.Enabled = True
+		Me.help.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.help.Cursor = System.Windows.Forms.Cursors.Default
+		Me.help.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.help.TabStop = True
+		Me.help.Name = "help"
+		Me.Command1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+		Me.Command1.Text = "OK"
+		Me.Command1.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Command1.Size = New System.Drawing.Size(73, 33)
+		Me.Command1.Location = New System.Drawing.Point(296, 488)
+		Me.Command1.TabIndex = 7
+		Me.Command1.BackColor = System.Drawing.SystemColors.Control
+		Me.Command1.CausesValidation = True
+		Me.Command1.Enabled = True
+		Me.Command1.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.Command1.Cursor = System.Windows.Forms.Cursors.Default
+		Me.Command1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.Command1.TabStop = True
+		Me.Command1.Name = "Command1"
+		Me.Controls.Add(Next_Renamed)
+		Me.Controls.Add(back)
+		Me.Controls.Add(_label1_2)
+		Me.Controls.Add(_lpnm_0)
+		Me.Controls.Add(_lpnm_1)
+		Me.Controls.Add(_lpnm_2)
+		Me.Controls.Add(_lpnm_3)
+		Me.Controls.Add(_lpnm_4)
+		Me.Controls.Add(_lpnm_5)
+		Me.Controls.Add(_lpnm_6)
+		Me.Controls.Add(_lpnm_7)
+		Me.Controls.Add(_lpnm_8)
+		Me.Controls.Add(_lpnm_9)
+		Me.Controls.Add(_lpnm_10)
+		Me.Controls.Add(_lpnm_11)
+		Me.Controls.Add(_lpnm_12)
+		Me.Controls.Add(_lpnm_13)
+		Me.Controls.Add(_lpnm_14)
+		Me.Controls.Add(_LCPUNUM_0)
+		Me.Controls.Add(_lpwt_0)
+		Me.Controls.Add(_LPMIPS_1)
+		Me.Controls.Add(lpohper)
+		Me.Controls.Add(_LCPUNUM_1)
+		Me.Controls.Add(_LCPUNUM_2)
+		Me.Controls.Add(_LCPUNUM_3)
+		Me.Controls.Add(_LCPUNUM_4)
+		Me.Controls.Add(_LCPUNUM_5)
+		Me.Controls.Add(_lpwt_1)
+		Me.Controls.Add(_lpwt_2)
+		Me.Controls.Add(_lpwt_3)
+		Me.Controls.Add(_lpwt_4)
+		Me.Controls.Add(_lpwt_5)
+		Me.Controls.Add(_LPMIPS_2)
+		Me.Controls.Add(_LPMIPS_3)
+		Me.Controls.Add(_LPMIPS_4)
+		Me.Controls.Add(_LPMIPS_5)
+		Me.Controls.Add(_LPMIPS_0)
+		Me.Controls.Add(_LPMIPS_6)
+		Me.Controls.Add(_lpwt_6)
+		Me.Controls.Add(_LCPUNUM_6)
+		Me.Controls.Add(_LPMIPS_7)
+		Me.Controls.Add(_lpwt_7)
+		Me.Controls.Add(_LCPUNUM_7)
+		Me.Controls.Add(_LPMIPS_8)
+		Me.Controls.Add(_lpwt_8)
+		Me.Controls.Add(_LCPUNUM_8)
+		Me.Controls.Add(_LPMIPS_9)
+		Me.Controls.Add(_lpwt_9)
+		Me.Controls.Add(_LCPUNUM_9)
+		Me.Controls.Add(_LPMIPS_10)
+		Me.Controls.Add(_lpwt_10)
+		Me.Controls.Add(_LCPUNUM_10)
+		Me.Controls.Add(_LPMIPS_11)
+		Me.Controls.Add(_lpwt_11)
+		Me.Controls.Add(_LCPUNUM_11)
+		Me.Controls.Add(_LPMIPS_12)
+		Me.Controls.Add(_lpwt_12)
+		Me.Controls.Add(_LCPUNUM_12)
+		Me.Controls.Add(_LPMIPS_13)
+		Me.Controls.Add(_lpwt_13)
+		Me.Controls.Add(_LCPUNUM_13)
+		Me.Controls.Add(_LPMIPS_14)
+		Me.Controls.Add(_lpwt_14)
+		Me.Controls.Add(_LCPUNUM_14)
+		Me.Controls.Add(_label1_0)
+		Me.Controls.Add(_label1_3)
+		Me.Controls.Add(_label1_4)
+		Me.Controls.Add(_label1_5)
+		Me.Controls.Add(_label1_1)
+		Me.Controls.Add(_LPNUM_0)
+		Me.Controls.Add(_LPNUM_1)
+		Me.Controls.Add(_LPNUM_2)
+		Me.Controls.Add(_LPNUM_3)
+		Me.Controls.Add(_LPNUM_4)
+		Me.Controls.Add(_LPNUM_5)
+		Me.Controls.Add(_LPNUM_6)
+		Me.Controls.Add(_LPNUM_7)
+		Me.Controls.Add(_LPNUM_8)
+		Me.Controls.Add(_LPNUM_9)
+		Me.Controls.Add(_LPNUM_10)
+		Me.Controls.Add(_LPNUM_11)
+		Me.Controls.Add(_LPNUM_12)
+		Me.Controls.Add(_LPNUM_13)
+		Me.Controls.Add(_LPNUM_14)
+		Me.Controls.Add(_Picture1_0)
+		Me.Controls.Add(_Picture1_1)
+		Me.Controls.Add(_Picture1_2)
+		Me.Controls.Add(_Picture1_3)
+		Me.Controls.Add(_Picture1_4)
+		Me.Controls.Add(_Picture1_5)
+		Me.Controls.Add(_Picture1_6)
+		Me.Controls.Add(_Picture1_7)
+		Me.Controls.Add(_Picture1_8)
+		Me.Controls.Add(_Picture1_9)
+		Me.Controls.Add(_Picture1_10)
+		Me.Controls.Add(_Picture1_11)
+		Me.Controls.Add(_Picture1_12)
+		Me.Controls.Add(_Picture1_13)
+		Me.Controls.Add(_Picture1_14)
+		Me.Controls.Add(help)
+		Me.Controls.Add(Command1)
+		Me._Picture1_0.Controls.Add(_Option1_0)
+		Me._Picture1_0.Controls.Add(_Option2_0)
+		Me._Picture1_1.Controls.Add(_Option2_1)
+		Me._Picture1_1.Controls.Add(_Option1_1)
+		Me._Picture1_2.Controls.Add(_Option2_2)
+		Me._Picture1_2.Controls.Add(_Option1_2)
+		Me._Picture1_3.Controls.Add(_Option2_3)
+		Me._Picture1_3.Controls.Add(_Option1_3)
+		Me._Picture1_4.Controls.Add(_Option2_4)
+		Me._Picture1_4.Controls.Add(_Option1_4)
+		Me._Picture1_5.Controls.Add(_Option2_5)
+		Me._Picture1_5.Controls.Add(_Option1_5)
+		Me._Picture1_6.Controls.Add(_Option2_6)
+		Me._Picture1_6.Controls.Add(_Option1_6)
+		Me._Picture1_7.Controls.Add(_Option2_7)
+		Me._Picture1_7.Controls.Add(_Option1_7)
+		Me._Picture1_8.Controls.Add(_Option2_8)
+		Me._Picture1_8.Controls.Add(_Option1_8)
+		Me._Picture1_9.Controls.Add(_Option2_9)
+		Me._Picture1_9.Controls.Add(_Option1_9)
+		Me._Picture1_10.Controls.Add(_Option2_10)
+		Me._Picture1_10.Controls.Add(_Option1_10)
+		Me._Picture1_11.Controls.Add(_Option2_11)
+		Me._Picture1_11.Controls.Add(_Option1_11)
+		Me._Picture1_12.Controls.Add(_Option2_12)
+		Me._Picture1_12.Controls.Add(_Option1_12)
+		Me._Picture1_13.Controls.Add(_Option2_13)
+		Me._Picture1_13.Controls.Add(_Option1_13)
+		Me._Picture1_14.Controls.Add(_Option2_14)
+		Me._Picture1_14.Controls.Add(_Option1_14)
+		Me.LCPUNUM.SetIndex(_LCPUNUM_0, CType(0, Short))
+		Me.LCPUNUM.SetIndex(_LCPUNUM_1, CType(1, Short))
+		Me.LCPUNUM.SetIndex(_LCPUNUM_2, CType(2, Short))
+		Me.LCPUNUM.SetIndex(_LCPUNUM_3, CType(3, Short))
+		Me.LCPUNUM.SetIndex(_LCPUNUM_4, CType(4, Short))
+		Me.LCPUNUM.SetIndex(_LCPUNUM_5, CType(5, Short))
+		Me.LCPUNUM.SetIndex(_LCPUNUM_6, CType(6, Short))
+		Me.LCPUNUM.SetIndex(_LCPUNUM_7, CType(7, Short))
+		Me.LCPUNUM.SetIndex(_LCPUNUM_8, CType(8, Short))
+		Me.LCPUNUM.SetIndex(_LCPUNUM_9, CType(9, Short))
+		Me.LCPUNUM.SetIndex(_LCPUNUM_10, CType(10, Short))
+		Me.LCPUNUM.SetIndex(_LCPUNUM_11, CType(11, Short))
+		Me.LCPUNUM.SetIndex(_LCPUNUM_12, CType(12, Short))
+		Me.LCPUNUM.SetIndex(_LCPUNUM_13, CType(13, Short))
+		Me.LCPUNUM.SetIndex(_LCPUNUM_14, CType(14, Short))
+		Me.LPMIPS.SetIndex(_LPMIPS_1, CType(1, Short))
+		Me.LPMIPS.SetIndex(_LPMIPS_2, CType(2, Short))
+		Me.LPMIPS.SetIndex(_LPMIPS_3, CType(3, Short))
+		Me.LPMIPS.SetIndex(_LPMIPS_4, CType(4, Short))
+		Me.LPMIPS.SetIndex(_LPMIPS_5, CType(5, Short))
+		Me.LPMIPS.SetIndex(_LPMIPS_0, CType(0, Short))
+		Me.LPMIPS.SetIndex(_LPMIPS_6, CType(6, Short))
+		Me.LPMIPS.SetIndex(_LPMIPS_7, CType(7, Short))
+		Me.LPMIPS.SetIndex(_LPMIPS_8, CType(8, Short))
+		Me.LPMIPS.SetIndex(_LPMIPS_9, CType(9, Short))
+		Me.LPMIPS.SetIndex(_LPMIPS_10, CType(10, Short))
+		Me.LPMIPS.SetIndex(_LPMIPS_11, CType(11, Short))
+		Me.LPMIPS.SetIndex(_LPMIPS_12, CType(12, Short))
+		Me.LPMIPS.SetIndex(_LPMIPS_13, CType(13, Short))
+		Me.LPMIPS.SetIndex(_LPMIPS_14, CType(14, Short))
+		Me.LPNUM.SetIndex(_LPNUM_0, CType(0, Short))
+		Me.LPNUM.SetIndex(_LPNUM_1, CType(1, Short))
+		Me.LPNUM.SetIndex(_LPNUM_2, CType(2, Short))
+		Me.LPNUM.SetIndex(_LPNUM_3, CType(3, Short))
+		Me.LPNUM.SetIndex(_LPNUM_4, CType(4, Short))
+		Me.LPNUM.SetIndex(_LPNUM_5, CType(5, Short))
+		Me.LPNUM.SetIndex(_LPNUM_6, CType(6, Short))
+		Me.LPNUM.SetIndex(_LPNUM_7, CType(7, Short))
+		Me.LPNUM.SetIndex(_LPNUM_8, CType(8, Short))
+		Me.LPNUM.SetIndex(_LPNUM_9, CType(9, Short))
+		Me.LPNUM.SetIndex(_LPNUM_10, CType(10, Short))
+		Me.LPNUM.SetIndex(_LPNUM_11, CType(11, Short))
+		Me.LPNUM.SetIndex(_LPNUM_12, CType(12, Short))
+		Me.LPNUM.SetIndex(_LPNUM_13, CType(13, Short))
+		Me.LPNUM.SetIndex(_LPNUM_14, CType(14, Short))
+		Me.Option1.SetIndex(_Option1_0, CType(0, Short))
+		Me.Option1.SetIndex(_Option1_1, CType(1, Short))
+		Me.Option1.SetIndex(_Option1_2, CType(2, Short))
+		Me.Option1.SetIndex(_Option1_3, CType(3, Short))
+		Me.Option1.SetIndex(_Option1_4, CType(4, Short))
+		Me.Option1.SetIndex(_Option1_5, CType(5, Short))
+		Me.Option1.SetIndex(_Option1_6, CType(6, Short))
+		Me.Option1.SetIndex(_Option1_7, CType(7, Short))
+		Me.Option1.SetIndex(_Option1_8, CType(8, Short))
+		Me.Option1.SetIndex(_Option1_9, CType(9, Short))
+		Me.Option1.SetIndex(_Option1_10, CType(10, Short))
+		Me.Option1.SetIndex(_Option1_11, CType(11, Short))
+		Me.Option1.SetIndex(_Option1_12, CType(12, Short))
+		Me.Option1.SetIndex(_Option1_13, CType(13, Short))
+		Me.Option1.SetIndex(_Option1_14, CType(14, Short))
+		Me.Option2.SetIndex(_Option2_0, CType(0, Short))
+		Me.Option2.SetIndex(_Option2_1, CType(1, Short))
+		Me.Option2.SetIndex(_Option2_2, CType(2, Short))
+		Me.Option2.SetIndex(_Option2_3, CType(3, Short))
+		Me.Option2.SetIndex(_Option2_4, CType(4, Short))
+		Me.Option2.SetIndex(_Option2_5, CType(5, Short))
+		Me.Option2.SetIndex(_Option2_6, CType(6, Short))
+		Me.Option2.SetIndex(_Option2_7, CType(7, Short))
+		Me.Option2.SetIndex(_Option2_8, CType(8, Short))
+		Me.Option2.SetIndex(_Option2_9, CType(9, Short))
+		Me.Option2.SetIndex(_Option2_10, CType(10, Short))
+		Me.Option2.SetIndex(_Option2_11, CType(11, Short))
+		Me.Option2.SetIndex(_Option2_12, CType(12, Short))
+		Me.Option2.SetIndex(_Option2_13, CType(13, Short))
+		Me.Option2.SetIndex(_Option2_14, CType(14, Short))
+		Me.Picture1.SetIndex(_Picture1_0, CType(0, Short))
+		Me.Picture1.SetIndex(_Picture1_1, CType(1, Short))
+		Me.Picture1.SetIndex(_Picture1_2, CType(2, Short))
+		Me.Picture1.SetIndex(_Picture1_3, CType(3, Short))
+		Me.Picture1.SetIndex(_Picture1_4, CType(4, Short))
+		Me.Picture1.SetIndex(_Picture1_5, CType(5, Short))
+		Me.Picture1.SetIndex(_Picture1_6, CType(6, Short))
+		Me.Picture1.SetIndex(_Picture1_7, CType(7, Short))
+		Me.Picture1.SetIndex(_Picture1_8, CType(8, Short))
+		Me.Picture1.SetIndex(_Picture1_9, CType(9, Short))
+		Me.Picture1.SetIndex(_Picture1_10, CType(10, Short))
+		Me.Picture1.SetIndex(_Picture1_11, CType(11, Short))
+		Me.Picture1.SetIndex(_Picture1_12, CType(12, Short))
+		Me.Picture1.SetIndex(_Picture1_13, CType(13, Short))
+		Me.Picture1.SetIndex(_Picture1_14, CType(14, Short))
+		Me.label1.SetIndex(_label1_2, CType(2, Short))
+		Me.label1.SetIndex(_label1_0, CType(0, Short))
+		Me.label1.SetIndex(_label1_3, CType(3, Short))
+		Me.label1.SetIndex(_label1_4, CType(4, Short))
+		Me.label1.SetIndex(_label1_5, CType(5, Short))
+		Me.label1.SetIndex(_label1_1, CType(1, Short))
+		Me.lpnm.SetIndex(_lpnm_0, CType(0, Short))
+		Me.lpnm.SetIndex(_lpnm_1, CType(1, Short))
+		Me.lpnm.SetIndex(_lpnm_2, CType(2, Short))
+		Me.lpnm.SetIndex(_lpnm_3, CType(3, Short))
+		Me.lpnm.SetIndex(_lpnm_4, CType(4, Short))
+		Me.lpnm.SetIndex(_lpnm_5, CType(5, Short))
+		Me.lpnm.SetIndex(_lpnm_6, CType(6, Short))
+		Me.lpnm.SetIndex(_lpnm_7, CType(7, Short))
+		Me.lpnm.SetIndex(_lpnm_8, CType(8, Short))
+		Me.lpnm.SetIndex(_lpnm_9, CType(9, Short))
+		Me.lpnm.SetIndex(_lpnm_10, CType(10, Short))
+		Me.lpnm.SetIndex(_lpnm_11, CType(11, Short))
+		Me.lpnm.SetIndex(_lpnm_12, CType(12, Short))
+		Me.lpnm.SetIndex(_lpnm_13, CType(13, Short))
+		Me.lpnm.SetIndex(_lpnm_14, CType(14, Short))
+		Me.lpwt.SetIndex(_lpwt_0, CType(0, Short))
+		Me.lpwt.SetIndex(_lpwt_1, CType(1, Short))
+		Me.lpwt.SetIndex(_lpwt_2, CType(2, Short))
+		Me.lpwt.SetIndex(_lpwt_3, CType(3, Short))
+		Me.lpwt.SetIndex(_lpwt_4, CType(4, Short))
+		Me.lpwt.SetIndex(_lpwt_5, CType(5, Short))
+		Me.lpwt.SetIndex(_lpwt_6, CType(6, Short))
+		Me.lpwt.SetIndex(_lpwt_7, CType(7, Short))
+		Me.lpwt.SetIndex(_lpwt_8, CType(8, Short))
+		Me.lpwt.SetIndex(_lpwt_9, CType(9, Short))
+		Me.lpwt.SetIndex(_lpwt_10, CType(10, Short))
+		Me.lpwt.SetIndex(_lpwt_11, CType(11, Short))
+		Me.lpwt.SetIndex(_lpwt_12, CType(12, Short))
+		Me.lpwt.SetIndex(_lpwt_13, CType(13, Short))
+		Me.lpwt.SetIndex(_lpwt_14, CType(14, Short))
+		CType(Me.lpwt, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.lpnm, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.label1, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Picture1, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Option2, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Option1, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.LPNUM, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.LPMIPS, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.LCPUNUM, System.ComponentModel.ISupportInitialize).EndInit()
+		Me._Picture1_0.ResumeLayout(False)
+		Me._Picture1_1.ResumeLayout(False)
+		Me._Picture1_2.ResumeLayout(False)
+		Me._Picture1_3.ResumeLayout(False)
+		Me._Picture1_4.ResumeLayout(False)
+		Me._Picture1_5.ResumeLayout(False)
+		Me._Picture1_6.ResumeLayout(False)
+		Me._Picture1_7.ResumeLayout(False)
+		Me._Picture1_8.ResumeLayout(False)
+		Me._Picture1_9.ResumeLayout(False)
+		Me._Picture1_10.ResumeLayout(False)
+		Me._Picture1_11.ResumeLayout(False)
+		Me._Picture1_12.ResumeLayout(False)
+		Me._Picture1_13.ResumeLayout(False)
+		Me._Picture1_14.ResumeLayout(False)
+		Me.ResumeLayout(False)
+		Me.PerformLayout()
+	End Sub
+#End Region 
+End Class

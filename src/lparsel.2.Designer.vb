@@ -1,0 +1,92 @@
+Partial Class lparsel
+    Inherits System.Windows.Forms.Form
+
+#Region " Código generado por el Diseñador de Windows Forms "
+
+    Public WithEvents _lpnames_45 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_44 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_43 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_42 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_41 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_40 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_39 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_38 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_37 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_36 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_35 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_34 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_33 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_32 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_31 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_30 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_29 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_28 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_27 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_26 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_25 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_24 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_23 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_22 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_21 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_20 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_19 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_18 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_17 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_16 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_15 As System.Windows.Forms.TextBox
+    Public WithEvents _lpnames_14 As System.Windows.Forms.TextBox
+    Public WithEvents _labels_5 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_59 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_59 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_58 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_58 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_57 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_57 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_56 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_56 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_55 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_55 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_54 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_54 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_53 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_53 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_52 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_52 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_51 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_51 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_50 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_50 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_49 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_49 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_48 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_48 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_47 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_47 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_46 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_46 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_45 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_45 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_44 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_44 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_43 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_43 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_42 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_42 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_41 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_41 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_40 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_40 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_39 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_39 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_38 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_38 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_37 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_37 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_36 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_36 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_35 As System.Windows.Forms.TextBox
+    Public WithEvents _label3_35 As System.Windows.Forms.TextBox
+    Public WithEvents _label2_34 As System.Windows.Forms.TextBox
+#End Region
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class merge
+    Inherits System.Windows.Forms.Form
+
+End Class

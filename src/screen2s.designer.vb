@@ -1,0 +1,8 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Friend Class screen2s
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Private components As System.ComponentModel.IContainer
+	Public ToolTip1 As System.Windows.Forms.ToolTip
+#End Region 
+End Class

@@ -1,0 +1,75 @@
+Partial Class sgrapho2
+    Inherits System.Windows.Forms.Form
+#Region "Windows フォーム デザイナで生成されたコード "
+
+
+    Public WithEvents pcolorw As System.Windows.Forms.Label
+    Public WithEvents pcoloro As System.Windows.Forms.Label
+    Public WithEvents _pcolor_19 As System.Windows.Forms.Label
+    Public WithEvents _ylabel_0 As System.Windows.Forms.Label
+    Public WithEvents Line5 As System.Windows.Forms.Label
+    Public WithEvents lcpulab As System.Windows.Forms.Label
+    Public WithEvents _ylabel_1 As System.Windows.Forms.Label
+    Public WithEvents _ylabel_2 As System.Windows.Forms.Label
+    Public WithEvents _ylabel_3 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_20 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_19 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_18 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_17 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_16 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_15 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_14 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_13 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_12 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_11 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_10 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_9 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_8 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_7 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_6 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_5 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_4 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_3 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_2 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_1 As System.Windows.Forms.Label
+    Public WithEvents _wcolor_0 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_20 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_19 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_18 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_17 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_16 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_15 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_14 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_13 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_12 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_11 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_10 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_9 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_8 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_7 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_6 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_5 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_4 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_3 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_2 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_1 As System.Windows.Forms.Label
+    Public WithEvents GCPU As System.Windows.Forms.Label
+    Public WithEvents _Label1_1 As System.Windows.Forms.Label
+    Public WithEvents getime As System.Windows.Forms.Label
+    Public WithEvents _Label1_0 As System.Windows.Forms.Label
+    Public WithEvents _gwkl_0 As System.Windows.Forms.Label
+    Public WithEvents _pcolor_37 As System.Windows.Forms.Label
+    Public WithEvents _pcolor_38 As System.Windows.Forms.Label
+    Public WithEvents _pcolor_39 As System.Windows.Forms.Label
+    Public WithEvents _pcolor_40 As System.Windows.Forms.Label
+    Public WithEvents _pcolor_29 As System.Windows.Forms.Label
+    Public WithEvents _pcolor_30 As System.Windows.Forms.Label
+    Public WithEvents _pcolor_31 As System.Windows.Forms.Label
+    Public WithEvents Label1 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Line1 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents gwkl As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents pcolor As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents wcolor As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents ylabel As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+#End Region 
+End Class
