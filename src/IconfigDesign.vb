@@ -28,7 +28,7 @@ Partial Friend Class iconfig
 	''' A field shows red while it has focus and blue otherwise.
 	''' </summary>
 	Private Sub cpudescr_Enter(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles cpudescr.Enter
-		cpudescr.ForeColor = System.Drawing.ColorTranslator.FromOle(vbRed)
+		cpudescr.ForeColor = System.Drawing.Color.Red
 	End Sub
 	
 	Private Sub cpudescr_KeyDown(ByVal eventSender As Object, ByVal eventArgs As KeyEventArgs) Handles cpudescr.KeyDown
@@ -51,7 +51,7 @@ Partial Friend Class iconfig
 	End Sub
 	
 	Private Sub CPUDESCR_Leave(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles cpudescr.Leave
-		cpudescr.ForeColor = System.Drawing.ColorTranslator.FromOle(vbBlue)
+		cpudescr.ForeColor = System.Drawing.Color.Blue
 	End Sub
 	
 	Private Sub CPUSPEED_TextChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles CPUSPEED.TextChanged
@@ -62,7 +62,7 @@ Partial Friend Class iconfig
 	End Sub
 	
 	Private Sub CPUSPEED_Enter(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles CPUSPEED.Enter
-		CPUSPEED.ForeColor = System.Drawing.ColorTranslator.FromOle(vbRed)
+		CPUSPEED.ForeColor = System.Drawing.Color.Red
 	End Sub
 	
 	Private Sub CPUSPEED_KeyDown(ByVal eventSender As Object, ByVal eventArgs As KeyEventArgs) Handles CPUSPEED.KeyDown
@@ -84,7 +84,7 @@ Partial Friend Class iconfig
 	End Sub
 	
 	Private Sub CPUSPEED_Leave(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles CPUSPEED.Leave
-		CPUSPEED.ForeColor = System.Drawing.ColorTranslator.FromOle(vbBlue)
+		CPUSPEED.ForeColor = System.Drawing.Color.Blue
 	End Sub
 	''' <summary>
 	''' Multiplies each control's current geometry by scrxa and scrya, and fills both combo lists.
@@ -209,7 +209,7 @@ Partial Friend Class iconfig
 	End Sub
 	
 	Private Sub NUMCPUS_Enter(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles numcpus.Enter
-		numcpus.ForeColor = System.Drawing.ColorTranslator.FromOle(vbRed)
+		numcpus.ForeColor = System.Drawing.Color.Red
 	End Sub
 	
 	Private Sub NUMCPUS_KeyDown(ByVal eventSender As Object, ByVal eventArgs As KeyEventArgs) Handles numcpus.KeyDown
@@ -235,7 +235,7 @@ Partial Friend Class iconfig
 	''' Then every LPAR CPU count above it is lowered to match.
 	''' </summary>
 	Private Sub NUMCPUS_Leave(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles numcpus.Leave
-		numcpus.ForeColor = System.Drawing.ColorTranslator.FromOle(vbBlue)
+		numcpus.ForeColor = System.Drawing.Color.Blue
 		If CInt(numcpus.Text) > 141 Then numcpus.Text = CStr(141)
 		If CInt(numcpus.Text) < 1 Then numcpus.Text = " 1"
 		' Becomes 1 only when at least one zNLCPU entry was actually lowered. The LPAR screen is
@@ -269,7 +269,7 @@ Partial Friend Class iconfig
 	End Sub
 	
 	Private Sub NUMLPARS_Enter(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles numlpars.Enter
-		numlpars.ForeColor = System.Drawing.ColorTranslator.FromOle(vbRed)
+		numlpars.ForeColor = System.Drawing.Color.Red
 	End Sub
 	
 	Private Sub NUMLPARS_KeyDown(ByVal eventSender As Object, ByVal eventArgs As KeyEventArgs) Handles numlpars.KeyDown
@@ -291,7 +291,7 @@ Partial Friend Class iconfig
 	End Sub
 	
 	Private Sub NUMLPARS_Leave(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles numlpars.Leave
-		numlpars.ForeColor = System.Drawing.ColorTranslator.FromOle(vbBlue)
+		numlpars.ForeColor = System.Drawing.Color.Blue
 	End Sub
 	
 	''' <summary>
@@ -363,11 +363,11 @@ Partial Friend Class iconfig
 		Dim cpuDialog As CPUSelect = New CPUSelect("zIIP")
 		cpuDialog.startingCPU = cpudescr.Text
 		If cpuDialog.ShowDialog = DialogResult.OK Then
-			cpudescr.Text = CPUData_inst.get_processor("zIIP", cpuDialog.cpuIndex)
+			cpudescr.Text = CPUData_inst.processor("zIIP", cpuDialog.cpuIndex)
 			' The count from the table is not clamped here. NUMCPUS_Leave clamps it once focus
 			' leaves the box.
-			numcpus.Text = CPUData_inst.get_engines("zIIP", cpuDialog.cpuIndex)
-			CPUSPEED.Text = CPUData_inst.get_OneEngineMIPS("zIIP", cpuDialog.cpuIndex)
+			numcpus.Text = CPUData_inst.engines("zIIP", cpuDialog.cpuIndex)
+			CPUSPEED.Text = CPUData_inst.OneEngineMIPS("zIIP", cpuDialog.cpuIndex)
 		End If
 	End Sub
 	

@@ -164,9 +164,9 @@ Partial Friend Class seltype
 		Dim index As Integer
 		If goalswi = 0 Then
 			' Trimmed to 8 to match the box's MaxLength.
-			swklname.Text = Left(BDESC(selectedRow), 8)
+			swklname.Text = Strings.Left(BDESC(selectedRow), 8)
 		Else
-			swklname.Text = Left(BSERVCL(selectedRow), 8)
+			swklname.Text = Strings.Left(BSERVCL(selectedRow), 8)
 		End If
 
 		If tabswi = 0 Then

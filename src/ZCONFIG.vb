@@ -334,11 +334,11 @@ initialized = True
         ' On any result other than OK, the three fields are left as they were. On OK, the new Text
         ' values fire the TextChanged handlers, which set CHGSW.
         If (selectResult = Windows.Forms.DialogResult.OK) Then
-            Me.cpudescr.Text = CPUData_inst.get_processor("zAAP", fcpua.cpuIndex)
+            Me.cpudescr.Text = CPUData_inst.processor("zAAP", fcpua.cpuIndex)
             ' Setting numcpus.Text here does not run NUMCPUS_Leave. The clamp and zNLCPU capping
             ' only happen once the field loses focus.
-            Me.numcpus.Text = CPUData_inst.get_engines("zAAP", fcpua.cpuIndex)
-            Me.CPUSPEED.Text = CPUData_inst.get_OneEngineMIPS("zAAP", fcpua.cpuIndex)
+            Me.numcpus.Text = CPUData_inst.engines("zAAP", fcpua.cpuIndex)
+            Me.CPUSPEED.Text = CPUData_inst.OneEngineMIPS("zAAP", fcpua.cpuIndex)
         End If
 
 

@@ -93,17 +93,17 @@ Partial Friend Class cputablwiz
 		If selectForm.ShowDialog() = DialogResult.OK Then
 			' The catalogue entry picked in the popup fills in the description, engine count and
 			' per-engine speed.
-			CPUDESCR(Index).Text = CPUData_inst.get_processor("GCP", selectForm.cpuIndex)
+			CPUDESCR(Index).Text = CPUData_inst.processor("GCP", selectForm.cpuIndex)
 			' Reset the 'Number of CPUs' and 'Speed per Engine'
-			NUMCPUS(Index).Text = CPUData_inst.get_engines("GCP", selectForm.cpuIndex)
-			CPUSPEED(Index).Text = CPUData_inst.get_OneEngineMIPS("GCP", selectForm.cpuIndex)
+			NUMCPUS(Index).Text = CPUData_inst.engines("GCP", selectForm.cpuIndex)
+			CPUSPEED(Index).Text = CPUData_inst.OneEngineMIPS("GCP", selectForm.cpuIndex)
 			
 			' Reset the 'Hiper Dispatch' box and radio buttons
 			Dim cpuIndex As Integer = CPUData_inst.getIndex("GCP", CPUDESCR(Index).Text)
 			If cpuIndex <> -1 Then
 				' if this processor was found in the database reset the
 				' 'Hiper Dispatch' options
-				If CPUData_inst.get_HiperDispatch(CPUDESCR(Index).Text) = "H" Then
+				If CPUData_inst.HiperDispatch(CPUDESCR(Index).Text) = "H" Then
 					' if this is set to 'H' in the database turn the Hiper Dispatch 'Yes' on.
 					HiperY(Index).Checked = True
 					HiperN(Index).Checked = False

@@ -427,9 +427,9 @@ Partial Friend Class icputablwiz
 		' Only an OK result overwrites the slot. Any other result leaves the three fields
 		' unchanged.
 		If dialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-			CPUDESCR(Index).Text = CPUData_inst.get_processor("zIIP", dialog.cpuIndex)
-			NUMCPUS(Index).Text = CPUData_inst.get_engines("zIIP", dialog.cpuIndex)
-			CPUSPEED(Index).Text = CPUData_inst.get_OneEngineMIPS("zIIP", dialog.cpuIndex)
+			CPUDESCR(Index).Text = CPUData_inst.processor("zIIP", dialog.cpuIndex)
+			NUMCPUS(Index).Text = CPUData_inst.engines("zIIP", dialog.cpuIndex)
+			CPUSPEED(Index).Text = CPUData_inst.OneEngineMIPS("zIIP", dialog.cpuIndex)
 		End If
 	End Sub
 End Class

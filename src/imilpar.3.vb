@@ -4,7 +4,6 @@ Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 Partial Friend Class imilpar
 	Inherits System.Windows.Forms.Form
 	
-	Public Property zAAPonzIIPCheckedV As Boolean
 	
 	''' <summary>
 	''' Shows up to 15 partitions, starting at partition startw, and pages through them. Row k

@@ -27,9 +27,9 @@ Friend Class smultiru
 			For snam = Len(mrunnam(k)) To 1 Step -1
 				If Mid(mrunnam(k), snam, 1) <> " " Then
 					If snam <= 4 Then
-						mrunnam(k) = Left(mrunnam(k), snam) & ".SIM"
+						mrunnam(k) = Strings.Left(mrunnam(k), snam) & ".SIM"
 					ElseIf Mid(mrunnam(k), snam - 3, 1) <> "." Then 
-						mrunnam(k) = Left(mrunnam(k), snam) & ".SIM"
+						mrunnam(k) = Strings.Left(mrunnam(k), snam) & ".SIM"
 					End If
 					Exit For
 				End If
@@ -84,7 +84,7 @@ Friend Class smultiru
 			j = dirpath.LastIndexOf("\") ' get last backslash
 			' Keeps the chosen folder, without its trailing backslash, as the start folder for the
 			' next pick.
-			dirpath = Left(dirpath, j)
+			dirpath = Strings.Left(dirpath, j)
 			' close file and read the replaced model when job is completed
 			dirsw = 1
 			' The global nam is overwritten by this pick and only restored when the chosen name is
@@ -99,11 +99,11 @@ Friend Class smultiru
 					' found, the name is kept unchanged.
 					For i = j To 1 Step -1
 						If Mid(nam, i, 1) = "." Then
-							nam = Left(nam, j)
+							nam = Strings.Left(nam, j)
 							GoTo 100
 						End If
 					Next i
-					nam = Left(nam, j) & ".SIM" ' keep same name, but set extension to SIM
+					nam = Strings.Left(nam, j) & ".SIM" ' keep same name, but set extension to SIM
 					GoTo 100
 				End If
 			Next n

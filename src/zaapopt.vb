@@ -309,9 +309,9 @@ Friend Class zaapopt
                     ' The lookup uses the "zAAP" family and the CPU description shown on build
                     ' screen 2.
                     idx = CPUData_inst.getIndexForFamily("zAAP", build2_Form.cpudescr.Text)
-                    cpudescr.Text = CPUData_inst.get_processor("zAAP", idx)
-                    CPUSPEED.Text = CPUData_inst.get_OneEngineMIPS("zAAP", idx)
-                    numcpus.Text = CPUData_inst.get_engines("zAAP", idx)
+                    cpudescr.Text = CPUData_inst.processor("zAAP", idx)
+                    CPUSPEED.Text = CPUData_inst.OneEngineMIPS("zAAP", idx)
+                    numcpus.Text = CPUData_inst.engines("zAAP", idx)
                 Else
                     If bzaapsw = 0 Then
                         Option2.Checked = True
@@ -459,9 +459,9 @@ Friend Class zaapopt
         ' A cancelled selection leaves all three fields unchanged. On OK, all three come from the
         ' same index so they stay consistent.
         If res = System.Windows.Forms.DialogResult.OK Then
-            cpudescr.Text = CPUData_inst.get_processor("zAAP", box.cpuIndex)
-            numcpus.Text = CPUData_inst.get_engines("zAAP", box.cpuIndex)
-            CPUSPEED.Text = CPUData_inst.get_OneEngineMIPS("zAAP", box.cpuIndex)
+            cpudescr.Text = CPUData_inst.processor("zAAP", box.cpuIndex)
+            numcpus.Text = CPUData_inst.engines("zAAP", box.cpuIndex)
+            CPUSPEED.Text = CPUData_inst.OneEngineMIPS("zAAP", box.cpuIndex)
         End If
     End Sub
     Sub zaaptext_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles zaaptext.Enter

@@ -352,9 +352,9 @@ Friend Class zcputablwiz
         cf.startingCPU = cputablwiz_cpudescr(Index)
         ' On any result other than OK, the row's fields are left unchanged.
         If cf.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            CPUDESCR(Index).Text = CPUData_inst.get_processor("zAAP", cf.cpuIndex)
-            NUMCPUS(Index).Text = CPUData_inst.get_engines("zAAP", cf.cpuIndex)
-            CPUSPEED(Index).Text = CPUData_inst.get_OneEngineMIPS("zAAP", cf.cpuIndex)
+            CPUDESCR(Index).Text = CPUData_inst.processor("zAAP", cf.cpuIndex)
+            NUMCPUS(Index).Text = CPUData_inst.engines("zAAP", cf.cpuIndex)
+            CPUSPEED(Index).Text = CPUData_inst.OneEngineMIPS("zAAP", cf.cpuIndex)
         End If
     End Sub
 End Class

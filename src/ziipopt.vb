@@ -276,9 +276,9 @@ Friend Class ziipopt
           ' The zIIP row is chosen to match the processor family described on the main build
           ' screen.
           Dim cpIndex As Integer = CPUData_inst.getIndexForFamily("zIIP", build2_Form.cpudescr.Text)
-          cpudescr.Text = CPUData_inst.get_processor("zIIP", cpIndex)
-          Me.CPUSPEED.Text = CPUData_inst.get_OneEngineMIPS("zIIP", cpIndex)
-          Me.numcpus.Text = CPUData_inst.get_engines("zIIP", cpIndex)
+          cpudescr.Text = CPUData_inst.processor("zIIP", cpIndex)
+          Me.CPUSPEED.Text = CPUData_inst.OneEngineMIPS("zIIP", cpIndex)
+          Me.numcpus.Text = CPUData_inst.engines("zIIP", cpIndex)
         Else
           If bziipsw = 0 Then
             Option2.Checked = True
@@ -440,9 +440,9 @@ Friend Class ziipopt
 		' Only an OK result replaces the fields. On cancel the current description, count and
 		' speed stay as they are.
 		If cpForm.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-			Me.cpudescr.Text = CPUData_inst.get_processor("zAAP", cpForm.cpuIndex)
-            Me.numcpus.Text = CPUData_inst.get_engines("zAAP", cpForm.cpuIndex)
-            Me.CPUSPEED.Text = CPUData_inst.get_OneEngineMIPS("zAAP", cpForm.cpuIndex)
+			Me.cpudescr.Text = CPUData_inst.processor("zAAP", cpForm.cpuIndex)
+            Me.numcpus.Text = CPUData_inst.engines("zAAP", cpForm.cpuIndex)
+            Me.CPUSPEED.Text = CPUData_inst.OneEngineMIPS("zAAP", cpForm.cpuIndex)
 		End If
     End Sub
     Private Sub zreport_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles zreport.Click

@@ -317,9 +317,9 @@ Partial Friend Class zlparwiz
 			' test is the catalogue index of cpu within the zAAP family and is passed unchanged to
 			' each getter.
 			test = CPUData_inst.getIndexForFamily("zAAP", CStr(cpu))
-			cpudescr.Text = CPUData_inst.get_processor("zAAP", test)
-			CPUSPEED.Text = CStr(CPUData_inst.get_OneEngineMIPS("zAAP", test))
-			NUMCPUS.Text = CStr(CPUData_inst.get_engines("zAAP", test))
+			cpudescr.Text = CPUData_inst.processor("zAAP", test)
+			CPUSPEED.Text = CStr(CPUData_inst.OneEngineMIPS("zAAP", test))
+			NUMCPUS.Text = CStr(CPUData_inst.engines("zAAP", test))
 		End If
 		initialized = True
 	End Sub

@@ -424,9 +424,9 @@ Partial Friend Class zlparwiz
         cpuSelector.startingCPU = cpudescr.Text.Trim
 
         If cpuSelector.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            cpudescr.Text = CPUData_inst.get_processor("zAAP", cpuSelector.cpuIndex)
-            NUMCPUS.Text = CPUData_inst.get_engines("zAAP", cpuSelector.cpuIndex)
-            CPUSPEED.Text = CPUData_inst.get_OneEngineMIPS("zAAP", cpuSelector.cpuIndex)
+            cpudescr.Text = CPUData_inst.processor("zAAP", cpuSelector.cpuIndex)
+            NUMCPUS.Text = CPUData_inst.engines("zAAP", cpuSelector.cpuIndex)
+            CPUSPEED.Text = CPUData_inst.OneEngineMIPS("zAAP", cpuSelector.cpuIndex)
         End If
     End Sub
 

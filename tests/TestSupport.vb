@@ -1,0 +1,38 @@
+' Shared set-up for the tests: the program keeps its model in modules and opens files by
+' relative name, so tests run one at a time, each in a fresh folder of its own.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module TestSupport
+
+    ' The folder the test binaries (and the program's data files) are in.
+    Public ReadOnly Property BinFolder() As String
+        Get
+            Return Path.GetDirectoryName(GetType(TestSupport).Assembly.Location)
+        End Get
+    End Property
+
+    ' Makes a new empty folder the current one, with the program's data files and the named
+    ' files of tests/data copied in; returns its path.
+    Public Function UseFolder(ByVal ParamArray dataFiles() As String) As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "renvovo-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        For Each f As String In {"CPUMIPSZ.XML", "RENVOVO.HLP", "default.sim"}
+            If File.Exists(Path.Combine(BinFolder, f)) Then File.Copy(Path.Combine(BinFolder, f), Path.Combine(folder, f))
+        Next
+        For Each f As String In dataFiles
+            File.Copy(Path.Combine(BinFolder, "data", f), Path.Combine(folder, Path.GetFileName(f)))
+        Next
+        Directory.SetCurrentDirectory(folder)
+        Return folder
+    End Function
+
+    ' Starts the program as RENVOVO.exe does: the main window mdistart, whose Load creates the
+    ' nine screens and reads default.sim from the program folder.
+    Public Function StartProgram() As mdistart
+        Dim main As mdistart = Global.RENVOVO.My.MyProject.Forms.mdistart
+        If Not main.Visible Then main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+End Module
