@@ -61,6 +61,9 @@ Partial Module Extractm
         Dim ind3 As Integer
         Dim rms As String
         Dim trnos As String
+        Dim pgn, pery As Integer
+        Dim jbmpl As Double
+        Dim extrmode As String
         procsw = 11
         ipsfl = ipsname
         icsfl = icsname

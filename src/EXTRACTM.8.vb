@@ -34,6 +34,7 @@ Partial Module Extractm
         Dim repc2 As String = ""
         Dim pft As String, inp As String, p As String, l As String, m0 As String, repclass As String
         Dim n As Integer, mcount As Integer, plus As Integer
+        Dim jh As Integer, ja As Integer, at As String, ip As String, jo As Double, ax As Double, fr As String, fv As String
         dox = 0
         startOffset = 11
         pft = rmfinfn

@@ -49,6 +49,9 @@ Partial Module Extractm
         Dim rmfout2 As String = rmfout2f
         Dim targfl As String = "WTEMP.TXT"
         Dim draw1 As String = "RTEMP.TXT"
+        Dim rpgnum, Perdes As Integer
+        Dim exv As Double
+        Dim disseltemp As String
 
         disseltemp = "ALL"
         For j = 1 To 600

@@ -75,6 +75,9 @@ Partial Module Extractm
         Dim psid, pcpu, pwkl, wpred As String
         Dim wc, wk, nrpgn, linlen, ichr, pgnsw, dpsw, grp, nrep, ncur, tscnt As Integer
         Dim wi, fmplx, rmpl As Double
+        Dim iu, ix As Integer
+        Dim jl As Double
+        Dim ii As String
         offset = 11
         s4 = ipsname
         s1 = icsname

@@ -432,9 +432,11 @@ Partial Module MODULEM
         If zconfig_Form.Option5.Checked = True Then zhonor = 1 Else zhonor = 0
         zFLPAROH = CDbl(zlparscr_Form.lpohper.Text)
 
-        ' All 20 path-length boxes are read whatever nas is. Text that does not parse stores 0.
+        ' The shown rows are read into the workload numbers they show, so the page from 21 fills
+        ' zfpath(21) up. Text that does not parse stores 0.
         For ii = 1 To 20
-            Double.TryParse(zworkl_Form.plnth(ii - 1).Text, zfpath(ii))
+            If zworkl_Form.wklnum(ii - 1).Visible = False Then Exit For
+            Double.TryParse(zworkl_Form.plnth(ii - 1).Text, zfpath(CInt(zworkl_Form.wklnum(ii - 1).Text)))
         Next ii
 
 

@@ -103,8 +103,290 @@ Friend Class WKLDSEL
 	End Function
 #End Region
 
+    ''' <summary>
+    ''' Builds the model from the rows marked on the grid. Each marked row becomes a workload with
+    ''' the name and type given in seltype. An unmarked row joins the marked workload of its
+    ''' priority; rows of a priority with no marked workload make one "OTHER" workload per
+    ''' priority. Busy figures are raised by the capture ratio, so the workloads add up to the
+    ''' partition busy, and turned into MIPS on the processor chosen in build2. The selected
+    ''' partition becomes LPAR 1, followed by the other partitions of the reports.
+    ''' </summary>
+    Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        Dim iwkl As Integer
+        Dim n As Integer
+        Dim k As Integer
+        Dim ilp As Integer
+        Dim seltot As Integer
+        Dim selsw As Integer
+        Dim nummod As Integer
+        Dim selnum(200) As Integer
+        Dim wklmod(200) As Integer
+        Dim othsw(40) As Integer
+        Dim fxrate(40) As Double
+        Dim fmpl(40) As Double
+        Dim zbusy(40) As Double
+        Dim ibusy(40) As Double
+        Dim fscale As Double
+        Dim zscale As Double
+        Dim iscale As Double
+        Dim fcps As Double
+        Dim ival As String
+        Dim lparscrObj As lparscr
+        Dim zblparscrObj As zblparscr
+        Dim iblparscrObj As iblparscr
+
+        Cursor = System.Windows.Forms.Cursors.WaitCursor
+
+        ' Marked rows show "X" in column 0.
+        seltot = 0
+        For iwkl = 1 To wcount - 1
+            ival = dgvWklds.Rows(iwkl).Cells(0).Value
+            If Microsoft.VisualBasic.Left(ival, 1) = "X" Then
+                seltot = seltot + 1
+                selnum(seltot) = iwkl
+            End If
+        Next iwkl
+
+        ' Rows are sorted by priority, so the rows of one priority with no marked workload follow
+        ' each other and join the OTHER workload opened by the first of them.
+        nummod = 0
+        For iwkl = 1 To wcount - 1
+            wklmod(iwkl) = 0
+            Call checksel(seltot, iwkl, selnum, selsw)
+            If Microsoft.VisualBasic.Left(dgvWklds.Rows(iwkl).Cells(0).Value, 1) = "X" Then
+                nummod = nummod + 1
+                If nummod <= 40 Then
+                    bptr(nummod) = iwkl
+                    othsw(nummod) = 0
+                End If
+                wklmod(iwkl) = nummod
+            ElseIf selsw = 0 Then
+                If nummod > 0 And nummod <= 40 Then
+                    If othsw(nummod) = 1 And BPRTY(bptr(nummod)) = BPRTY(iwkl) Then
+                        wklmod(iwkl) = nummod
+                    End If
+                End If
+                If wklmod(iwkl) = 0 Then
+                    nummod = nummod + 1
+                    If nummod <= 40 Then
+                        bptr(nummod) = iwkl
+                        othsw(nummod) = 1
+                    End If
+                    wklmod(iwkl) = nummod
+                End If
+            End If
+        Next iwkl
+        If checkmax(nummod) = 1 Then Exit Sub
+
+        ' An unmarked row sharing its priority with a marked one joins the first such workload.
+        For iwkl = 1 To wcount - 1
+            If wklmod(iwkl) = 0 Then
+                For k = 1 To seltot
+                    If BPRTY(selnum(k)) = BPRTY(iwkl) Then
+                        wklmod(iwkl) = wklmod(selnum(k))
+                        Exit For
+                    End If
+                Next k
+            End If
+        Next iwkl
+
+        For n = 1 To nummod
+            mtarget(n) = 0
+            fxrate(n) = 0
+            fmpl(n) = 0
+            zbusy(n) = 0
+            ibusy(n) = 0
+        Next n
+        For iwkl = 1 To wcount - 1
+            n = wklmod(iwkl)
+            mtarget(n) = mtarget(n) + BTOT(iwkl)
+            fxrate(n) = fxrate(n) + bxper(iwkl)
+            fmpl(n) = fmpl(n) + bmpl(iwkl)
+            If ifasw = 1 Then zbusy(n) = zbusy(n) + BIFA(iwkl)
+            If iipsw = 1 Then ibusy(n) = ibusy(n) + BIIP(iwkl)
+        Next iwkl
+
+        ' The uncaptured time is spread over the workloads in proportion to their busy. With 46
+        ' captured of 50 busy, each workload grows by 50/46.
+        fscale = 1
+        If totcpu > 0 Then fscale = sellpbsy / totcpu
+        zscale = 1
+        If totifa > 0 Then zscale = zplpbsy / totifa
+        iscale = 1
+        If totiip > 0 Then iscale = iplpbsy / totiip
+
+        ''CONFIGURATION
+        title = lpselnm & " LPAR on " & seldate & " at " & seltime
+        cpu = build2_Result_cpu
+        fmips = build2_Result_fmips
+        NCPU = build2_Result_NCPU
+        If build2_Result_HiperY Then
+            hypthr = "Y"
+        Else
+            hypthr = "N"
+        End If
+        zaapsw = bzaapsw
+        If bzaapsw = 1 Then
+            ZCPU = bzcpu
+            zfmips = bzfmips
+            zncpu = bzncpu
+            zhonor = bzhonor
+        End If
+        ziipsw = bziipsw
+        If bziipsw = 1 Then
+            ICPU = bicpu
+            ifmips = bifmips
+            incpu = bincpu
+            ihonor = bihonor
+        End If
+        zAAPonzIIP = 0
+
+        ''WORKLOADS
+        ' Path lengths are MIPS used over transactions per second. A workload with no transactions
+        ' is given one per second.
+        nas = nummod
+        For n = 1 To nas
+            iwkl = bptr(n)
+            mtarget(n) = mtarget(n) * fscale
+            fprty(n) = BPRTY(iwkl)
+            If goalswi = 0 Then Call chprty(fprty(n))
+            If othsw(n) = 1 Then
+                wkl(n) = "OTHER" & Trim(Str(BPRTY(iwkl)))
+                MS(n) = "M"
+            Else
+                If goalswi = 0 Then
+                    wkl(n) = Microsoft.VisualBasic.Left(BDESC(iwkl), 8)
+                Else
+                    wkl(n) = Microsoft.VisualBasic.Left(BSERVCL(iwkl), 8)
+                End If
+                MS(n) = BTYPE(iwkl)
+            End If
+            If fxrate(n) <= 0 Then fxrate(n) = 1
+            fcps = mtarget(n) / 100 * NCPU
+            FPATH(n) = fcps * fmips / fxrate(n)
+            zfpath(n) = zbusy(n) * zscale / 100 * zncpu * zfmips / fxrate(n)
+            ifpath(n) = ibusy(n) * iscale / 100 * incpu * ifmips / fxrate(n)
+            FIOR(n) = 0
+            FPFR(n) = 0
+            FERATE(n) = 0
+            ' A batch workload runs its MPL as jobs, each job using FPATH and then waiting the
+            ' rest of its turn, so that the jobs end at the measured rate.
+            If MS(n) = "B" Then
+                FARRIV(n) = 0
+                fterms(n) = fmpl(n)
+                FIOSRV(n) = (fmpl(n) - fcps) / fxrate(n)
+                If FIOSRV(n) < 0 Then FIOSRV(n) = 0
+            Else
+                FARRIV(n) = fxrate(n)
+                fterms(n) = 0
+                FIOSRV(n) = 0
+            End If
+            ftermx(n) = fterms(n)
+        Next n
+
+        ''LPARS
+        ' MIPS are the partition's busy share of the whole box.
+        nlpars = snumlpars
+        mlpars = nlpars
+        If mlpars = 0 Then mlpars = 1
+        lpname(1) = lpselnm
+        NLCPU(1) = NCPU
+        NWTS(1) = 100
+        FLMIPS(1) = sellpbsy / 100 * NCPU * fmips
+        capsw(1) = "N"
+        k = 1
+        For ilp = 1 To snumlpars
+            If ilp <> lpselnum Then
+                k = k + 1
+                lpname(k) = sellpname(ilp)
+                NLCPU(k) = NCPU
+                NWTS(k) = 100
+                FLMIPS(k) = sellparbsy(ilp) / 100 * NCPU * fmips
+                capsw(k) = "N"
+            End If
+        Next ilp
+
+        If bzaapsw = 1 Then
+            zmlpars = znlpars
+            If zmlpars = 0 Then zmlpars = 1
+            znlpars = zmlpars
+            zlpname(1) = lpselnm
+            zNLCPU(1) = zncpu
+            zNWTS(1) = 100
+            zFLMIPS(1) = zplpbsy / 100 * zncpu * zfmips
+            zcapsw(1) = "N"
+            k = 1
+            For ilp = 1 To znlpars
+                If ilp <> numzlp And k < zmlpars Then
+                    k = k + 1
+                    zlpname(k) = zlpnms(ilp)
+                    zNLCPU(k) = zncpu
+                    zNWTS(k) = 100
+                    zFLMIPS(k) = zlpbusy(ilp) / 100 * zncpu * zfmips
+                    zcapsw(k) = "N"
+                End If
+            Next ilp
+        End If
+
+        If bziipsw = 1 Then
+            imlpars = inlpars
+            If imlpars = 0 Then imlpars = 1
+            inlpars = imlpars
+            ilpname(1) = lpselnm
+            iNLCPU(1) = incpu
+            iNWTS(1) = 100
+            iFLMIPS(1) = iplpbsy / 100 * incpu * ifmips
+            icapsw(1) = "N"
+            k = 1
+            For ilp = 1 To inlpars
+                If ilp <> numilp And k < imlpars Then
+                    k = k + 1
+                    ilpname(k) = ilpnms(ilp)
+                    iNLCPU(k) = incpu
+                    iNWTS(k) = 100
+                    iFLMIPS(k) = ilpbusy(ilp) / 100 * incpu * ifmips
+                    icapsw(k) = "N"
+                End If
+            Next ilp
+        End If
+
+        ' The built model has no file yet; saving it writes a file named after the LPAR.
+        nam = CurDir() & "\" & Trim(lpselnm) & ".SIM"
+        wklselected = -1
+        lpselected = -1
+        sfillscr1()
+        n = 1
+        sfillscr2(n)
+        n = 1
+        sfillscr3(n)
+        sfillzpscr()
+        sfillipscr()
+        Cursor = System.Windows.Forms.Cursors.Default
+
+        ' The LPAR screens take the number of logical CPUs, weights and capping of each partition
+        ' and put them on the model screens when OK is clicked.
+        lparscrObj = New lparscr
+        lparscrObj.sizeIt()
+        lparscrObj.ShowDialog()
+        If bzaapsw = 1 Then
+            zblparscrObj = New zblparscr
+            zblparscrObj.sizeIt()
+            zblparscrObj.ShowDialog()
+        End If
+        If bziipsw = 1 Then
+            iblparscrObj = New iblparscr
+            iblparscrObj.sizeIt()
+            iblparscrObj.ShowDialog()
+        End If
+
+        CHGSW = 1
+        Close()
+        screen1s_Form.Show()
+    End Sub
+
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
 		Close()
+		build2_Form.Show()
 	End Sub
 	
 	Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click

@@ -180,7 +180,7 @@ Friend Class datimsel
         ' Leaves out the three key columns and the total. For example, 6 columns gives 2
         ' partitions, in columns 3 and 4.
         snumlpars = numfmax - 4
-        lpselnum = selcol - 4
+        lpselnum = selcol - 2
         Dim cidx As Integer
         For cidx = 1 To snumlpars
             sellpname(cidx) = DataGridView1.Columns(cidx + 2).HeaderText.Trim

@@ -26,6 +26,9 @@ Partial Module Extractm
         Dim ERRLOC, rmfout3fS As String
         Dim id, ifv3 As Integer
         Dim reading As Integer = 0
+        Dim fa, PHYSCPX, es As Integer
+        Dim holdded, pctcaptr, totdedcp, xfact As Double
+        Dim holdfna As String
         tim = vbNullString
         dat = vbNullString
         DATSWI = 0

@@ -28,9 +28,9 @@ Partial Friend Class iblparscr
 		Call sgetiblpscr()
 		lnum = LPNUM(0).Text
 		' With Option Strict Off, non-numeric text throws here. If the first row shows 16, lnum is
-		' 31; with zmlpars at 30 it beeps.
+		' 31; with imlpars at 30 it beeps.
 		lnum = lnum + 15
-		If lnum > zmlpars Then
+		If lnum > imlpars Then
 			Beep()
 		Else
 			Call sfilliblp(lnum)

@@ -75,10 +75,10 @@ Friend Class mdistart
 
         cpbuildfilename = Command()
         ' The whole command line must end in ZTPM.CTL, in any case. The path runs from just after
-        ' the first "-F" (case-sensitive) to the end, so it must follow -F with no space, since
-        ' its first character becomes cp3kdrive. cp3kdir drops the last 8 characters, the file
-        ' name, and keeps the trailing backslash. Example: "-FC:\MODELS\ZTPM.CTL" gives drive "C"
-        ' and dir "C:\MODELS\".
+        ' the first "-F" (case-sensitive) to the end, so it must follow -F with no space. A leading
+        ' drive letter and colon become cp3kdrive; without one cp3kdrive stays empty and ChDrive
+        ' does nothing. cp3kdir drops the last 8 characters, the file name, and keeps the trailing
+        ' separator. Example: "-FC:\MODELS\ZTPM.CTL" gives drive "C" and dir "C:\MODELS\".
         If Len(cpbuildfilename) >= 9 Then
             If UCase(Strings.Right(cpbuildfilename, 8)) = "ZTPM.CTL" Then
                 For i = 1 To Len(cpbuildfilename)
@@ -86,7 +86,7 @@ Friend Class mdistart
                         ' The length asked for runs past the end of the line; Mid returns only the
                         ' characters that are there.
                         MODULEM.cp_flname = Mid(cpbuildfilename, i + 2, Len(cpbuildfilename) - i + 1)
-                        MODULEM.cp3kdrive = Strings.Left(MODULEM.cp_flname, 1)
+                        If Mid(MODULEM.cp_flname, 2, 1) = ":" Then MODULEM.cp3kdrive = Strings.Left(MODULEM.cp_flname, 1)
                         MODULEM.cp3kdir = Strings.Left(MODULEM.cp_flname, Len(MODULEM.cp_flname) - 8)
                         MODULEM.zCPbr.process(MODULEM.cp_flname)
                         Exit For
@@ -410,7 +410,7 @@ L_75:
 
         MODULEM.build2_Form.wklTextV = MODULEM.zCPbr.build_workloadFileName
         MODULEM.build2_Form.driveV = MODULEM.cp3kdrive
-        MODULEM.build2_Form.pathV = CurDir(MODULEM.cp3kdrive)
+        MODULEM.build2_Form.pathV = CurDir()
         MODULEM.cp_Build_Read = True
 
 L_8012:

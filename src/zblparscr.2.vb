@@ -172,7 +172,7 @@ Partial Friend Class zblparscr
 		Dim ic As Integer
 		Dim wrk As Integer
 		
-		lpohper.Text = VB6.Format(FLPAROH, "##0")
+		lpohper.Text = VB6.Format(zFLPAROH, "##0")
 		' With no partitions defined, at least one row is shown.
 		If zmlpars = 0 Then
 			zmlpars = 1

@@ -147,7 +147,7 @@ Partial Friend Class zlparscr
 	''' </summary>
 	Sub sfillzlp(ByRef startw As Integer)
 		' The overhead is shown as a whole number through "##0".
-		lpohper.Text = VB6.Format(FLPAROH, "##0")
+		lpohper.Text = VB6.Format(zFLPAROH, "##0")
 		Dim iter As Integer
 		Dim zzi As Integer
 		Dim twx As Integer

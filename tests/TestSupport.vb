@@ -2,12 +2,12 @@
 ' relative name, so tests run one at a time, each in a fresh folder of its own.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-Public Module TestSupport
+Friend Module TestSupport
 
     ' The folder the test binaries (and the program's data files) are in.
     Public ReadOnly Property BinFolder() As String
         Get
-            Return Path.GetDirectoryName(GetType(TestSupport).Assembly.Location)
+            Return Path.GetDirectoryName(New Uri(GetType(TestSupport).Assembly.CodeBase).LocalPath)
         End Get
     End Property
 

@@ -1,0 +1,178 @@
+' Jobs 7 to 10: Run > Single Run, the run window's Print, Run > Multiple Run and Run > Calibration
+' Run, into the run window Srunfrm2. A run that completes and a print that succeeds each close with
+' a message box, so every run here is ended with the run window's Stop as its last report comes in
+' (the simulation is complete by then), and Print's own dialog is left with Cancel.
+Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
+
+Public Class RunTests
+
+    ' Each step waits for a shown modal form of its type and then acts on it.
+    Private ReadOnly steps As New Queue(Of Tuple(Of Type, Action(Of Form)))
+    Private WithEvents answerer As New Timer With {.Interval = 50}
+
+    Private Sub Answer(Of T As Form)(ByVal act As Action(Of T))
+        steps.Enqueue(Tuple.Create(Of Type, Action(Of Form))(GetType(T), Sub(f) act(DirectCast(f, T))))
+        answerer.Start()
+    End Sub
+
+    Private Sub answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles answerer.Tick
+        If steps.Count = 0 Then Return
+        For Each f As Form In Application.OpenForms
+            If f.Visible AndAlso f.Modal AndAlso f.GetType() Is steps.Peek().Item1 Then
+                steps.Dequeue().Item2.Invoke(f)
+                Return
+            End If
+        Next
+    End Sub
+
+    ' The run window as the Run menu items make it: created once, then reused.
+    Private Shared Function RunWindow() As Srunfrm2
+        If MODULEM.srunfrm2_Form Is Nothing Then MODULEM.srunfrm2_Form = New Srunfrm2
+        Return MODULEM.srunfrm2_Form
+    End Function
+
+    ' Runs act with Stop pressed when box first shows text for the nth time.
+    Private Shared Sub WithStopAt(ByVal box As TextBox, ByVal text As String, ByVal nth As Integer, ByVal act As Action)
+        Dim seen As Integer = 0
+        Dim h As EventHandler = Sub(s, e)
+                                    If box.Text <> text Then Return
+                                    seen += 1
+                                    If seen <> nth Then Return
+                                    Assert.True(MODULEM.srunfrm2_Form.stopButton.CanSelect)
+                                    MODULEM.srunfrm2_Form.stopButton.PerformClick()
+                                End Sub
+        AddHandler box.TextChanged, h
+        Try
+            act()
+        Finally
+            RemoveHandler box.TextChanged, h
+        End Try
+        Assert.Equal(nth, seen)
+    End Sub
+
+    ' Run > Single Run on the two-workload model (20 s at 0.01 s, reports every 5 s).
+    Private Shared Function SingleRun() As Srunfrm2
+        Dim folder As String = UseFolder("run/two.sim")
+        Dim main As mdistart = StartProgram()
+        MODULEM.nam = folder & "\two.sim"
+        Simulator.readsim()
+        Dim f As Srunfrm2 = RunWindow()
+        WithStopAt(f.simulationTime, "20.00", 1, Sub() main.mnsrun.PerformClick())
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub SingleRunShowsTheGridAndTimesRunsimComputed()
+        Dim f As Srunfrm2 = SingleRun()
+        Assert.True(f.Visible)
+        Assert.Equal("two.sim", f.fileName.Text)
+        Assert.Equal("20.00", f.simulationTime.Text)
+        Assert.Equal(VB6.Format(MODULEM.endtime, MODULEM.f82), f.realTimeUsed.Text)
+        Assert.Equal(2000, f.progress.Maximum)
+        Assert.Equal(2000, f.progress.Value)
+        ' 50 arrivals a second for 20 s; the batch job runs all the time.
+        Assert.InRange(MODULEM.FXRTOT(1), 900, 1100)
+        Assert.Equal(2, f.grid.Rows.Count)
+        For i As Integer = 1 To 2
+            Dim row As DataGridViewRow = f.grid.Rows(i - 1)
+            Assert.Equal(MODULEM.wkl(i), row.Cells(1).Value)
+            Assert.Equal(VB6.Format(MODULEM.FXRTOT(i), MODULEM.f6), row.Cells(2).Value)
+            Assert.Equal(VB6.Format(MODULEM.fcpuas(i) * 100 / MODULEM.FTIME, MODULEM.f62), row.Cells(3).Value)
+        Next
+        Assert.Equal("Elongation=", f.grid.Rows(1).Cells(7).Value)
+        Assert.False(f.stopButton.Enabled)
+        Assert.True(f.restart.Enabled And f.PrintButton.Enabled And f.returnButton.Enabled)
+
+        ' Return hides the window, kept for the next run.
+        f.returnButton.PerformClick()
+        Assert.False(f.Visible)
+        Assert.Equal(0, MODULEM.flagRunSimFormShown)
+    End Sub
+
+    <Fact>
+    Public Sub PrintOffersSimPrtAndSimNumAndPrintsTheRun()
+        Dim f As Srunfrm2 = SingleRun()
+        Dim prt As String = Nothing, num As String = Nothing
+        Answer(Of printquest)(Sub(p)
+                                  prt = p.fntext.Text
+                                  num = p.fnnumeric.Text
+                                  p.Command2.PerformClick()
+                              End Sub)
+        f.PrintButton.PerformClick()
+        Assert.Equal(0, steps.Count)
+        Assert.Equal(CurDir() & "\SIM.PRT", prt)
+        Assert.Equal(CurDir() & "\SIM.NUM", num)
+        Assert.Equal(-1, MODULEM.prsw)
+
+        ' printquest's OK prints and closes with a message box, so its Printer choice is taken
+        ' from there: sprintres, which reads the run window's times, into the printer stand-in.
+        ' (Multiple Run below goes through OK to SIM.PRT and SIM.NUM.)
+        MODULEM.myDateString = Nothing
+        MODULEM.sprintres()
+        Dim text As String = File.ReadAllText("PRINTER.TXT")
+        Assert.Contains("ACTIVE CONFIGURATION: " & MODULEM.nam, text)
+        Assert.Contains("SIMULATION TIME USED (sec): 20.00  REAL TIME USED (sec): " & f.realTimeUsed.Text, text)
+        Assert.Contains("ONLINE", text)
+    End Sub
+
+    <Fact>
+    Public Sub MultipleRunPrintsEachModel()
+        Dim folder As String = UseFolder("run/two.sim", "run/one.sim")
+        Dim main As mdistart = StartProgram()
+        MODULEM.nam = folder & "\two.sim"
+        Simulator.readsim()
+        MODULEM.CHGSW = 0
+        Dim f As Srunfrm2 = RunWindow()
+
+        Answer(Of smultiru)(Sub(m)
+                                m.mcnames(0).Text = folder & "\two.sim"
+                                m.mcnames(1).Text = folder & "\one.sim"
+                                m.mcnames(2).Text = folder & "\two.sim"
+                                m.Command1.PerformClick()
+                            End Sub)
+        Answer(Of printquest)(Sub(p)
+                                  p.proption(3).Checked = True
+                                  p.Command1.PerformClick()
+                              End Sub)
+        ' A batch that runs to its end closes with a message box: the third run is stopped as
+        ' it ends, so the first two are printed.
+        WithStopAt(f.simulationTime, "20.00", 2, Sub() main.mnmrun.PerformClick())
+        Assert.Equal(0, steps.Count)
+
+        Dim text As String = File.ReadAllText("SIM.PRT")
+        Assert.Contains(" ACTIVE CONFIGURATION: " & folder & "\two.sim", text)
+        Assert.Contains(" SIMULATION TIME USED (sec): 20.00", text)
+        Assert.Contains(" ACTIVE CONFIGURATION: " & folder & "\one.sim", text)
+        Assert.Contains(" SIMULATION TIME USED (sec): 10.00", text)
+        Assert.Contains("01 TSO", text)
+        Dim num As String = File.ReadAllText("SIM.NUM")
+        Assert.Contains("""TWO WORKLOADS", num)
+        Assert.Contains("""ONE WORKLOAD", num)
+    End Sub
+
+    <Fact>
+    Public Sub CalibrationRunRescalesPathLengths()
+        Dim folder As String = UseFolder("run/two.sim")
+        Dim main As mdistart = StartProgram()
+        MODULEM.nam = folder & "\two.sim"
+        Simulator.readsim()
+        MODULEM.CHGSW = 0
+        Dim f As Srunfrm2 = RunWindow()
+
+        main.mnucalib.PerformClick()
+        Dim c As calibrat = Nothing
+        For Each o As Form In Application.OpenForms
+            If TypeOf o Is calibrat Then c = DirectCast(o, calibrat)
+        Next
+        Assert.Equal("20.00", c.ctarg(0).Text)
+        c.numint.Text = "5"
+        ' The first check finds ONLINE at about 8 % against its target of 20 %: its path length is
+        ' scaled by 20 / 8 and the next pass starts. Stop ends that pass at its first report.
+        WithStopAt(f.noCalibration, " 1", 1, Sub() c.Command2.PerformClick())
+        Assert.True(f.Label7.Visible And f.noCalibration.Visible And f.maxPctMiss.Visible)
+        Assert.Equal(0, MODULEM.calibsw(1))
+        Assert.InRange(MODULEM.FPATH(1), 2.0, 3.0)
+        Assert.Equal(Strings.Format(MODULEM.FPATH(1), "#####.000000"), MODULEM.screen2s_Form.plnth(0).Text)
+    End Sub
+
+End Class

@@ -1,0 +1,22 @@
+' Job 1: the program's start creates the nine screens and fills them from default.sim.
+Public Class StartTests
+
+    <Fact>
+    Public Sub StartFillsTheNineScreensFromDefaultSim()
+        StartProgram()
+        Assert.EndsWith("default.sim", MODULEM.nam)
+        Assert.Equal(0, MODULEM.errsw)
+        Dim screens As Form() = {MODULEM.screen1s_Form, MODULEM.screen2s_Form, MODULEM.screen3s_Form,
+            MODULEM.zconfig_Form, MODULEM.zworkl_Form, MODULEM.zlparscr_Form,
+            MODULEM.iconfig_Form, MODULEM.iworkl_Form, MODULEM.ilparscr_Form}
+        For Each screen As Form In screens
+            Assert.True(screen.Visible, screen.Name)
+            Assert.Contains("default.sim", screen.Text)
+        Next
+        Assert.Equal("2094-701", Trim(MODULEM.screen1s_Form.cpudescr.Text))
+        Assert.Equal("400", Trim(MODULEM.screen1s_Form.TOTIME.Text))
+        Assert.Equal("High", Trim(MODULEM.screen2s_Form.wklname(0).Text))
+        Assert.Equal("2084-301", Trim(MODULEM.zconfig_Form.cpudescr.Text))
+    End Sub
+
+End Class
