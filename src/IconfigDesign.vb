@@ -238,24 +238,24 @@ Partial Friend Class iconfig
 		numcpus.ForeColor = System.Drawing.Color.Blue
 		If CInt(numcpus.Text) > 141 Then numcpus.Text = CStr(141)
 		If CInt(numcpus.Text) < 1 Then numcpus.Text = " 1"
-		' Becomes 1 only when at least one zNLCPU entry was actually lowered. The LPAR screen is
+		' Becomes 1 only when at least one iNLCPU entry was actually lowered. The LPAR screen is
 		' then refilled only when its data changed.
 		Dim setlp As Short = 0
-		' Example: the count drops to 4 with zNLCPU(2) = 6. zNLCPU(2) becomes 4 and setlp becomes
+		' Example: the count drops to 4 with iNLCPU(2) = 6. iNLCPU(2) becomes 4 and setlp becomes
 		' 1. An entry of 3 is left unchanged.
-		For k As Short = 1 To zmlpars
-			If zNLCPU(k) > CInt(numcpus.Text) Then
-				zNLCPU(k) = CInt(numcpus.Text)
+		For k As Short = 1 To imlpars
+			If iNLCPU(k) > CInt(numcpus.Text) Then
+				iNLCPU(k) = CInt(numcpus.Text)
 				setlp = 1
 			End If
 		Next k
 		If setlp = 1 Then
-			' Refills the LPAR screen with sfillzlp(1) when LPNUM(0) shows 1 or fewer than 16
-			' LPARs exist, and with sfillzlp(16) otherwise.
-			If CInt(zlparscr_Form.LPNUM(0).Text) = 1 Or zmlpars < 16 Then
-				zlparscr_Form.sfillzlp(1)
+			' Refills the LPAR screen with sfillilp(1) when LPNUM(0) shows 1 or fewer than 16
+			' LPARs exist, and with sfillilp(16) otherwise.
+			If CInt(ilparscr_Form.LPNUM(0).Text) = 1 Or imlpars < 16 Then
+				ilparscr_Form.sfillilp(1)
 			Else
-				zlparscr_Form.sfillzlp(16)
+				ilparscr_Form.sfillilp(16)
 			End If
 		End If
 		setlp = 0

@@ -180,6 +180,8 @@ NOKILL1:
             MsgBox("Processing Completed, Press OK to Continue.", MsgBoxStyle.OkOnly, "End Of Processing")
         End If
 MULTIRUNDONE:
+        ' A stopped batch closes the print files too, so what was printed so far is written out.
+        FileClose()
         If mrunsw > 1 Then
             srunfrm2_Form.Show()
             flagRunSimFormShown = 1

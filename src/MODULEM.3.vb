@@ -103,8 +103,11 @@ Partial Module MODULEM
         srunfrm2_Form.grid.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         srunfrm2_Form.grid.ColumnHeadersDefaultCellStyle.Font = cs1
         ' While calibrating, rows default to red, and uncalibrated workloads are marked for blue.
+        ' The run window is reused, so other runs set the plain colour back.
         If cswi <> 0 Then
             srunfrm2_Form.grid.DefaultCellStyle.ForeColor = Color.Red
+        Else
+            srunfrm2_Form.grid.DefaultCellStyle.ForeColor = SystemColors.ControlText
         End If
         cs2 = New DataGridViewCellStyle
         cs2.ForeColor = Color.Blue

@@ -454,7 +454,8 @@ Partial Module MODULEM
         iFLPAROH = CDbl(ilparscr_Form.lpohper.Text)
 
         For ii = 1 To 20
-            Double.TryParse(iworkl_Form.plnth(ii - 1).Text, ifpath(ii))
+            If iworkl_Form.wklnum(ii - 1).Visible = False Then Exit For
+            Double.TryParse(iworkl_Form.plnth(ii - 1).Text, ifpath(CInt(iworkl_Form.wklnum(ii - 1).Text)))
         Next ii
 
         sgetilpscr()

@@ -151,7 +151,7 @@ Partial Friend Class screen3s
 	Private Sub screen3s_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 		Dim Cancel As Boolean = eventArgs.Cancel
 		Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
-		End
+		If UnloadMode <> System.Windows.Forms.CloseReason.MdiFormClosing Then End
 		eventArgs.Cancel = True
 	End Sub
 	Private Sub LCPUNUM_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles LCPUNUM.TextChanged

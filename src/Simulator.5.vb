@@ -542,15 +542,15 @@ readsimexit:
         End If
         If lpselected > 0 Then
             k = lpselected
-            If k > 14 Then k = k - 15
-            screen3s_Form.lpnm(lpselected).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-            screen3s_Form.lpnm(lpselected).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
-            screen3s_Form.LCPUNUM(lpselected).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-            screen3s_Form.LCPUNUM(lpselected).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
-            screen3s_Form.lpwt(lpselected).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-            screen3s_Form.lpwt(lpselected).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
-            screen3s_Form.LPMIPS(lpselected).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-            screen3s_Form.LPMIPS(lpselected).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
+            k = k Mod 15
+            screen3s_Form.lpnm(k).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            screen3s_Form.lpnm(k).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
+            screen3s_Form.LCPUNUM(k).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            screen3s_Form.LCPUNUM(k).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
+            screen3s_Form.lpwt(k).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            screen3s_Form.lpwt(k).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
+            screen3s_Form.LPMIPS(k).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            screen3s_Form.LPMIPS(k).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
         End If
         ' The rewrite paths can reach this point with the output file still open, so it is closed
         ' again here.

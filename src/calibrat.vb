@@ -28,6 +28,8 @@ Partial Friend Class calibrat
         minrun = 0
         ccan = 0
         cswi = 1
+        ' One model, printed from the run window, whatever run came before.
+        mrunsw = 0
 
         ' CDbl throws on empty or non-numeric text, so numint must hold a number before the save
         ' runs.

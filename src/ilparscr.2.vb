@@ -151,7 +151,7 @@ Partial Friend Class ilparscr
 		Dim x As Integer
 		Dim y As Integer
 		'Initialize the screen
-		lpohper.Text = VB6.Format(FLPAROH, "##0")
+		lpohper.Text = VB6.Format(iFLPAROH, "##0")
 		' With a count of zero, the global count is forced to 1, so the screen always shows at
 		' least one row.
 		If imlpars = 0 Then imlpars = 1
@@ -246,11 +246,11 @@ Partial Friend Class ilparscr
 	
     'UPGRADE_ISSUE: Event parameter UnLoadMode was not upgraded. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="FBCEF6E5-AAB4-475C-97B9-5FCF1F261F46"'
     Private Sub ilparscr_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-		' The End statement stops the whole program as soon as this form starts to close, so the
-		' lines after it never run and closing this screen always exits the application.
+		' Closing this screen ends the whole program with End. When the main window closes, its own
+		' FormClosing asks to save and ends the program, so this screen only holds the close.
 		Dim Cancel As Boolean = eventArgs.Cancel
 		Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
-		End
+		If UnloadMode <> System.Windows.Forms.CloseReason.MdiFormClosing Then End
 		eventArgs.Cancel = True
 	End Sub
 	

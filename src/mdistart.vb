@@ -428,7 +428,7 @@ L_8012:
 
         ' Only screen1s and screen2s are tested by name; every other active child takes the LPAR
         ' branch.
-        Formname = Form.ActiveForm.ActiveMdiChild.Name
+        Formname = Me.ActiveMdiChild.Name
 
         If Formname = "screen1s" Then
             MsgBox("Edit Function only Valid for Workload and LPAR Screens", , "Invalid Function")
@@ -495,7 +495,7 @@ L_8012:
         Dim zz As Integer
         Dim repfrstpnt As Integer
 
-        Formname = Form.ActiveForm.ActiveMdiChild.Name
+        Formname = Me.ActiveMdiChild.Name
 
         If Formname = "screen1s" Then
             MsgBox("Edit Function only Valid for Workload and LPAR Screens", , "Invalid Function")
@@ -562,6 +562,7 @@ L_8012:
             MODULEM.screen1s_Form.numwkl.Text = VB6.Format(MODULEM.nas, "#0")
             repfrstpnt = CInt(MODULEM.screen2s_Form.wklnum(0).Text)
             MODULEM.sfillzwrk((repfrstpnt))
+            MODULEM.sfilliwrk(repfrstpnt)
 
             MODULEM.CHGSW = 1
             Exit Sub
@@ -673,7 +674,7 @@ L_8012:
 
         Dim repfrstpnt As Integer
 
-        Formname = Form.ActiveForm.ActiveMdiChild.Name
+        Formname = Me.ActiveMdiChild.Name
 
         If Formname = "screen1s" Then
             MsgBox("Edit Function only Valid for Workload and LPAR Screens", , "Invalid Function")
@@ -1027,9 +1028,9 @@ L_8012:
         End If
 
         MODULEM.dirpath = openFileDialog1.FileName
-        ' dirpath keeps the folder without its trailing backslash. In "C:\MODELS\A.SIM" the last
+        ' dirpath keeps the folder without its trailing separator. In "C:\MODELS\A.SIM" the last
         ' "\" is at index 9, and Left takes 9 characters, giving "C:\MODELS".
-        i = MODULEM.dirpath.LastIndexOf("\")
+        i = MODULEM.dirpath.LastIndexOf(System.IO.Path.DirectorySeparatorChar)
         MODULEM.dirpath = Strings.Left(MODULEM.dirpath, i)
         MODULEM.dirsw = 1 'set to save default directory path
 

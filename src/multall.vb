@@ -81,10 +81,11 @@ Partial Friend Class multall
 				Me.Hide()
 				GoTo EventExitSub
 			End If
-			For ixx = 1 To nas
-				' Enter edits the screen2s fields directly. A "B" or "b" row scales its terminal
-				' count and any other row its arrival rate, e.g. 1.5 times 2.00 gives "3.00". The
-				' model arrays, interval and workload count are left alone.
+			For ixx = 1 To Math.Min(nas, 20)
+				' Enter edits the screen2s fields directly, the 20 rows of the page shown. A "B" or
+				' "b" row scales its terminal count and any other row its arrival rate, e.g. 1.5
+				' times 2.00 gives "3.00". The model arrays, interval and workload count are left
+				' alone.
 				If screen2s_Form.type(ixx - 1).Text = "B" Or screen2s_Form.type(ixx - 1).Text = "b" Then
 					screen2s_Form.numterm(ixx - 1).Text = VB6.Format(multvalue * CDbl(screen2s_Form.numterm(ixx - 1).Text), "##0.00")
 				Else

@@ -105,6 +105,9 @@ Friend Class multplier
 		If multvalue <= 0 Then
 			Me.Hide()
 		Else
+			' arrivptr becomes the workload shown on that row less one, so the page from 21 scales
+			' workload 21 up.
+			arrivptr = CInt(screen2s_Form.wklnum(arrivptr).Text) - 1
 			sgetscreen2()
 			sgetzworkl() 'Get Workload Data from Z Arrays
 			sgetiworkl() 'Get Workload Data from I Arrays
@@ -112,8 +115,7 @@ Friend Class multplier
 			' be reported below.
 			oldInter = FINTER
 			nasx = nas
-			' The workload arrays are 1-based, so arrivptr + 1 here matches index arrivptr on the
-			' screen controls.
+			' The workload arrays are 1-based, so arrivptr + 1 is the workload on the row.
 			If MS(arrivptr + 1) = "B" Or MS(arrivptr + 1) = "b" Then
 				fterms(arrivptr + 1) = multvalue * fterms(arrivptr + 1)
 				' Keep ftermx equal to the scaled fterms.

@@ -265,12 +265,13 @@ Friend Class screen1s
 	End Sub
 	
 	''' <summary>
-	''' Closing this screen ends the whole application: End stops the process at once.
+	''' Closing this screen ends the whole application: End stops the process at once. When the main
+	''' window closes, its own FormClosing asks to save and ends the program.
 	''' </summary>
 	Private Sub screen1s_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 		Dim Cancel As Boolean = eventArgs.Cancel
 		Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
-		End
+		If UnloadMode <> System.Windows.Forms.CloseReason.MdiFormClosing Then End
 		eventArgs.Cancel = True
 	End Sub
 	

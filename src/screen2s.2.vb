@@ -376,7 +376,7 @@ Partial Friend Class screen2s
 	Private Sub screen2s_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 		Dim Cancel As Boolean = eventArgs.Cancel
 		Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
-		End
+		If UnloadMode <> System.Windows.Forms.CloseReason.MdiFormClosing Then End
 		Cancel = True
 		eventArgs.Cancel = Cancel
 	End Sub

@@ -129,7 +129,7 @@ Partial Friend Class zworkl
     Private Sub zworkl_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim Cancel As Boolean = eventArgs.Cancel
         Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
-        End
+        If UnloadMode <> System.Windows.Forms.CloseReason.MdiFormClosing Then End
         eventArgs.Cancel = True
     End Sub
     Private Sub Next_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Next_Renamed.Click

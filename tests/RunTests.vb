@@ -19,7 +19,9 @@ Public Class RunTests
         If steps.Count = 0 Then Return
         For Each f As Form In Application.OpenForms
             If f.Visible AndAlso f.Modal AndAlso f.GetType() Is steps.Peek().Item1 Then
-                steps.Dequeue().Item2.Invoke(f)
+                ' Acts outside this Tick, so the timer goes on ticking in the dialogs it opens.
+                Dim act As Action(Of Form) = steps.Dequeue().Item2
+                f.BeginInvoke(Sub() act(f))
                 Return
             End If
         Next
@@ -52,8 +54,8 @@ Public Class RunTests
 
     ' Run > Single Run on the two-workload model (20 s at 0.01 s, reports every 5 s).
     Private Shared Function SingleRun() As Srunfrm2
-        Dim folder As String = UseFolder("run/two.sim")
         Dim main As mdistart = StartProgram()
+        Dim folder As String = UseFolder("run/two.sim")
         MODULEM.nam = folder & "\two.sim"
         Simulator.readsim()
         Dim f As Srunfrm2 = RunWindow()
@@ -117,8 +119,8 @@ Public Class RunTests
 
     <Fact>
     Public Sub MultipleRunPrintsEachModel()
-        Dim folder As String = UseFolder("run/two.sim", "run/one.sim")
         Dim main As mdistart = StartProgram()
+        Dim folder As String = UseFolder("run/two.sim", "run/one.sim")
         MODULEM.nam = folder & "\two.sim"
         Simulator.readsim()
         MODULEM.CHGSW = 0
@@ -152,12 +154,13 @@ Public Class RunTests
 
     <Fact>
     Public Sub CalibrationRunRescalesPathLengths()
-        Dim folder As String = UseFolder("run/two.sim")
         Dim main As mdistart = StartProgram()
+        Dim folder As String = UseFolder("run/two.sim")
         MODULEM.nam = folder & "\two.sim"
         Simulator.readsim()
         MODULEM.CHGSW = 0
         Dim f As Srunfrm2 = RunWindow()
+        MODULEM.mrunsw = 1 ' as a Multiple Run leaves it
 
         main.mnucalib.PerformClick()
         Dim c As calibrat = Nothing
@@ -170,9 +173,17 @@ Public Class RunTests
         ' scaled by 20 / 8 and the next pass starts. Stop ends that pass at its first report.
         WithStopAt(f.noCalibration, " 1", 1, Sub() c.Command2.PerformClick())
         Assert.True(f.Label7.Visible And f.noCalibration.Visible And f.maxPctMiss.Visible)
+        ' A calibration run prints from the run window (printquest prints only when mrunsw is 0).
+        Assert.Equal(0, MODULEM.mrunsw)
+        Assert.True(f.PrintButton.Enabled)
         Assert.Equal(0, MODULEM.calibsw(1))
         Assert.InRange(MODULEM.FPATH(1), 2.0, 3.0)
         Assert.Equal(Strings.Format(MODULEM.FPATH(1), "#####.000000"), MODULEM.screen2s_Form.plnth(0).Text)
+
+        ' The window is reused: a single run after it shows its rows in the plain colour again.
+        Assert.Equal(System.Drawing.Color.Red, f.grid.DefaultCellStyle.ForeColor)
+        WithStopAt(f.simulationTime, "20.00", 1, Sub() main.mnsrun.PerformClick())
+        Assert.NotEqual(System.Drawing.Color.Red, f.grid.DefaultCellStyle.ForeColor)
     End Sub
 
 End Class

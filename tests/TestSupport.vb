@@ -1,6 +1,16 @@
 ' Shared set-up for the tests: the program keeps its model in modules and opens files by
 ' relative name, so tests run one at a time, each in a fresh folder of its own.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: TestCollectionOrderer("RENVOVO.Tests.StartTestsFirst", "RENVOVO.Tests")>
+
+' The program starts once a test process, so the start's own test runs before the others.
+Public Class StartTestsFirst
+    Implements ITestCollectionOrderer
+
+    Public Function OrderTestCollections(ByVal testCollections As IEnumerable(Of ITestCollection)) As IEnumerable(Of ITestCollection) Implements ITestCollectionOrderer.OrderTestCollections
+        Return testCollections.OrderBy(Function(c) If(c.DisplayName.EndsWith(".StartTests"), 0, 1))
+    End Function
+End Class
 
 Friend Module TestSupport
 

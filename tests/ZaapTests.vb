@@ -4,8 +4,9 @@ Public Class ZaapTests
 
     <Fact>
     Public Sub ZaapScreensShowTheModelAndSaveAnEditedPathLength()
+        Dim folder As String = UseFolder("zaap/ZAAP22.SIM")
         Dim main As mdistart = StartProgram()
-        MODULEM.nam = Path.Combine(UseFolder("zaap/ZAAP22.SIM"), "ZAAP22.SIM")
+        MODULEM.nam = Path.Combine(folder, "ZAAP22.SIM")
         Simulator.readsim()
         Assert.Equal(0, MODULEM.errsw)
 

@@ -1,0 +1,262 @@
+' Model files and the nine screens: open (and the recent-file entries), save, screen edits, Edit >
+' Copy/Cut/Insert on a workload row, View > Expanded Tab. MODEL3.SIM is a Version 03 model with 3
+' workloads and 2 LPARs; OLD02.SIM is the same model written as Version 02.
+Public Class ModelTests
+
+    ' Starts the program and opens MODEL3.SIM from a fresh folder as File > Open does.
+    Private Function OpenModel3(ByVal main As mdistart) As String
+        Dim folder As String = UseFolder("model/MODEL3.SIM", "model/OLD02.SIM")
+        MODULEM.opfswi = 0
+        MODULEM.nam = Path.Combine(folder, "MODEL3.SIM")
+        Simulator.readsim()
+        Assert.Equal(0, MODULEM.errsw)
+        Return folder
+    End Function
+
+    ' File > Save as far as a test can take it: saveit reads the screens into the model and
+    ' writeout writes the model to file number 1, which only the program's own code can open
+    ' (Visual Basic keeps file numbers per assembly) and saveit closes with a message box.
+    Private Sub SaveModel()
+        MODULEM.chkchg()
+        MODULEM.sgetscreens()
+        Assert.Equal(0, MODULEM.errsw)
+    End Sub
+
+    <Fact>
+    Public Sub OpenFillsTheScreensRewritesAnOlderVersionAndReopensFromTheRecentList()
+        Dim main As mdistart = StartProgram()
+        Dim folder As String = OpenModel3(main)
+        Assert.Equal("MODEL THREE", MODULEM.screen1s_Form.TITLE.Text)
+        Assert.Equal("3", MODULEM.screen1s_Form.numwkl.Text)
+        Assert.Equal("BATCHA", MODULEM.screen2s_Form.wklname(1).Text)
+        Assert.Equal("3.00", MODULEM.screen2s_Form.numterm(1).Text)
+        Assert.Equal("TEST", MODULEM.screen3s_Form.lpnm(1).Text)
+        Assert.Equal("ITEST", MODULEM.ilparscr_Form.lpnm(1).Text)
+        Assert.EndsWith("MODEL3.SIM", MODULEM.iworkl_Form.Text)
+
+        MODULEM.nam = Path.Combine(folder, "OLD02.SIM")
+        Simulator.readsim()
+        Assert.Equal(0, MODULEM.errsw)
+        Assert.Equal("OLD MODEL", MODULEM.screen1s_Form.TITLE.Text)
+        Dim lines As String() = File.ReadAllLines(MODULEM.nam)
+        Assert.Equal("Version 03", lines(0))
+        Assert.Equal("""N"",0", lines(lines.Length - 1))
+        Assert.Equal(MODULEM.nam, main.mnfname(0).Text)
+
+        ' File > recent 2 is MODEL3.SIM.
+        main.mnfname(1).PerformClick()
+        Assert.Equal(0, MODULEM.errsw)
+        Assert.Equal("MODEL THREE", MODULEM.screen1s_Form.TITLE.Text)
+        Assert.True(main.mnfname(1).Checked)
+        Assert.EndsWith("MODEL3.SIM", MODULEM.screen3s_Form.Text)
+        MODULEM.opfswi = 0
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesTheEditedScreenValues()
+        Dim main As mdistart = StartProgram()
+        OpenModel3(main)
+        MODULEM.screen2s_Form.plnth(1).Text = "4.5"
+        MODULEM.screen3s_Form.lpnm(1).Text = "TESTB"
+        MODULEM.screen1s_Form.numwkl.Text = "4"
+        SaveModel()
+        Assert.Equal(4.5, MODULEM.FPATH(2))
+        Assert.Equal("TESTB", MODULEM.lpname(2))
+        Assert.Equal(4, MODULEM.nas)
+        Assert.Equal("TSO", MODULEM.wkl(4))
+    End Sub
+
+    ' Answers the processor table CPUSelect, shown modally by a screen's Select button, by
+    ' choosing row 5.
+    Private WithEvents answerer As New Timer With {.Interval = 50}
+
+    Private Sub answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles answerer.Tick
+        For Each f As Form In Application.OpenForms
+            If f.Visible AndAlso TypeOf f Is CPUSelect Then
+                answerer.Stop()
+                Dim c As CPUSelect = DirectCast(f, CPUSelect)
+                c.BeginInvoke(Sub()
+                                  c.DataGridView1.ClearSelection()
+                                  c.DataGridView1.Rows(5).Selected = True
+                              End Sub)
+                Return
+            End If
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ScreenEditsSelectACpuReplicateAWorkloadAndMultiplyAllArrivalRates()
+        Dim main As mdistart = StartProgram()
+        OpenModel3(main)
+        answerer.Start()
+        MODULEM.screen1s_Form.sel.PerformClick()
+        Assert.Equal(MODULEM.CPUData_inst.processor("GCP", 5), MODULEM.screen1s_Form.cpudescr.Text)
+        Assert.Equal(CStr(MODULEM.CPUData_inst.engines("GCP", 5)), MODULEM.screen1s_Form.numcpus.Text)
+
+        MODULEM.screen2s_Form.rep(0).PerformClick()
+        Assert.Equal(4, MODULEM.nas)
+        Assert.Equal("ONLINE", MODULEM.screen2s_Form.wklname(1).Text)
+        Assert.Equal("4", MODULEM.screen1s_Form.numwkl.Text)
+
+        Dim f As New multall
+        f.Show()
+        f.multfactor.Text = "2"
+        f.OK1.PerformClick()
+        Assert.Equal(20.0, MODULEM.FARRIV(1))
+        Assert.Equal(6.0, MODULEM.ftermx(3))
+        Assert.Equal("10.00", MODULEM.screen2s_Form.arriv(3).Text)
+        Assert.Equal(1, MODULEM.CHGSW)
+        f.Close()
+        MODULEM.multvalue = 1
+    End Sub
+
+    <Fact>
+    Public Sub EditCopyCutInsertMoveAWorkloadRow()
+        Dim main As mdistart = StartProgram()
+        OpenModel3(main)
+        main.mnscr2.PerformClick()
+        Assert.Same(MODULEM.screen2s_Form, main.ActiveMdiChild)
+
+        ' Copy workload 1 and insert it after workload 3.
+        MODULEM.screen2s_Form.sel(0).PerformClick()
+        main.mncopy.PerformClick()
+        MODULEM.screen2s_Form.sel(2).PerformClick()
+        main.mninsert.PerformClick()
+        Assert.Equal(4, MODULEM.nas)
+        Assert.Equal("ONLINE", MODULEM.screen2s_Form.wklname(3).Text)
+
+        ' Cut workload 1: the rest move up, on the zIIP workload screen too.
+        MODULEM.CHGSW = 0
+        MODULEM.screen2s_Form.sel(0).PerformClick()
+        main.mncut.PerformClick()
+        Assert.Equal(3, MODULEM.nas)
+        Assert.Equal("BATCHA", MODULEM.screen2s_Form.wklname(0).Text)
+        Assert.Equal(0.125, CDbl(MODULEM.iworkl_Form.plnth(0).Text))
+        Assert.Equal(1, MODULEM.CHGSW)
+        SaveModel()
+        Assert.Equal(0.125, MODULEM.ifpath(1))
+        Assert.Equal(0.75, MODULEM.ifpath(3))
+        Assert.Equal(0.5, MODULEM.zfpath(3))
+    End Sub
+
+    <Fact>
+    Public Sub ExpandedTabPutsTheCaptionBoxesInTheTabOrderAndTakesThemOut()
+        Dim main As mdistart = StartProgram()
+        ' View > Expanded Tab without its message box, as mntab_Click turns it on and off.
+        main.mntab.Checked = True
+        MODULEM.tabswi = 1
+        MODULEM.tabon()
+        Assert.True(MODULEM.screen1s_Form.label1(1).TabStop)
+        Assert.True(MODULEM.screen3s_Form.LPNUM(14).TabStop)
+        Assert.True(MODULEM.iworkl_Form.wklnum(0).TabStop)
+        Assert.True(MODULEM.ilparscr_Form.label1(6).TabStop)
+        main.mntab.Checked = False
+        MODULEM.tabswi = 0
+        MODULEM.taboff()
+        Assert.False(MODULEM.screen1s_Form.label1(1).TabStop)
+        Assert.False(MODULEM.screen3s_Form.LPNUM(14).TabStop)
+        Assert.False(MODULEM.iworkl_Form.wklnum(0).TabStop)
+        Assert.False(MODULEM.ilparscr_Form.label1(6).TabStop)
+    End Sub
+
+    ' The zIIP LPAR screen shows and saves the zIIP LPAR overhead, not the general one.
+    <Fact>
+    Public Sub ZiipLparOverheadShowsAndSavesItsOwnValue()
+        Dim main As mdistart = StartProgram()
+        OpenModel3(main)
+        Assert.Equal("3", MODULEM.ilparscr_Form.lpohper.Text)
+        SaveModel()
+        Assert.Equal(3.0, MODULEM.iFLPAROH)
+        Assert.Equal(5.0, MODULEM.FLPAROH)
+    End Sub
+
+    ' Opening a model while an LPAR on the second page (16 or higher) is selected.
+    <Fact>
+    Public Sub OpenWithLpar17Selected()
+        Dim main As mdistart = StartProgram()
+        OpenModel3(main)
+        MODULEM.screen1s_Form.numlpars.Text = "17"
+        MODULEM.chkchg()
+        MODULEM.screen3s_Form.Next_Renamed.PerformClick()
+        Assert.Equal("16", MODULEM.screen3s_Form.LPNUM(0).Text)
+        MODULEM.screen3s_Form.lpsel(1).PerformClick()
+        Assert.Equal(16, MODULEM.lpselected)
+        Simulator.readsim()
+        Assert.Equal(-1, MODULEM.lpselected)
+        Assert.Equal(2, MODULEM.mlpars)
+        Assert.Equal("1", MODULEM.screen3s_Form.LPNUM(0).Text)
+    End Sub
+
+    ' Leaving the zIIP number of CPUs caps the zIIP LPARs' logical CPUs, not the zAAP ones.
+    <Fact>
+    Public Sub ZiipNumberOfCpusCapsTheZiipLpars()
+        Dim main As mdistart = StartProgram()
+        OpenModel3(main)
+        Dim ic As iconfig = MODULEM.iconfig_Form
+        ic.ActiveControl = ic.numcpus
+        ic.numcpus.Text = "1"
+        ic.ActiveControl = ic.CPUSPEED
+        Assert.Equal(2.0, MODULEM.zNLCPU(1))
+        Assert.Equal("2.00", MODULEM.zlparscr_Form.LCPUNUM(0).Text)
+        Assert.Equal(1.0, MODULEM.iNLCPU(1))
+        Assert.Equal("1.00", MODULEM.ilparscr_Form.LCPUNUM(0).Text)
+    End Sub
+
+    ' Saving while the workload screens show the page from workload 21 keeps the zIIP path
+    ' lengths of workloads 1 to 20.
+    <Fact>
+    Public Sub SaveFromTheSecondWorkloadPageKeepsTheZiipPathLengths()
+        Dim main As mdistart = StartProgram()
+        OpenModel3(main)
+        MODULEM.screen1s_Form.numwkl.Text = "22"
+        MODULEM.chkchg()
+        MODULEM.screen2s_Form.Next_Renamed.PerformClick()
+        Assert.Equal("21", MODULEM.iworkl_Form.wklnum(0).Text)
+        SaveModel()
+        Assert.Equal(22, MODULEM.nas)
+        Assert.Equal(0.75, MODULEM.ifpath(1))
+        Assert.Equal(0.125, MODULEM.ifpath(2))
+    End Sub
+
+    ' The workload multiplier on the page from workload 21 scales the workload on that row.
+    <Fact>
+    Public Sub WorkloadMultiplierOnTheSecondPageScalesWorkload21()
+        Dim main As mdistart = StartProgram()
+        OpenModel3(main)
+        MODULEM.screen1s_Form.numwkl.Text = "22"
+        MODULEM.chkchg()
+        MODULEM.screen2s_Form.Next_Renamed.PerformClick()
+        MODULEM.screen2s_Form.mult(0).PerformClick()
+        Dim f As multplier = Nothing
+        For Each o As Form In Application.OpenForms
+            If o.Visible AndAlso TypeOf o Is multplier Then f = DirectCast(o, multplier)
+        Next
+        f.multfactor.Text = "2"
+        f.OK1.PerformClick()
+        Assert.Equal(10.0, MODULEM.FARRIV(21))
+        Assert.Equal(10.0, MODULEM.FARRIV(1))
+        Assert.Equal("10.00", MODULEM.screen2s_Form.arriv(0).Text)
+        f.Close()
+        MODULEM.multvalue = 1
+    End Sub
+
+    ' Enter in the multiply-all factor box with more workloads than the page shows.
+    <Fact>
+    Public Sub MultiplyAllWithEnterOn22Workloads()
+        Dim main As mdistart = StartProgram()
+        OpenModel3(main)
+        MODULEM.screen1s_Form.numwkl.Text = "22"
+        MODULEM.chkchg()
+        Dim f As New multall
+        f.Show()
+        f.multfactor.Text = "2"
+        ' The box's KeyPress handler, as an Enter key press raises it.
+        f.GetType().GetMethod("multfactor_KeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.multfactor, New KeyPressEventArgs(Chr(13))})
+        Assert.Equal("20.00", MODULEM.screen2s_Form.arriv(0).Text)
+        Assert.Equal("10.00", MODULEM.screen2s_Form.arriv(19).Text)
+        Assert.False(f.Visible)
+        f.Close()
+        MODULEM.multvalue = 1
+    End Sub
+
+End Class
