@@ -209,10 +209,12 @@ Partial Friend Class ngrowth
 				lpgrowth(j, k) = grwork(j, k)
 			Next k
 		Next j
-		Me.Hide()
+		' Closing ends ShowDialog without disposing the form; on Mono, ending it with Hide would
+		' leave the other windows disabled.
+		Me.Close()
 	End Sub
 
 	Private Sub cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cancel.Click
-		Me.Hide()
+		Me.Close()
 	End Sub
 End Class

@@ -37,6 +37,7 @@ L0:
                 Printer.FontSize = 10
                 Me.Cursor = Cursors.WaitCursor
                 PRINTWKLD()
+                MsgBox("Workload Analysis Table Printed Successfully", , "PRINT")
                 Me.Cursor = Cursors.Default
             Case 1
                 If fntext.Text = "" Then
@@ -416,7 +417,7 @@ L0:
 
         Dim jj As Integer
         ' Cells 1 and 2 are trimmed through late binding, so they must hold strings.
-        For jj = 2 To WKLDSEL_Form.dgvWklds.Rows.Count - 8
+        For jj = 1 To WKLDSEL_Form.dgvWklds.Rows.Count - 8
             clmhdg = " " & leftJustify(WKLDSEL_Form.dgvWklds.Rows(jj).Cells(1).Value.trim, 12) & _
                       leftJustify(WKLDSEL_Form.dgvWklds.Rows(jj).Cells(2).Value.trim, 12) & _
                     rightJustify(VB6.Format(VB6.Format(Val(WKLDSEL_Form.dgvWklds.Rows(jj).Cells(3).Value), "####"), "@@@@"), 10) & _
@@ -442,7 +443,6 @@ L0:
         ' Nothing reaches the printer until EndDoc.
         Printer.EndDoc()
 
-        MsgBox("Workload Analysis Table Printed Successfully", , "PRINT")
         Exit Sub
 
 L1:

@@ -394,8 +394,7 @@ Friend Class zaapopt
             build2_Form.zaaptext.Enabled = False
             build2_Form.zaaptext.Text = ""
         End If
-        ' The form is hidden, not closed, so its controls keep their values for the next Show.
-        Me.Hide()
+        Me.Close()
         build2_Form.Show()
     End Sub
     Private Sub Option1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option1.CheckedChanged

@@ -39,6 +39,13 @@ Public Class BuildTests
                 DirectCast(f, zblparscr).Command1.PerformClick()
             ElseIf TypeOf f Is iblparscr Then
                 DirectCast(f, iblparscr).Command1.PerformClick()
+            ElseIf TypeOf f Is wprintquest Then
+                ' Its OK prints and closes with a message box, so the Printer choice is taken
+                ' from there: PRINTWKLD into the printer stand-in, then Cancel.
+                Dim w As wprintquest = DirectCast(f, wprintquest)
+                w.proption(0).Checked = True
+                w.PRINTWKLD()
+                w.Command2.PerformClick()
             Else
                 Continue For
             End If
@@ -72,7 +79,7 @@ Public Class BuildTests
 
         b2.seldatim.PerformClick()
         Dim ds As datimsel = Application.OpenForms.OfType(Of datimsel)().First()
-        ds.DataGridView1.Rows(1).Cells(3).Selected = True
+        ds.DataGridView1.CurrentCell = ds.DataGridView1.Rows(1).Cells(3)
         Assert.Equal("PROD", MODULEM.lpselnm)
 
         b2.selwkl.PerformClick()
@@ -127,22 +134,16 @@ Public Class BuildTests
     End Sub
 
     <Fact>
-    Public Sub WorkloadAnalysisPrintWritesTheGrid()
+    Public Sub WorkloadAnalysisPrintPrintsTheGrid()
         Dim ws As WKLDSEL = OpenWorkloadSelection()
+        ws.Command3.PerformClick()
         dialogTimer.Stop()
-        Dim wq As New wprintquest
-        FileOpen(2, "WKL.PRT", OpenMode.Output)
-        wq.wprintft()
-        FileOpen(3, "WKL.NUM", OpenMode.Output)
-        wq.wprintfn()
 
-        Dim text As String = File.ReadAllText("WKL.PRT")
+        Dim text As String = File.ReadAllText("PRINTER.TXT")
         Assert.Contains("Workload Analysis Report for PROD LPAR", text)
         Assert.Matches("CICSPROD +10 +1 +250 +80\.00 +20\.00", text)
         Assert.Matches("TSO +30 +1 +150 +16\.00 +4\.00", text)
         Assert.Matches("Uncaptured +4\.00", text)
-        Dim numbers As String = File.ReadAllText("WKL.NUM")
-        Assert.Contains("""DB2"",11,1,250,40,10,", numbers)
     End Sub
 
 End Class

@@ -23,20 +23,21 @@ Public Class HelpTests
         UseFolder()
         StartProgram()
         Dim dialog As fieldhlp = Global.RENVOVO.My.MyProject.Forms.fieldhlp
-        Dim seen As New List(Of String())
-        ' ShowDialog blocks: the test reads the list once the dialog is up, then closes it.
-        Dim onShown As EventHandler = Sub(s, e)
-                                          seen.Add(dialog.helpbox.Items.Cast(Of String)().ToArray())
-                                          dialog.Close()
-                                      End Sub
-        AddHandler dialog.Shown, onShown
-        Dim field As TextBox = MODULEM.screen1s_Form.cpudescr
+        Dim seen As String() = Nothing
+        ' ShowDialog blocks: a timer reads the list once the dialog is up, then closes it.
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub(s, e)
+                                    If Not dialog.Visible Then Exit Sub
+                                    closer.Stop()
+                                    seen = dialog.helpbox.Items.Cast(Of String)().ToArray()
+                                    dialog.Close()
+                                End Sub
+        closer.Start()
         Dim keyDown = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        keyDown.Invoke(field, {New KeyEventArgs(Keys.F1)})
-        keyDown.Invoke(field, {New KeyEventArgs(Keys.F1)})
-        RemoveHandler dialog.Shown, onShown
-        Assert.Equal(2, seen.Count)
-        Assert.Equal({"Field Name =>CPU DESCRIPTION", " ", "Description => Description of CPU being modeled"}, seen(1))
+        keyDown.Invoke(MODULEM.screen1s_Form.cpudescr, {New KeyEventArgs(Keys.F1)})
+        Assert.Equal({"Field Name =>CPU DESCRIPTION", " ", "Description => Description of CPU being modeled"}, seen)
+        ' The next F1 adds to an empty list.
+        Assert.Equal(0, dialog.helpbox.Items.Count)
     End Sub
 
 End Class

@@ -29,14 +29,11 @@ Public Class ZaapTests
         Assert.False(zw.plnth(2).Visible)
         zw.plnth(1).Text = "9.125"
 
-        ' File > Save without its closing message: read the screens, then write the model.
+        ' File > Save as far as a test can take it (see ModelTests): the screens are read into the
+        ' model that writeout writes.
+        MODULEM.zFLPAROH = 0 : MODULEM.zFLMIPS(2) = 0
+        MODULEM.chkchg()
         MODULEM.sgetscreens()
-        Assert.Equal(0, MODULEM.errsw)
-        FileOpen(1, MODULEM.nam, OpenMode.Output)
-        Simulator.writeout()
-
-        MODULEM.zfpath(1) = 0 : MODULEM.zfpath(22) = 0 : MODULEM.zFLPAROH = 0 : MODULEM.zFLMIPS(2) = 0
-        Simulator.readsim()
         Assert.Equal(0, MODULEM.errsw)
         Assert.Equal(0.25, MODULEM.zfpath(1))
         Assert.Equal(5.25, MODULEM.zfpath(21))
