@@ -101,6 +101,55 @@ Friend Class WKLDSEL
 			Exit Function
 		End If 
 	End Function
+
+    ''' <summary>
+    ''' Reads the .LPR file the extract writes beside a report (CPU.RPT gives CPU.LPR): three
+    ''' columns per partition, LCPs, weight and capping, in the order of the report's partition
+    ''' columns. Fills lpcps, lpwts and lpcaps from the line of the selected system, date and time
+    ''' and returns 1; returns 0 when there is no such file or line.
+    ''' </summary>
+    Private Function readlpr(ByVal rptfile As String, ByRef lpcps() As Double, ByRef lpwts() As Double, ByRef lpcaps() As String) As Integer
+        Dim bdstr As String
+        Dim wrkchr As String
+        Dim ilp As Integer
+
+        readlpr = 0
+        If Microsoft.VisualBasic.Right(rptfile, 4) <> ".RPT" Then Exit Function
+        On Error GoTo lprdone
+        FileOpen(2, Microsoft.VisualBasic.Left(rptfile, Len(rptfile) - 3) & "LPR", OpenMode.Input)
+        Do While Not EOF(2)
+            bdstr = LineInput(2)
+            numflds = 1
+            flds(1) = ""
+            For ilp = 1 To Len(bdstr)
+                wrkchr = Mid(bdstr, ilp, 1)
+                If Asc(wrkchr) = 34 Then Continue For
+                If wrkchr = "," Then
+                    numflds = numflds + 1
+                    flds(numflds) = ""
+                Else
+                    flds(numflds) = flds(numflds) & wrkchr
+                End If
+            Next ilp
+            If flds(1) = selsysid And flds(2) = seldate And flds(3) = seltime Then
+                ' A dedicated partition shows DED as its weight, which Val reads as 0.
+                For ilp = 1 To (numflds - 4) \ 3
+                    lpcps(ilp) = Val(flds(3 * ilp + 1))
+                    lpwts(ilp) = Val(flds(3 * ilp + 2))
+                    If Microsoft.VisualBasic.Left(flds(3 * ilp + 3), 1) = "Y" Then
+                        lpcaps(ilp) = "Y"
+                    Else
+                        lpcaps(ilp) = "N"
+                    End If
+                Next ilp
+                readlpr = 1
+                Exit Do
+            End If
+        Loop
+lprdone:
+        On Error GoTo 0
+        FileClose(2)
+    End Function
 #End Region
 
     ''' <summary>
@@ -109,7 +158,8 @@ Friend Class WKLDSEL
     ''' priority; rows of a priority with no marked workload make one "OTHER" workload per
     ''' priority. Busy figures are raised by the capture ratio, so the workloads add up to the
     ''' partition busy, and turned into MIPS on the processor chosen in build2. The selected
-    ''' partition becomes LPAR 1, followed by the other partitions of the reports.
+    ''' partition becomes LPAR 1, followed by the other partitions of the reports. The build LPAR
+    ''' screens then show the LPARs to be checked before they go on the model screens.
     ''' </summary>
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
         Dim iwkl As Integer
@@ -131,6 +181,10 @@ Friend Class WKLDSEL
         Dim iscale As Double
         Dim fcps As Double
         Dim ival As String
+        Dim lprsw As Integer
+        Dim lpcps(60) As Double
+        Dim lpwts(60) As Double
+        Dim lpcaps(60) As String
         Dim lparscrObj As lparscr
         Dim zblparscrObj As zblparscr
         Dim iblparscrObj As iblparscr
@@ -285,24 +339,29 @@ Friend Class WKLDSEL
         Next n
 
         ''LPARS
-        ' MIPS are the partition's busy share of the whole box.
+        ' The selected partition is LPAR 1 and the others follow in report order. MIPS are the
+        ' partition's busy share of the box; LCPs, weight and capping come from the .LPR file
+        ' beside the report, or default to all CPUs, 100 and uncapped.
         nlpars = snumlpars
         mlpars = nlpars
         If mlpars = 0 Then mlpars = 1
-        lpname(1) = lpselnm
-        NLCPU(1) = NCPU
-        NWTS(1) = 100
-        FLMIPS(1) = sellpbsy / 100 * NCPU * fmips
-        capsw(1) = "N"
+        lprsw = readlpr(build2_Result_LparFile, lpcps, lpwts, lpcaps)
         k = 1
         For ilp = 1 To snumlpars
+            n = 1
             If ilp <> lpselnum Then
                 k = k + 1
-                lpname(k) = sellpname(ilp)
-                NLCPU(k) = NCPU
-                NWTS(k) = 100
-                FLMIPS(k) = sellparbsy(ilp) / 100 * NCPU * fmips
-                capsw(k) = "N"
+                n = k
+            End If
+            lpname(n) = sellpname(ilp)
+            FLMIPS(n) = sellparbsy(ilp) / 100 * NCPU * fmips
+            NLCPU(n) = NCPU
+            NWTS(n) = 100
+            capsw(n) = "N"
+            If lprsw = 1 Then
+                NLCPU(n) = lpcps(ilp)
+                NWTS(n) = lpwts(ilp)
+                capsw(n) = lpcaps(ilp)
             End If
         Next ilp
 
@@ -310,20 +369,23 @@ Friend Class WKLDSEL
             zmlpars = znlpars
             If zmlpars = 0 Then zmlpars = 1
             znlpars = zmlpars
-            zlpname(1) = lpselnm
-            zNLCPU(1) = zncpu
-            zNWTS(1) = 100
-            zFLMIPS(1) = zplpbsy / 100 * zncpu * zfmips
-            zcapsw(1) = "N"
+            lprsw = readlpr(build2_result_zaapFile, lpcps, lpwts, lpcaps)
             k = 1
             For ilp = 1 To znlpars
-                If ilp <> numzlp And k < zmlpars Then
+                n = 1
+                If ilp <> numzlp Then
                     k = k + 1
-                    zlpname(k) = zlpnms(ilp)
-                    zNLCPU(k) = zncpu
-                    zNWTS(k) = 100
-                    zFLMIPS(k) = zlpbusy(ilp) / 100 * zncpu * zfmips
-                    zcapsw(k) = "N"
+                    n = k
+                End If
+                zlpname(n) = zlpnms(ilp)
+                zFLMIPS(n) = zlpbusy(ilp) / 100 * zncpu * zfmips
+                zNLCPU(n) = zncpu
+                zNWTS(n) = 100
+                zcapsw(n) = "N"
+                If lprsw = 1 Then
+                    zNLCPU(n) = lpcps(ilp)
+                    zNWTS(n) = lpwts(ilp)
+                    zcapsw(n) = lpcaps(ilp)
                 End If
             Next ilp
         End If
@@ -332,20 +394,23 @@ Friend Class WKLDSEL
             imlpars = inlpars
             If imlpars = 0 Then imlpars = 1
             inlpars = imlpars
-            ilpname(1) = lpselnm
-            iNLCPU(1) = incpu
-            iNWTS(1) = 100
-            iFLMIPS(1) = iplpbsy / 100 * incpu * ifmips
-            icapsw(1) = "N"
+            lprsw = readlpr(build2_result_ziipFile, lpcps, lpwts, lpcaps)
             k = 1
             For ilp = 1 To inlpars
-                If ilp <> numilp And k < imlpars Then
+                n = 1
+                If ilp <> numilp Then
                     k = k + 1
-                    ilpname(k) = ilpnms(ilp)
-                    iNLCPU(k) = incpu
-                    iNWTS(k) = 100
-                    iFLMIPS(k) = ilpbusy(ilp) / 100 * incpu * ifmips
-                    icapsw(k) = "N"
+                    n = k
+                End If
+                ilpname(n) = ilpnms(ilp)
+                iFLMIPS(n) = ilpbusy(ilp) / 100 * incpu * ifmips
+                iNLCPU(n) = incpu
+                iNWTS(n) = 100
+                icapsw(n) = "N"
+                If lprsw = 1 Then
+                    iNLCPU(n) = lpcps(ilp)
+                    iNWTS(n) = lpwts(ilp)
+                    icapsw(n) = lpcaps(ilp)
                 End If
             Next ilp
         End If
@@ -363,8 +428,6 @@ Friend Class WKLDSEL
         sfillipscr()
         Cursor = System.Windows.Forms.Cursors.Default
 
-        ' The LPAR screens take the number of logical CPUs, weights and capping of each partition
-        ' and put them on the model screens when OK is clicked.
         lparscrObj = New lparscr
         lparscrObj.sizeIt()
         lparscrObj.ShowDialog()

@@ -47,11 +47,12 @@ Partial Friend Class incllpar
 	End Property
 
 	''' <summary>
-	''' Hides rather than closes, so the form and the checked state of its option buttons stay
-	''' readable after the user dismisses it.
+	''' Closing ends ShowDialog without disposing the form, so the checked state of its option
+	''' buttons stays readable after the user dismisses it; on Mono, ending it with Hide would
+	''' leave the other windows disabled.
 	''' </summary>
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
-		Me.Hide()
+		Me.Close()
 	End Sub
 
 

@@ -342,7 +342,7 @@ L2:
         PrintLine(2, Tab(86), WKLDSEL_Form.dgvWklds.Columns(8).HeaderText)
 
         'Print Uncaptured Time
-        Print(2, Tab(72), VB6.Format(VB6.Format(Val(WKLDSEL_Form.dgvWklds.Rows(0).Cells(7).Value), "###.00"), "@@@@@@"))
+        Print(2, Tab(62), VB6.Format(VB6.Format(Val(WKLDSEL_Form.dgvWklds.Rows(0).Cells(6).Value), "###.00"), "@@@@@@"))
 
         ' The uncaptured-time Print above leaves its line open. Tab(2) in the first row is behind
         ' the current column and moves to a new line; with no rows, the PrintLine after the loop

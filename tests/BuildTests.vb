@@ -32,8 +32,7 @@ Public Class BuildTests
                 s.Command1.PerformClick()
             ElseIf TypeOf f Is lparscr Then
                 Dim l As lparscr = DirectCast(f, lparscr)
-                l.lpwt(0).Text = "60" : l.lpwt(1).Text = "30" : l.lpwt(2).Text = "10"
-                l.LCPUNUM(1).Text = "2"
+                l.lpwt(0).Text = "70"
                 l.Command1.PerformClick()
             ElseIf TypeOf f Is zblparscr Then
                 DirectCast(f, zblparscr).Command1.PerformClick()
@@ -67,7 +66,7 @@ Public Class BuildTests
     ' From the Build menu to the workload selection screen for LPAR PROD at 10.15.00.
     Private Function OpenWorkloadSelection() As WKLDSEL
         Dim main As mdistart = StartProgram()
-        UseFolder("build/CPU.RPT", "build/WKL.RPT", "build/ZAAP.RPT", "build/ZIIP.RPT")
+        UseFolder("build/CPU.RPT", "build/CPU.LPR", "build/WKL.RPT", "build/ZAAP.RPT", "build/ZIIP.RPT")
         MODULEM.CHGSW = 0
         dialogTimer.Start()
         main.mnbuild.PerformClick()
@@ -116,17 +115,20 @@ Public Class BuildTests
         Assert.Equal("CICS", MODULEM.screen2s_Form.wklname(0).Text.Trim())
         Assert.Equal("OTHER150", MODULEM.screen2s_Form.wklname(2).Text.Trim())
 
-        ' The selected LPAR comes first; the LPAR screen's weights and CPUs reach the model.
+        ' The selected LPAR comes first, with the LCPs, weight and capping of CPU.LPR at 10.15.00;
+        ' the LPAR screen's edited weight reaches the model. ZAAP.RPT has no .LPR beside it.
         Assert.Equal(3, MODULEM.nlpars)
         Assert.Equal({"PROD", "TEST", "DEV"}, {MODULEM.lpname(1), MODULEM.lpname(2), MODULEM.lpname(3)})
         Assert.Equal(880.0, MODULEM.FLMIPS(2), 6)
-        Assert.Equal(60.0, MODULEM.NWTS(1))
-        Assert.Equal(2.0, MODULEM.NLCPU(2))
+        Assert.Equal({4.0, 2.0, 1.0}, {MODULEM.NLCPU(1), MODULEM.NLCPU(2), MODULEM.NLCPU(3)})
+        Assert.Equal({70.0, 30.0, 10.0}, {MODULEM.NWTS(1), MODULEM.NWTS(2), MODULEM.NWTS(3)})
+        Assert.Equal({"N", "N", "Y"}, {MODULEM.capsw(1), MODULEM.capsw(2), MODULEM.capsw(3)})
         Assert.Equal("TEST", MODULEM.screen3s_Form.lpnm(1).Text)
-        Assert.Equal("30.0", MODULEM.screen3s_Form.lpwt(1).Text.Trim())
+        Assert.Equal("70.0", MODULEM.screen3s_Form.lpwt(0).Text.Trim())
         Assert.Equal(1, MODULEM.zaapsw)
         Assert.Equal({"PROD", "TEST"}, {MODULEM.zlpname(1), MODULEM.zlpname(2)})
         Assert.Equal(2.0, MODULEM.zFLMIPS(2), 6)
+        Assert.Equal(1.0, MODULEM.zNLCPU(2))
         Assert.Equal(1, MODULEM.ziipsw)
         Assert.Equal({"PROD", "TEST"}, {MODULEM.ilpname(1), MODULEM.ilpname(2)})
         Assert.Equal(6.0, MODULEM.iFLMIPS(2), 6)
