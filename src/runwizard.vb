@@ -244,9 +244,9 @@ cpcount:
 		End If
 		
 		dirpath = FileDlg.FileName
-		' Keep the folder without its trailing backslash. For example, "C:\runs\base.sim" has its
-		' backslash at index 7, so Left gives "C:\runs".
-		i = dirpath.LastIndexOf("\")
+		' Keep the folder without its trailing separator. For example, "C:\runs\base.sim" has its
+		' separator at index 7, so Left gives "C:\runs".
+		i = dirpath.LastIndexOf(System.IO.Path.DirectorySeparatorChar)
 		dirpath = Microsoft.VisualBasic.Left(dirpath, i)
 		
 		dirsw = 1

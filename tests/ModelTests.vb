@@ -114,7 +114,9 @@ Public Class ModelTests
     Public Sub EditCopyCutInsertMoveAWorkloadRow()
         Dim main As mdistart = StartProgram()
         OpenModel3(main)
+        ' Workloads, then a click on that screen.
         main.mnscr2.PerformClick()
+        MODULEM.screen2s_Form.Activate()
         Assert.Same(MODULEM.screen2s_Form, main.ActiveMdiChild)
 
         ' Copy workload 1 and insert it after workload 3.

@@ -13,7 +13,10 @@ Public Class WizardTests
     End Sub
 
     Private Sub answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles answerer.Tick
-        If steps.Count = 0 Then Return
+        If steps.Count = 0 Then
+            answerer.Stop()
+            Return
+        End If
         For Each f As Form In Application.OpenForms
             If f.Visible AndAlso f.Modal AndAlso f.GetType() Is steps.Peek().Item1 Then
                 steps.Dequeue().Item2.Invoke(f)
