@@ -38,8 +38,9 @@ Friend Class smultiru
 		Loop While k <= 24
 		nruns = k
 		If nruns > 25 Then nruns = 25
-		' The list form is hidden before the print and numeric file dialog is shown over it.
-		Me.Hide()
+		' The list form is closed before the print and numeric file dialog is shown over it;
+		' Close, not Hide, ends its modal loop so that the other windows are enabled again.
+		Me.Close()
 		'** print question form
 		printquest_Form = New printquest()
 		printquest_Form.sizeIt()
