@@ -14,6 +14,8 @@ Partial Module Simulator
         FileOpen(simfile, nam, OpenMode.Input)
         Dim version$, k%, li%, j%
         version = LineInput(simfile)
+        ' Only Version 03 files hold the zAAP on zIIP flag; the older ones leave it off.
+        zAAPonzIIP = 0
         ' Only the first 10 characters are compared. Any other first line is treated as a file
         ' with no version line.
         If Left(version, 10) = "Version 01" Then

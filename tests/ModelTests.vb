@@ -261,4 +261,20 @@ Public Class ModelTests
         MODULEM.multvalue = 1
     End Sub
 
+    ' An older version has no zAAP on zIIP flag: opening one after a model that has it on
+    ' leaves it off.
+    <Fact>
+    Public Sub OpeningAnOlderVersionLeavesZaapOnZiipOff()
+        Dim main As mdistart = StartProgram()
+        Dim folder As String = OpenModel3(main)
+        MODULEM.iconfig_Form.zAAPonzIIPCB.CheckState = CheckState.Checked
+        Assert.Equal(1, MODULEM.zAAPonzIIP)
+        MODULEM.nam = Path.Combine(folder, "OLD02.SIM")
+        Simulator.readsim()
+        Assert.Equal(0, MODULEM.zAAPonzIIP)
+        Assert.Equal(CheckState.Unchecked, MODULEM.iconfig_Form.zAAPonzIIPCB.CheckState)
+        Dim lines As String() = File.ReadAllLines(MODULEM.nam)
+        Assert.Equal("""N"",0", lines(lines.Length - 1))
+    End Sub
+
 End Class
