@@ -13,12 +13,17 @@ Public Class ModelTests
         Return folder
     End Function
 
-    ' File > Save as far as a test can take it: saveit reads the screens into the model and
-    ' writeout writes the model to file number 1, which only the program's own code can open
-    ' (Visual Basic keeps file numbers per assembly) and saveit closes with a message box.
+    ' File > Save; a timer closes the "Model Successfully Saved" box that saveit ends with.
     Private Sub SaveModel()
-        MODULEM.chkchg()
-        MODULEM.sgetscreens()
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                        f.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        StartProgram().mnsave.PerformClick()
+        closer.Stop()
         Assert.Equal(0, MODULEM.errsw)
     End Sub
 
@@ -64,6 +69,10 @@ Public Class ModelTests
         Assert.Equal("TESTB", MODULEM.lpname(2))
         Assert.Equal(4, MODULEM.nas)
         Assert.Equal("TSO", MODULEM.wkl(4))
+        Dim saved As String = File.ReadAllText(MODULEM.nam)
+        Assert.Contains("""TESTB"",", saved)
+        Assert.Contains("""TSO"",", saved)
+        Assert.Contains(",4.5,", saved)
     End Sub
 
     ' Answers the processor table CPUSelect, shown modally by a screen's Select button, by
