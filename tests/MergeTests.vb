@@ -1,0 +1,27 @@
+' Job 16: Merge joins the listed text files, in order, into the output file.
+Public Class MergeTests
+
+    <Fact>
+    Public Sub MergeJoinsTheListedFilesIntoTheOutputFile()
+        Dim main As mdistart = StartProgram()
+        UseFolder("merge/a.txt", "merge/b.txt")
+        main.mnmerge.PerformClick()
+        Dim frm As merge = Application.OpenForms.OfType(Of merge)().Last()
+        frm.mcnames(0).Text = "a.txt"
+        frm.mcnames(1).Text = "b.txt"
+        frm.mcout.Text = "out.txt"
+        ' A timer closes the "Merge Successfully Completed" box.
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                        f.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        frm.Command1.PerformClick()
+        closer.Stop()
+        frm.Close()
+        Assert.Equal({"A1", "A2", "B1"}, File.ReadAllLines("out.txt"))
+    End Sub
+
+End Class
