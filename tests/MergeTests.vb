@@ -10,16 +10,8 @@ Public Class MergeTests
         frm.mcnames(0).Text = "a.txt"
         frm.mcnames(1).Text = "b.txt"
         frm.mcout.Text = "out.txt"
-        ' A timer closes the "Merge Successfully Completed" box.
-        Dim closer As New Timer With {.Interval = 50}
-        AddHandler closer.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
-                                        f.Close()
-                                    Next
-                                End Sub
-        closer.Start()
-        frm.Command1.PerformClick()
-        closer.Stop()
+        ' The "Merge Successfully Completed" box is closed as it opens.
+        ClosingModalWindows(Sub() frm.Command1.PerformClick())
         frm.Close()
         Assert.Equal({"A1", "A2", "B1"}, File.ReadAllLines("out.txt"))
     End Sub

@@ -15,15 +15,7 @@ Public Class ModelTests
 
     ' File > Save; a timer closes the "Model Successfully Saved" box that saveit ends with.
     Private Sub SaveModel()
-        Dim closer As New Timer With {.Interval = 50}
-        AddHandler closer.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
-                                        f.Close()
-                                    Next
-                                End Sub
-        closer.Start()
-        StartProgram().mnsave.PerformClick()
-        closer.Stop()
+        ClosingModalWindows(Sub() StartProgram().mnsave.PerformClick())
         Assert.Equal(0, MODULEM.errsw)
     End Sub
 

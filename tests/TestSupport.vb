@@ -45,4 +45,17 @@ Friend Module TestSupport
         Return main
     End Function
 
+    ' Runs act while a timer closes each modal window that it opens, message boxes included.
+    Public Sub ClosingModalWindows(ByVal act As Action)
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                        f.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        act()
+        closer.Stop()
+    End Sub
+
 End Module
