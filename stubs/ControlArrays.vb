@@ -25,8 +25,6 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
         Public Event MouseDown As MouseEventHandler
         Public Event MouseUp As MouseEventHandler
 
-        Public Sub New()
-        End Sub
 
         Public Sub New(ByVal container As IContainer)
             If container IsNot Nothing Then container.Add(Me)
@@ -45,12 +43,6 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
         Protected Function GetItem(ByVal index As Short) As Object
             Return items(index)
         End Function
-
-        Public ReadOnly Property Count() As Short
-            Get
-                Return CShort(items.Count)
-            End Get
-        End Property
 
         Private Sub Hook(ByVal o As Object)
             If TypeOf o Is Control Then
@@ -88,102 +80,66 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
         End Sub
     End Class
 
-    Public Class TextBoxArray
+    ' The arrays of one kind of control: their default indexer gives that kind.
+    Public MustInherit Class BaseControlArray(Of T)
         Inherits BaseControlArray
-        Public Sub New()
-        End Sub
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As TextBox
+        Default Public ReadOnly Property Item(ByVal index As Short) As T
             Get
-                Return DirectCast(GetItem(index), TextBox)
+                Return DirectCast(GetItem(index), T)
             End Get
         End Property
+    End Class
+
+    Public Class TextBoxArray
+        Inherits BaseControlArray(Of TextBox)
+        Public Sub New(ByVal container As IContainer)
+            MyBase.New(container)
+        End Sub
     End Class
 
     Public Class ButtonArray
-        Inherits BaseControlArray
-        Public Sub New()
-        End Sub
+        Inherits BaseControlArray(Of Button)
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As Button
-            Get
-                Return DirectCast(GetItem(index), Button)
-            End Get
-        End Property
     End Class
 
     Public Class RadioButtonArray
-        Inherits BaseControlArray
-        Public Sub New()
-        End Sub
+        Inherits BaseControlArray(Of RadioButton)
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As RadioButton
-            Get
-                Return DirectCast(GetItem(index), RadioButton)
-            End Get
-        End Property
     End Class
 
     Public Class CheckBoxArray
-        Inherits BaseControlArray
-        Public Sub New()
-        End Sub
+        Inherits BaseControlArray(Of CheckBox)
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As CheckBox
-            Get
-                Return DirectCast(GetItem(index), CheckBox)
-            End Get
-        End Property
     End Class
 
     Public Class PanelArray
-        Inherits BaseControlArray
-        Public Sub New()
-        End Sub
+        Inherits BaseControlArray(Of Panel)
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As Panel
-            Get
-                Return DirectCast(GetItem(index), Panel)
-            End Get
-        End Property
     End Class
 
     Public Class LabelArray
-        Inherits BaseControlArray
-        Public Sub New()
-        End Sub
+        Inherits BaseControlArray(Of Label)
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As Label
-            Get
-                Return DirectCast(GetItem(index), Label)
-            End Get
-        End Property
     End Class
 
     Public Class ToolStripMenuItemArray
-        Inherits BaseControlArray
-        Public Sub New()
-        End Sub
+        Inherits BaseControlArray(Of ToolStripMenuItem)
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As ToolStripMenuItem
-            Get
-                Return DirectCast(GetItem(index), ToolStripMenuItem)
-            End Get
-        End Property
     End Class
 
 End Namespace
