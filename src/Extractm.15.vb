@@ -1083,56 +1083,27 @@ fileExit:
     End Sub
 
     ''' <summary>
-    ''' Reads rnum lines of the CMF report, taking the system id from the SYSTEM ID heading and the
-    ''' date and time from each ACTL line. At end of file it ends the extraction and returns 1: with
-    ''' found still 0 nothing matched, otherwise all files are closed and the processor counts are
-    ''' shown.
+    ''' Reads rnum lines of the CMF report as extrcmwg_READLINE does (system id, and date and time
+    ''' from each ACTL line). At end of file it ends the extraction and returns 1: with found still
+    ''' 0 nothing matched, otherwise all files are closed and the processor counts are shown.
     ''' </summary>
     Private Function extrcmlp_READLINE(ByRef rnum As Integer, ByRef found As Integer, ByRef gcps As Integer, ByRef zaaps As Integer, ByRef ziips As Integer, ByRef ifls As Integer, ByRef icfs As Integer) As Integer
-        Dim rc As Integer
-        Dim ma As String
-        For rc = 1 To rnum
-            If EOF(1) = True Then
-                If found = 0 Then
-                    MsgBox("No records found that matched search criteria", MsgBoxStyle.OkOnly, "Error")
-                    FileClose()
-                    Return 1
-                End If
-                FileClose()
-                lpnote_Form = New lpnote()
-                lpnote_Form.sizeIt()
-                lpnote_Form.gcps = Trim(Str(gcps))
-                lpnote_Form.zaaps = Trim(Str(zaaps))
-                lpnote_Form.ziips = Trim(Str(ziips))
-                lpnote_Form.icfs = Trim(Str(icfs))
-                lpnote_Form.ifls = Trim(Str(ifls))
-                lpnote_Form.ShowDialog()
-                Return 1
-            End If
-            lin = LineInput(1)
-            If Mid(lin, 105 + offset, 9) = "SYSTEM ID" Then sysid = UCase(Mid(lin, 116 + offset, 4))
-            If Mid(lin, 1 + offset, 4) = "ACTL" Then
-                ' "ACTL 15 MAR 24 10.00.00" gives the date "03/15/24" and the time "10.00.00".
-                ma = Mid(lin, 9 + offset, 3)
-                Select Case ma
-                    Case "JAN" : ma = "01"
-                    Case "FEB" : ma = "02"
-                    Case "MAR" : ma = "03"
-                    Case "APR" : ma = "04"
-                    Case "MAY" : ma = "05"
-                    Case "JUN" : ma = "06"
-                    Case "JUL" : ma = "07"
-                    Case "AUG" : ma = "08"
-                    Case "SEP" : ma = "09"
-                    Case "OCT" : ma = "10"
-                    Case "NOV" : ma = "11"
-                    Case "DEC" : ma = "12"
-                End Select
-                dat = ma & "/" & Mid(lin, 6 + offset, 2) & "/" & Mid(lin, 13 + offset, 2)
-                tim = Mid(lin, 16 + offset, 8)
-            End If
-        Next
-        Return 0
+        If extrcmwg_READLINE(rnum) = 0 Then Return 0
+        If found = 0 Then
+            MsgBox("No records found that matched search criteria", MsgBoxStyle.OkOnly, "Error")
+            FileClose()
+            Return 1
+        End If
+        FileClose()
+        lpnote_Form = New lpnote()
+        lpnote_Form.sizeIt()
+        lpnote_Form.gcps = Trim(Str(gcps))
+        lpnote_Form.zaaps = Trim(Str(zaaps))
+        lpnote_Form.ziips = Trim(Str(ziips))
+        lpnote_Form.icfs = Trim(Str(icfs))
+        lpnote_Form.ifls = Trim(Str(ifls))
+        lpnote_Form.ShowDialog()
+        Return 1
     End Function
 
 End Module
