@@ -43,10 +43,16 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6
             End Set
         End Property
 
+        ' The installed fonts, listed once: the program walks them by index.
+        Private fontList As String()
+
         Private Function FontNames() As String()
-            Using fonts As New InstalledFontCollection
-                Return Array.ConvertAll(fonts.Families, Function(f) f.Name)
-            End Using
+            If fontList Is Nothing Then
+                Using fonts As New InstalledFontCollection
+                    fontList = Array.ConvertAll(fonts.Families, Function(f) f.Name)
+                End Using
+            End If
+            Return fontList
         End Function
 
         Public ReadOnly Property FontCount() As Integer

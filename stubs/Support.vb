@@ -7,22 +7,25 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
     <HideModuleName()>
     Public Module Support
 
-        Private Function Dpi(ByVal horizontal As Boolean) As Single
+        ' Read once: the twips conversions are called for every control the forms scale.
+        Private ReadOnly dpi As SizeF = ReadDpi()
+
+        Private Function ReadDpi() As SizeF
             Try
-                Using g As Graphics = Graphics.FromImage(New Bitmap(1, 1))
-                    Return If(horizontal, g.DpiX, g.DpiY)
+                Using b As New Bitmap(1, 1), g As Graphics = Graphics.FromImage(b)
+                    Return New SizeF(g.DpiX, g.DpiY)
                 End Using
             Catch
-                Return 96
+                Return New SizeF(96, 96)
             End Try
         End Function
 
         Public Function TwipsPerPixelX() As Single
-            Return 1440 / Dpi(True)
+            Return 1440 / dpi.Width
         End Function
 
         Public Function TwipsPerPixelY() As Single
-            Return 1440 / Dpi(False)
+            Return 1440 / dpi.Height
         End Function
 
         Public Function TwipsToPixelsX(ByVal x As Double) As Double
