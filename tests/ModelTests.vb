@@ -67,29 +67,17 @@ Public Class ModelTests
         Assert.Contains(",4.5,", saved)
     End Sub
 
-    ' Answers the processor table CPUSelect, shown modally by a screen's Select button, by
-    ' choosing row 5.
-    Private WithEvents answerer As New Timer With {.Interval = 50}
-
-    Private Sub answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles answerer.Tick
-        For Each f As Form In Application.OpenForms
-            If f.Visible AndAlso TypeOf f Is CPUSelect Then
-                answerer.Stop()
-                Dim c As CPUSelect = DirectCast(f, CPUSelect)
-                c.BeginInvoke(Sub()
-                                  c.DataGridView1.ClearSelection()
-                                  c.DataGridView1.Rows(5).Selected = True
-                              End Sub)
-                Return
-            End If
-        Next
-    End Sub
+    Private ReadOnly dialogs As New DialogAnswers
 
     <Fact>
     Public Sub ScreenEditsSelectACpuReplicateAWorkloadAndMultiplyAllArrivalRates()
         Dim main As mdistart = StartProgram()
         OpenModel3(main)
-        answerer.Start()
+        ' The processor table CPUSelect, shown modally by the Select button, is answered with row 5.
+        dialogs.Answer(Of CPUSelect)(Sub(c)
+                                          c.DataGridView1.ClearSelection()
+                                          c.DataGridView1.Rows(5).Selected = True
+                                      End Sub)
         MODULEM.screen1s_Form.sel.PerformClick()
         Assert.Equal(MODULEM.CPUData_inst.processor("GCP", 5), MODULEM.screen1s_Form.cpudescr.Text)
         Assert.Equal(CStr(MODULEM.CPUData_inst.engines("GCP", 5)), MODULEM.screen1s_Form.numcpus.Text)

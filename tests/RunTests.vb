@@ -6,26 +6,7 @@ Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 
 Public Class RunTests
 
-    ' Each step waits for a shown modal form of its type and then acts on it.
-    Private ReadOnly steps As New Queue(Of Tuple(Of Type, Action(Of Form)))
-    Private WithEvents answerer As New Timer With {.Interval = 50}
-
-    Private Sub Answer(Of T As Form)(ByVal act As Action(Of T))
-        steps.Enqueue(Tuple.Create(Of Type, Action(Of Form))(GetType(T), Sub(f) act(DirectCast(f, T))))
-        answerer.Start()
-    End Sub
-
-    Private Sub answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles answerer.Tick
-        If steps.Count = 0 Then Return
-        For Each f As Form In Application.OpenForms
-            If f.Visible AndAlso f.Modal AndAlso f.GetType() Is steps.Peek().Item1 Then
-                ' Acts outside this Tick, so the timer goes on ticking in the dialogs it opens.
-                Dim act As Action(Of Form) = steps.Dequeue().Item2
-                f.BeginInvoke(Sub() act(f))
-                Return
-            End If
-        Next
-    End Sub
+    Private ReadOnly dialogs As New DialogAnswers
 
     ' The run window as the Run menu items make it: created once, then reused.
     Private Shared Function RunWindow() As Srunfrm2
@@ -95,13 +76,13 @@ Public Class RunTests
     Public Sub PrintOffersSimPrtAndSimNumAndPrintsTheRun()
         Dim f As Srunfrm2 = SingleRun()
         Dim prt As String = Nothing, num As String = Nothing
-        Answer(Of printquest)(Sub(p)
+        dialogs.Answer(Of printquest)(Sub(p)
                                   prt = p.fntext.Text
                                   num = p.fnnumeric.Text
                                   p.Command2.PerformClick()
                               End Sub)
         f.PrintButton.PerformClick()
-        Assert.Equal(0, steps.Count)
+        Assert.Equal(0, dialogs.Pending)
         Assert.Equal(CurDir() & "\SIM.PRT", prt)
         Assert.Equal(CurDir() & "\SIM.NUM", num)
         Assert.Equal(-1, MODULEM.prsw)
@@ -126,20 +107,20 @@ Public Class RunTests
         MODULEM.CHGSW = 0
         Dim f As Srunfrm2 = RunWindow()
 
-        Answer(Of smultiru)(Sub(m)
+        dialogs.Answer(Of smultiru)(Sub(m)
                                 m.mcnames(0).Text = folder & "\two.sim"
                                 m.mcnames(1).Text = folder & "\one.sim"
                                 m.mcnames(2).Text = folder & "\two.sim"
                                 m.Command1.PerformClick()
                             End Sub)
-        Answer(Of printquest)(Sub(p)
+        dialogs.Answer(Of printquest)(Sub(p)
                                   p.proption(3).Checked = True
                                   p.Command1.PerformClick()
                               End Sub)
         ' A batch that runs to its end closes with a message box: the third run is stopped as
         ' it ends, so the first two are printed.
         WithStopAt(f.simulationTime, "20.00", 2, Sub() main.mnmrun.PerformClick())
-        Assert.Equal(0, steps.Count)
+        Assert.Equal(0, dialogs.Pending)
 
         Dim text As String = File.ReadAllText("SIM.PRT")
         Assert.Contains(" ACTIVE CONFIGURATION: " & folder & "\two.sim", text)

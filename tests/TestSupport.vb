@@ -59,3 +59,37 @@ Friend Module TestSupport
     End Sub
 
 End Module
+
+' Answers the program's modal dialogs in turn: each step waits for a shown modal form of its
+' type and then acts on it, outside the timer's Tick, so the timer goes on ticking in the dialogs
+' that the act opens.
+Friend Class DialogAnswers
+    Private ReadOnly steps As New Queue(Of Tuple(Of Type, Action(Of Form)))
+    Private WithEvents answerer As New Timer With {.Interval = 50}
+
+    Public Sub Answer(Of T As Form)(ByVal act As Action(Of T))
+        steps.Enqueue(Tuple.Create(Of Type, Action(Of Form))(GetType(T), Sub(f) act(DirectCast(f, T))))
+        answerer.Start()
+    End Sub
+
+    ' The steps whose dialog has not been shown yet.
+    Public ReadOnly Property Pending() As Integer
+        Get
+            Return steps.Count
+        End Get
+    End Property
+
+    Private Sub answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles answerer.Tick
+        If steps.Count = 0 Then
+            answerer.Stop()
+            Return
+        End If
+        For Each f As Form In Application.OpenForms
+            If f.Visible AndAlso f.Modal AndAlso f.GetType() Is steps.Peek().Item1 Then
+                Dim act As Action(Of Form) = steps.Dequeue().Item2
+                f.BeginInvoke(Sub() act(f))
+                Return
+            End If
+        Next
+    End Sub
+End Class

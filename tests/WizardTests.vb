@@ -3,27 +3,7 @@
 ' dialog is left with Cancel, so the written models are not run.
 Public Class WizardTests
 
-    ' Each step waits for a shown modal form of its type and then acts on it.
-    Private ReadOnly steps As New Queue(Of Tuple(Of Type, Action(Of Form)))
-    Private WithEvents answerer As New Timer With {.Interval = 50}
-
-    Private Sub Answer(Of T As Form)(ByVal act As Action(Of T))
-        steps.Enqueue(Tuple.Create(Of Type, Action(Of Form))(GetType(T), Sub(f) act(DirectCast(f, T))))
-        answerer.Start()
-    End Sub
-
-    Private Sub answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles answerer.Tick
-        If steps.Count = 0 Then
-            answerer.Stop()
-            Return
-        End If
-        For Each f As Form In Application.OpenForms
-            If f.Visible AndAlso f.Modal AndAlso f.GetType() Is steps.Peek().Item1 Then
-                steps.Dequeue().Item2.Invoke(f)
-                Return
-            End If
-        Next
-    End Sub
+    Private ReadOnly dialogs As New DialogAnswers
 
     <Fact>
     Public Sub RunWizardWritesBaseAndGrowthModels()
@@ -41,7 +21,7 @@ Public Class WizardTests
         wiz.wruntime.Text = "20"
 
         ' The growth table: 10% for LPAR 1 (the workloads) and 50% for LPAR 2.
-        Answer(Of ngrowth)(Sub(g)
+        dialogs.Answer(Of ngrowth)(Sub(g)
                                Assert.Equal("SYSB", g.lpnm(1).Text)
                                Assert.False(g.grate(1).Visible)
                                g.grate(0).Text = "10"
@@ -52,10 +32,10 @@ Public Class WizardTests
         Assert.Equal(10.0, MODULEM.lpgrowth(1, 1))
         Assert.Equal(50.0, MODULEM.lpgrowth(2, 1))
 
-        Answer(Of lparwiz)(Sub(l) l.OK.PerformClick())
-        Answer(Of printquest)(Sub(p) p.Command2.PerformClick())
+        dialogs.Answer(Of lparwiz)(Sub(l) l.OK.PerformClick())
+        dialogs.Answer(Of printquest)(Sub(p) p.Command2.PerformClick())
         wiz.Run.PerformClick()
-        Assert.Equal(0, steps.Count)
+        Assert.Equal(0, dialogs.Pending)
 
         Dim stem As String = Path.Combine(folder, "IMGA.CPU#1.2094-702#1.")
         Assert.True(File.Exists(stem & "Base.SIM"))
@@ -88,17 +68,17 @@ Public Class WizardTests
         wiz.numyr.Text = "1"
         wiz.wruntime.Text = "20"
 
-        Answer(Of incllpar)(Sub(d) d.Command1.PerformClick())
-        Answer(Of incllpar)(Sub(d) d.Command1.PerformClick())
-        Answer(Of ngrowth)(Sub(g)
+        dialogs.Answer(Of incllpar)(Sub(d) d.Command1.PerformClick())
+        dialogs.Answer(Of incllpar)(Sub(d) d.Command1.PerformClick())
+        dialogs.Answer(Of ngrowth)(Sub(g)
                                Assert.Equal("SYSB", g.lpnm(1).Text)
                                g.grate(12).Text = "5"
                                g.OK.PerformClick()
                            End Sub)
-        Answer(Of milpar)(Sub(d) d.Command1.PerformClick())
-        Answer(Of printquest)(Sub(p) p.Command2.PerformClick())
+        dialogs.Answer(Of milpar)(Sub(d) d.Command1.PerformClick())
+        dialogs.Answer(Of printquest)(Sub(p) p.Command2.PerformClick())
         wiz.Run.PerformClick()
-        Assert.Equal(0, steps.Count)
+        Assert.Equal(0, dialogs.Pending)
         Assert.Equal(5.0, MODULEM.lpgrowth(2, 1))
 
         ' One model per image on the processor of the configuration screen, each with its own
