@@ -160,8 +160,6 @@ Partial Friend Class ngrowth
 		Else
 			NextButton.Visible = True
 			back.Visible = True
-			NextButton.Enabled = startw + 14 < mlpars
-			back.Enabled = startw > 1
 		End If
 	End Sub
 

@@ -37,7 +37,6 @@ L0:
                 Printer.FontSize = 10
                 Me.Cursor = Cursors.WaitCursor
                 PRINTWKLD()
-                MsgBox("Workload Analysis Table Printed Successfully", , "PRINT")
                 Me.Cursor = Cursors.Default
             Case 1
                 If fntext.Text = "" Then
@@ -443,6 +442,7 @@ L0:
         ' Nothing reaches the printer until EndDoc.
         Printer.EndDoc()
 
+        MsgBox("Workload Analysis Table Printed Successfully", , "PRINT")
         Exit Sub
 
 L1:

@@ -11,19 +11,14 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
         Private ReadOnly indices As New Dictionary(Of Object, Short)
 
         Public Event Click As EventHandler
-        Public Event DoubleClick As EventHandler
         Public Event Enter As EventHandler
         Public Event Leave As EventHandler
-        Public Event GotFocus As EventHandler
-        Public Event LostFocus As EventHandler
         Public Event TextChanged As EventHandler
         Public Event CheckedChanged As EventHandler
         Public Event CheckStateChanged As EventHandler
         Public Event KeyDown As KeyEventHandler
         Public Event KeyUp As KeyEventHandler
         Public Event KeyPress As KeyPressEventHandler
-        Public Event MouseDown As MouseEventHandler
-        Public Event MouseUp As MouseEventHandler
 
 
         Public Sub New(ByVal container As IContainer)
@@ -48,28 +43,19 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
             If TypeOf o Is Control Then
                 Dim c As Control = DirectCast(o, Control)
                 AddHandler c.Click, Sub(s, e) RaiseEvent Click(s, e)
-                AddHandler c.DoubleClick, Sub(s, e) RaiseEvent DoubleClick(s, e)
                 AddHandler c.Enter, Sub(s, e) RaiseEvent Enter(s, e)
                 AddHandler c.Leave, Sub(s, e) RaiseEvent Leave(s, e)
-                AddHandler c.GotFocus, Sub(s, e) RaiseEvent GotFocus(s, e)
-                AddHandler c.LostFocus, Sub(s, e) RaiseEvent LostFocus(s, e)
                 AddHandler c.TextChanged, Sub(s, e) RaiseEvent TextChanged(s, e)
                 AddHandler c.KeyDown, Sub(s, e) RaiseEvent KeyDown(s, e)
                 AddHandler c.KeyUp, Sub(s, e) RaiseEvent KeyUp(s, e)
                 AddHandler c.KeyPress, Sub(s, e) RaiseEvent KeyPress(s, e)
-                AddHandler c.MouseDown, Sub(s, e) RaiseEvent MouseDown(s, e)
-                AddHandler c.MouseUp, Sub(s, e) RaiseEvent MouseUp(s, e)
             End If
             If TypeOf o Is RadioButton Then
                 AddHandler DirectCast(o, RadioButton).CheckedChanged, Sub(s, e) RaiseEvent CheckedChanged(s, e)
             ElseIf TypeOf o Is CheckBox Then
-                AddHandler DirectCast(o, CheckBox).CheckedChanged, Sub(s, e) RaiseEvent CheckedChanged(s, e)
                 AddHandler DirectCast(o, CheckBox).CheckStateChanged, Sub(s, e) RaiseEvent CheckStateChanged(s, e)
             ElseIf TypeOf o Is ToolStripMenuItem Then
-                Dim m As ToolStripMenuItem = DirectCast(o, ToolStripMenuItem)
-                AddHandler m.Click, Sub(s, e) RaiseEvent Click(s, e)
-                AddHandler m.CheckedChanged, Sub(s, e) RaiseEvent CheckedChanged(s, e)
-                AddHandler m.CheckStateChanged, Sub(s, e) RaiseEvent CheckStateChanged(s, e)
+                AddHandler DirectCast(o, ToolStripMenuItem).Click, Sub(s, e) RaiseEvent Click(s, e)
             End If
         End Sub
 

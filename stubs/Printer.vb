@@ -67,7 +67,7 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6
             End Get
         End Property
 
-        ' Writes the items on the current line; TAB(n) moves to column n, SPC(n) adds n blanks.
+        ' Writes the items on the current line; TAB(n) moves to column n.
         Public Sub Write(ByVal ParamArray args() As Object)
             For Each a As Object In args
                 If TypeOf a Is TabInfo Then
@@ -77,8 +77,6 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6
                         line = New StringBuilder
                     End If
                     line.Append(" "c, column - 1 - line.Length)
-                ElseIf TypeOf a Is SpcInfo Then
-                    line.Append(" "c, DirectCast(a, SpcInfo).Count)
                 Else
                     line.Append(Convert.ToString(a))
                 End If

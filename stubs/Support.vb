@@ -11,13 +11,9 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
         Private ReadOnly dpi As SizeF = ReadDpi()
 
         Private Function ReadDpi() As SizeF
-            Try
-                Using b As New Bitmap(1, 1), g As Graphics = Graphics.FromImage(b)
-                    Return New SizeF(g.DpiX, g.DpiY)
-                End Using
-            Catch
-                Return New SizeF(96, 96)
-            End Try
+            Using b As New Bitmap(1, 1), g As Graphics = Graphics.FromImage(b)
+                Return New SizeF(g.DpiX, g.DpiY)
+            End Using
         End Function
 
         Public Function TwipsPerPixelX() As Single

@@ -39,11 +39,11 @@ Public Class BuildTests
             ElseIf TypeOf f Is iblparscr Then
                 DirectCast(f, iblparscr).Command1.PerformClick()
             ElseIf TypeOf f Is wprintquest Then
-                ' Its OK prints and closes with a message box, so the Printer choice is taken
-                ' from there: PRINTWKLD into the printer stand-in, then Cancel.
+                ' Its OK asks for a printer first, so the Printer choice is taken from there:
+                ' PRINTWKLD into the printer stand-in, its message box closed, then Cancel.
                 Dim w As wprintquest = DirectCast(f, wprintquest)
                 w.proption(0).Checked = True
-                w.PRINTWKLD()
+                ClosingModalWindows(AddressOf w.PRINTWKLD)
                 w.Command2.PerformClick()
             Else
                 Continue For

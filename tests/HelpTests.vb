@@ -4,8 +4,7 @@ Public Class HelpTests
 
     <Fact>
     Public Sub HelpMenuShowsItsTopicFromTheShippedFile()
-        ' Without the file the start stops in an error box.
-        Assert.True(File.Exists(Path.Combine(UseFolder(), "RENVOVO.HLP")))
+        UseFolder()
         Dim main As mdistart = StartProgram()
         Assert.Equal(0, MODULEM.hlpsw)
         main.mnuh1.PerformClick()

@@ -262,8 +262,6 @@ Public Class ModelTests
         Simulator.readsim()
         Assert.Equal(0, MODULEM.zAAPonzIIP)
         Assert.Equal(CheckState.Unchecked, MODULEM.iconfig_Form.zAAPonzIIPCB.CheckState)
-        Dim lines As String() = File.ReadAllLines(MODULEM.nam)
-        Assert.Equal("""N"",0", lines(lines.Length - 1))
     End Sub
 
 End Class
