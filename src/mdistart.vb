@@ -634,6 +634,7 @@ L_8012:
         holdsw = MODULEM.ziipsw
         saveswico = MODULEM.CHGSW
 
+        MODULEM.iconfig_Form.Activate()
         MODULEM.iconfig_Form.WindowState = System.Windows.Forms.FormWindowState.Maximized
 
 
@@ -658,6 +659,7 @@ L_8012:
         Dim Index As Short = mnilpars.GetIndex(eventSender)
         MODULEM.chkchg()
 
+        MODULEM.ilparscr_Form.Activate()
         MODULEM.ilparscr_Form.WindowState = System.Windows.Forms.FormWindowState.Maximized
 
         MODULEM.ilparscr_Form.Text = "ZIIP LPAR Screen  Config Filename = " & MODULEM.nam
@@ -821,6 +823,7 @@ L_8012:
         Dim Index As Short = mnIWklds.GetIndex(eventSender)
 
         MODULEM.chkchg()
+        MODULEM.iworkl_Form.Activate()
         MODULEM.iworkl_Form.WindowState = System.Windows.Forms.FormWindowState.Maximized
 
         MODULEM.iworkl_Form.Text = "ZIIP Workload Screen  Config Filename = " & MODULEM.nam
@@ -1190,6 +1193,7 @@ filefoundf:
     End Sub
 	
 	Sub mnscr1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnscr1.Click
+		MODULEM.screen1s_Form.Activate()
 		MODULEM.screen1s_Form.WindowState = System.Windows.Forms.FormWindowState.Maximized
 	End Sub
 	
@@ -1202,12 +1206,14 @@ filefoundf:
             MODULEM.mlpars = 1
         End If
 
+        MODULEM.screen2s_Form.Activate()
         MODULEM.screen2s_Form.WindowState = System.Windows.Forms.FormWindowState.Maximized
 
     End Sub
 	
 	Sub mnscr3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnscr3.Click
 		MODULEM.chkchg()
+		MODULEM.screen3s_Form.Activate()
 		MODULEM.screen3s_Form.WindowState = System.Windows.Forms.FormWindowState.Maximized
 	End Sub
 	
@@ -1417,6 +1423,7 @@ objdone:
         holdsw = MODULEM.zaapsw
         saveswico = MODULEM.CHGSW
 
+        MODULEM.zconfig_Form.Activate()
         MODULEM.zconfig_Form.WindowState = System.Windows.Forms.FormWindowState.Maximized
 
         If holdsw = 1 Then
@@ -1447,6 +1454,7 @@ objdone:
     Sub mnZLPARs_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnZLPARs.Click
 
         MODULEM.chkchg()
+        MODULEM.zlparscr_Form.Activate()
         MODULEM.zlparscr_Form.WindowState = System.Windows.Forms.FormWindowState.Maximized
         MODULEM.zlparscr_Form.Text = "ZAAP LPAR Screen  Config Filename = " & MODULEM.nam
         MODULEM.zlparscr_Form.Show()
@@ -1457,6 +1465,7 @@ objdone:
 
         MODULEM.chkchg()
 
+        MODULEM.zworkl_Form.Activate()
         MODULEM.zworkl_Form.WindowState = System.Windows.Forms.FormWindowState.Maximized
         MODULEM.zworkl_Form.Text = "ZAAP Workload Screen  Config Filename = " & MODULEM.nam
 

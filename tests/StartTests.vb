@@ -19,4 +19,15 @@ Public Class StartTests
         Assert.Equal("2084-301", Trim(MODULEM.zconfig_Form.cpudescr.Text))
     End Sub
 
+    ' A screen menu brings its screen up as the active child, filling the main window.
+    <Fact>
+    Public Sub LparMenuShowsItsScreenFillingTheMainWindow()
+        Dim main As mdistart = StartProgram()
+        main.mnscr3.PerformClick()
+        Application.DoEvents()
+        Dim client As MdiClient = main.Controls.OfType(Of MdiClient)().Single()
+        Assert.Same(MODULEM.screen3s_Form, main.ActiveMdiChild)
+        Assert.True(MODULEM.screen3s_Form.Bounds.Contains(client.ClientRectangle), MODULEM.screen3s_Form.Bounds.ToString())
+    End Sub
+
 End Class
