@@ -61,7 +61,7 @@ Partial Module Extractm
         Dim ind3 As Integer
         Dim rms As String
         Dim trnos As String
-        Dim pgn, pery As Integer
+        Dim pgn, pery, fin As Integer
         Dim jbmpl As Double
         Dim extrmode As String
         procsw = 11
@@ -164,7 +164,7 @@ ENDOFFY:
         Do Until EOF(2)
             lin = LineInput(2)
             crlen = Len(lin)
-            CHECKDESC(lin, crlen)
+            CHECKDESC(lin, crlen, apg)
             For i = 1 To crlen - 3
                 If Mid(lin, i, 2) = "/*" Then Exit For
                 If Mid(lin, i, 4) = "PGN=" Then GoTo GETPGN
@@ -416,7 +416,8 @@ FOUNDPGN:
         Do
             wkl = ""
             prty = ""
-            If EOF(4) = True Then GoTo ENDFILETWO
+            fin = 0
+            If EOF(4) = True Then fin = 1 : GoTo ENDFILETWO
             Input(4, sysid)
             Input(4, dat)
             Input(4, tim)
@@ -462,7 +463,7 @@ ENDFILETWO:
                 WriteLine(5, sysid, ind, tind, descrt(i), pgnt(i), pert(i), prtyt(i), 0, 0, 0, 0, 0, 0, srtkey)
 NEXTTAB:
             Next
-            If EOF(4) = True Then
+            If fin = 1 Then
                 FileClose()
                 Exit Do
             End If
@@ -496,7 +497,8 @@ NEXTTAB:
         ind1 = 0
         ind2 = 0
         Do
-            If EOF(4) = True Then GoTo ENDFILETWOA
+            fin = 0
+            If EOF(4) = True Then fin = 1 : GoTo ENDFILETWOA
             Input(4, sysid)
             Input(4, dat)
             Input(4, tim)
@@ -529,7 +531,7 @@ ENDFILETWOA:
                 WriteLine(5, sysid, ind, tind, rdescrt(i), rpgnt(i), rpert(i), 0, 0, 0, 0)
 NEXTTABA:
             Next
-            If EOF(4) = True Then
+            If fin = 1 Then
                 MsgBox("Processing Completed", , "")
                 FileClose()
                 procsw = 0

@@ -32,7 +32,7 @@ Partial Module Extractm
         Dim recfnd As Integer = 0
         Dim j As Integer
         Dim gtot, icol As Integer
-        Dim jj, x As Integer
+        Dim jj, x, fin As Integer
         Dim processstatus As Integer = 11
         Dim ipsfn As String = ipsname
         Dim icsfn As String = icsname
@@ -172,7 +172,7 @@ Partial Module Extractm
             j = 1
             GoTo nopgngot
 pgngot:
-            Call CHECKDESC(lin, x)
+            Call CHECKDESC(lin, x, replacetxt)
             pgl = ""
             xreadsw = 0
             For j = j + 4 To x
@@ -253,7 +253,7 @@ endpri:
             ' If CHECKDESC leaves replacetxt empty, a label is built instead. Str adds a
             ' leading space, so group 12 period 1 reads "PGN 12 PER 1".
             If replacetxt = "" Then
-                Call CHECKDESC(lin, x)
+                Call CHECKDESC(lin, x, replacetxt)
                 If replacetxt = "" Then
                     frppl(k, l) = "PGN" & Str(rpgn(k)) & " PER" & Str(l)
                 End If
@@ -494,7 +494,9 @@ rmfend:
         Do
             wkdesc = ""
             prty = ""
+            fin = 0
             If EOF(4) = True Then 'Bit Bucket
+                fin = 1
             Else
                 Input(4, sysid)
                 Input(4, dat)
@@ -549,7 +551,7 @@ addwtrns:
 zgot:
             Next j
             ' At end of file no new row is pending, so nothing more is written.
-            If EOF(4) = True Then
+            If fin = 1 Then
                 FileClose()
                 Exit Do
             End If
@@ -584,7 +586,9 @@ zgot:
         zpointer2 = 0
         'Do a sort for the Reporting Groups
         Do
+            fin = 0
             If EOF(4) = True Then
+                fin = 1
             Else
                 Input(4, sysid)
                 Input(4, dat)
@@ -624,7 +628,7 @@ addrepgs:
                 WriteLine(5, sysid, zdat, ztim, rdescrt(j), rpgnt(j), rpert(j), 0, 0, 0, 0)
 zrgot:
             Next j
-            If EOF(4) = True Then
+            If fin = 1 Then
                 MsgBox("Processing Completed", , "")
                 FileClose()
                 processstatus = 0

@@ -1,7 +1,7 @@
 Partial Module Extractm
 
-    Private Sub CHECKDESC(ByRef lin As String, ByRef LENLIN As Integer)
-        Dim newdesc, desc As String
+    Private Sub CHECKDESC(ByRef lin As String, ByRef LENLIN As Integer, ByRef desc As String)
+        Dim newdesc As String
         Dim i, idash As Integer
         desc = ""
         For idash = 1 To LENLIN - 1
