@@ -63,12 +63,11 @@ Public Class CPUSelect
             Return
         End If
         ' The first valid row selected ends the dialog with OK. Callers read cpuIndex after the
-        ' form is disposed.
+        ' dialog closes.
         selectedCPUI = DataGridView1.SelectedRows(0).Cells(0).Value
         cpuIndexI = DataGridView1.SelectedRows(0).Index
         ' Return selected value to parent.
         DialogResult = Windows.Forms.DialogResult.OK
-        Dispose()
         Return
     End Sub
 

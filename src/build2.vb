@@ -255,10 +255,10 @@ Friend Class build2
             Return filename
         End If
 
-        ' Remembers the chosen folder without its trailing backslash, for the next call with an
+        ' Remembers the chosen folder without its trailing separator, for the next call with an
         ' empty startWith. For example, "C:\rpt\cpu.rpt" gives "C:\rpt".
         dirpath = o.FileName
-        length = dirpath.LastIndexOf("\")
+        length = dirpath.LastIndexOf(System.IO.Path.DirectorySeparatorChar)
         dirpath = Strings.Left(dirpath, length)
         dirsw = 1
 

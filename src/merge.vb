@@ -91,8 +91,8 @@ err_control:
 		Else
 			MODULEM.dirpath = OpenFileDialog1.FileName
 			' LastIndexOf is zero-based, so it equals the length of the folder part without the
-			' final backslash. For example, "C:\data\a.txt" gives 7 and Left gives "C:\data".
-			j = MODULEM.dirpath.LastIndexOf("\")
+			' final separator. For example, "C:\data\a.txt" gives 7 and Left gives "C:\data".
+			j = MODULEM.dirpath.LastIndexOf(System.IO.Path.DirectorySeparatorChar)
 			MODULEM.dirpath = Microsoft.VisualBasic.Left(MODULEM.dirpath, j)
 			MODULEM.dirsw = 1
 
@@ -348,7 +348,7 @@ err_control:
 		If SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Or SaveFileDialog1.FileName = "" Then
 		Else
 			MODULEM.dirpath = SaveFileDialog1.FileName
-			j = MODULEM.dirpath.LastIndexOf("\")
+			j = MODULEM.dirpath.LastIndexOf(System.IO.Path.DirectorySeparatorChar)
 			MODULEM.dirpath = Microsoft.VisualBasic.Left(MODULEM.dirpath, j)
 			MODULEM.dirsw = 1
 

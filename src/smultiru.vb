@@ -82,8 +82,8 @@ Friend Class smultiru
 		If result = System.Windows.Forms.DialogResult.Cancel Or openfile.FileName = "" Then
 		Else
 			dirpath = openfile.FileName
-			j = dirpath.LastIndexOf("\") ' get last backslash
-			' Keeps the chosen folder, without its trailing backslash, as the start folder for the
+			j = dirpath.LastIndexOf(System.IO.Path.DirectorySeparatorChar) ' get last separator
+			' Keeps the chosen folder, without its trailing separator, as the start folder for the
 			' next pick.
 			dirpath = Strings.Left(dirpath, j)
 			' close file and read the replaced model when job is completed

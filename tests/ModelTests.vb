@@ -266,4 +266,27 @@ Public Class ModelTests
         Assert.Equal("""N"",0", lines(lines.Length - 1))
     End Sub
 
+    ' S on the Configuration screen, then a mouse click on the 2827-704 row of the processor table;
+    ' the grid goes on handling the click after the dialog has taken the row.
+    <Fact>
+    Public Sub SelectButtonTakesTheClickedProcessorRow()
+        Dim main As mdistart = StartProgram()
+        OpenModel3(main)
+        Dim clickError As Exception = Nothing
+        dialogs.Answer(Of CPUSelect)(Sub(c)
+                                          Dim cell As Drawing.Rectangle = c.DataGridView1.GetCellDisplayRectangle(0, MODULEM.CPUData_inst.getIndex("GCP", "2827-704"), False)
+                                          Try
+                                              GetType(DataGridView).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                                                  .Invoke(c.DataGridView1, {New MouseEventArgs(MouseButtons.Left, 1, cell.X + 2, cell.Y + 2, 0)})
+                                          Catch ex As Reflection.TargetInvocationException
+                                              clickError = ex.InnerException
+                                          End Try
+                                      End Sub)
+        MODULEM.screen1s_Form.sel.PerformClick()
+        Assert.Null(clickError)
+        Assert.Equal("2827-704", MODULEM.screen1s_Form.cpudescr.Text)
+        Assert.Equal("4", MODULEM.screen1s_Form.numcpus.Text)
+        Assert.Equal("1365", MODULEM.screen1s_Form.CPUSPEED.Text)
+    End Sub
+
 End Class
