@@ -224,6 +224,7 @@ L3949:
         Dim YTOP As Double
         Dim YL As Double
         Dim YHNT As Double
+        Dim YFULL As Double
         Select Case zoutsw
             Case 0
                 sgrapho2.Text = "Processor Utilization Tracking Screen - General Purpose CP Display"
@@ -233,7 +234,7 @@ L3949:
                 sgrapho2.Text = "Processor Utilization Tracking Screen - ZIIP CP Display" ' was sys/370 display?
         End Select
 
-        ' Graph bounds are given in twips and scaled by linxa and linya.
+        ' Graph bounds are in pixels, scaled by linxa and linya, as sgrapho2's Load places them.
         g2x1 = 140 * linxa
         g2x2 = 540 * linxa
         g2y1 = 50 * linya
@@ -259,7 +260,7 @@ L3949:
         jb = 0
 
         hnth = g2y2
-        YHNT = g2y2 - g2y1 + 1
+        YFULL = g2y2 - g2y1 + 1
         Dim no As Integer
 
         For no = 1 To nas
@@ -276,7 +277,7 @@ L3949:
             End Select
 
 
-            YTOP = g2y2 - YL * YHNT
+            YTOP = g2y2 - YL * YFULL
 
             ' Bars never rise above the top edge of the graph.
             If YTOP < g2y1 Then YTOP = g2y1
@@ -285,8 +286,8 @@ L3949:
             ' without gaps.
             YHNT = hnth - YTOP + 1
 
-            sgrapho2.pcolor((no - 1)).Top = VB6.TwipsToPixelsY(YTOP)
-            sgrapho2.pcolor((no - 1)).Height = VB6.TwipsToPixelsY(YHNT)
+            sgrapho2.pcolor((no - 1)).Top = YTOP
+            sgrapho2.pcolor((no - 1)).Height = YHNT
 
             jb = YL
             hnth = YTOP + 1
@@ -306,14 +307,14 @@ L3949:
                 YL = ifshro + jb
         End Select
 
-        YTOP = g2y2 - YL * YHNT
+        YTOP = g2y2 - YL * YFULL
 
         If YTOP < g2y1 Then YTOP = g2y1
 
         YHNT = hnth - YTOP + 1
 
-        sgrapho2.pcoloro.Top = VB6.TwipsToPixelsY(YTOP)
-        sgrapho2.pcoloro.Height = VB6.TwipsToPixelsY(YHNT)
+        sgrapho2.pcoloro.Top = YTOP
+        sgrapho2.pcoloro.Height = YHNT
 
         jb = YL
         hnth = YTOP + 1
@@ -321,14 +322,14 @@ L3949:
         ' The last bar fills whatever remains up to full capacity.
         YL = 1
 
-        YTOP = g2y2 - YL * YHNT
+        YTOP = g2y2 - YL * YFULL
 
         If YTOP < g2y1 Then YTOP = g2y1
 
         YHNT = hnth - YTOP + 1
 
-        sgrapho2.pcolorw.Top = VB6.TwipsToPixelsY(YTOP)
-        sgrapho2.pcolorw.Height = VB6.TwipsToPixelsY(YHNT)
+        sgrapho2.pcolorw.Top = YTOP
+        sgrapho2.pcolorw.Height = YHNT
 
 L8931:
     End Sub
@@ -336,13 +337,9 @@ L8931:
         Dim resunt As Double
         ' output 1 throughput and utilization
         sgraphou.getime.Text = VB6.Format(FTIME * FINTER, f82)
-        ' FLOGCPU and FPCPU serve as accumulators here; the labels on the main form were filled
+        ' FLOGCPU and FPCPU serve as scratch here; the labels on the main form were filled
         ' before this runs.
-        FLOGCPU = 0
-        Dim chktmp2 As Integer
-        For chktmp2 = 1 To NCPU
-            FLOGCPU = FLOGCPU + fcput(chktmp2)
-        Next chktmp2
+        FLOGCPU = fcputot
         ' fshro is a fraction added before scaling, e.g. busy 12 on NCPU 2 over FTIME 10 gives
         ' 0.6, plus 0.05 gives 65.
         FPCPU = 100 * (FLOGCPU / (NCPU * FTIME) + fshro)
@@ -351,11 +348,7 @@ L8931:
         sgraphou.GCPU.Text = VB6.Format(FPCPU, f62)
 
         If zaapsw = 1 Then
-            FLOGCPU = 0
-
-            For chktmp2 = 1 To zncpu
-                FLOGCPU = FLOGCPU + zfcput(chktmp2)
-            Next chktmp2
+            FLOGCPU = zfcputot
             FPCPU = 100 * (FLOGCPU / (zncpu * FTIME) + zfshro)
 
             If FPCPU > 100 Then FPCPU = 100
@@ -366,11 +359,7 @@ L8931:
 
 
         If ziipsw = 1 Then
-            FLOGCPU = 0
-
-            For chktmp2 = 1 To incpu
-                FLOGCPU = FLOGCPU + ifcput(chktmp2)
-            Next chktmp2
+            FLOGCPU = ifcputot
             FPCPU = 100 * (FLOGCPU / (incpu * FTIME) + ifshro)
 
             If FPCPU > 100 Then FPCPU = 100
@@ -398,13 +387,17 @@ L8931:
 
             sgraphou.gresp((jcnt - 1)).Text = VB6.Format(resunt, f82)
 
-            ' Maps the value to a screen y below the fg1 baseline, scaled by fg2 / fscale.
+            ' Maps the value to a screen y above the fg1 baseline, scaled by fg2 / fscale.
             fgpy = fg1 - fg2 * resunt / fscale
+
+            ' The workload's line runs from its last point to this one, in its legend colour.
+            Using g As Graphics = sgraphou.CreateGraphics(), p As New Pen(ColorTranslator.FromOle(gcol(jcnt)))
+                g.DrawLine(p, CSng(fgpx), CSng(fgplast(jcnt)), CSng(fgpx + gint), CSng(fgpy))
+            End Using
 
             ' Kept so the next refresh can draw from this point.
             fgplast(jcnt) = fgpy
 
-            '  After	: (col 2 for lines etc)
 L262:   Next jcnt
 
         ' Advances the x position each refresh and wraps to 90 * linxa once gpend is reached.

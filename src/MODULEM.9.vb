@@ -4,6 +4,9 @@ Partial Module MODULEM
 		ff2 = FXRTOT(i)
 		' Percent of FTIME, e.g. fcpuas 30 with FTIME 120 gives 25.
 		ff3 = fcpuas(i) * 100 / FTIME
+		ff4 = FPFTOT(i)
+		ff5 = fcpuas(i) * FINTER / (FXRTOT(i) + 1)
+		ff6 = FQLEN(i) / FTIME
 		Dim cpuwork As Double
 		' Without a positive arrival rate, ff7 keeps its value from the previous call.
 		If Not (FARRIV(i) <= 0) Then

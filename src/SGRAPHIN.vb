@@ -84,8 +84,14 @@ Partial Friend Class sgraphin
 			sgraphou.ylabel(l).Text = VB6.Format(fscale * l, "####0.00")
 		Next l
 		fgpx = 90 * linxa
+		' The lines' y for 0 is the middle of the lowest axis label's text, and each label step
+		' of fscale is 125 * linya higher, as sgraphou's Load places the labels.
+		fg1 = 654 * linya
+		fg2 = 125 * linya
 		For l = 1 To 4
 			If gsel(l) = 0 Then Exit For
+			' Each line starts from 0 at the axis.
+			fgplast(l) = fg1
 			sgraphou.gwkl(l - 1).Text = wkl(gsel(l))
 			sgraphou.gwkl(l - 1).Visible = True
 			sgraphou.Line8(l - 1).Visible = True

@@ -148,6 +148,8 @@ Partial Friend Class sgrapho2
 		pcoloro.Height = 0
 		pcoloro.Width = g2x2 - g2x1 + 1
 		pcoloro.Font = VB6.FontChangeSize(pcoloro.Font, fsize)
+		' The bars are drawn in front of the plot's frame gbox, which would hide them.
+		pcoloro.BringToFront()
 
 		pcolorw.Left = g2x1
 		pcolorw.Top = g2y2 + 1
@@ -200,6 +202,7 @@ Partial Friend Class sgrapho2
 				End If
 			End If
 			pcolor(x - 1).Visible = True
+			pcolor(x - 1).BringToFront()
 			wcolor(i - 1).Visible = True
 			gwkl(i - 1).Visible = True
 		Next 

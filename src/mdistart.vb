@@ -979,6 +979,9 @@ L_8012:
 
         MODULEM.minrun = 0  'start from scratch
         FileClose()
+        If IsNothing(MODULEM.srunfrm2_Form) Then
+            MODULEM.srunfrm2_Form = New Srunfrm2
+        End If
 
         Dim multiRunForm As smultiru = New smultiru
         multiRunForm.sizeIt()

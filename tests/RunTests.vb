@@ -33,15 +33,49 @@ Public Class RunTests
         Assert.Equal(nth, seen)
     End Sub
 
-    ' Run > Single Run on the two-workload model (20 s at 0.01 s, reports every 5 s).
-    Private Shared Function SingleRun() As Srunfrm2
+    ' Run > Single Run on the two-workload model, or another of tests/data/run (20 s at 0.01 s,
+    ' reports every 5 s).
+    Private Shared Function SingleRun(Optional ByVal model As String = "two.sim") As Srunfrm2
         Dim main As mdistart = StartProgram()
-        Dim folder As String = UseFolder("run/two.sim")
-        MODULEM.nam = folder & "\two.sim"
+        Dim folder As String = UseFolder("run/" & model)
+        MODULEM.nam = folder & "\" & model
         Simulator.readsim()
         Dim f As Srunfrm2 = RunWindow()
         WithStopAt(f.simulationTime, "20.00", 1, Sub() main.mnsrun.PerformClick())
         Return f
+    End Function
+
+    ' Single Run on three.sim (three workloads, two LPARs, zAAP and zIIP parts) with the run
+    ' window's Workload Graph opened on the first workload at the first report, the tracking
+    ' screen sized to the screen as a user would; atLastReport sees it as the last report comes
+    ' in. The tracking screen hides the run window and its Stop, so the run goes to its end, whose
+    ' message box is closed; the end closes the tracking screen, which is returned as it was then.
+    Private Shared Function TrackedRun(Optional ByVal atLastReport As Action(Of sgraphou) = Nothing) As sgraphou
+        Dim main As mdistart = StartProgram()
+        Dim folder As String = UseFolder("run/three.sim")
+        MODULEM.nam = folder & "\three.sim"
+        Simulator.readsim()
+        Dim f As Srunfrm2 = RunWindow()
+        Dim g As sgraphou = Nothing
+        Dim track As EventHandler = Sub(s, e)
+                                        If f.simulationTime.Text = "5.00" Then
+                                            f.graphButton.PerformClick()
+                                            Dim sel As sgraphin = Global.RENVOVO.My.MyProject.Forms.sgraphin
+                                            sel.Check1(0).CheckState = CheckState.Checked
+                                            sel.Command2.PerformClick()
+                                            g = Global.RENVOVO.My.MyProject.Forms.sgraphou
+                                            g.Bounds = Screen.PrimaryScreen.WorkingArea
+                                        ElseIf f.simulationTime.Text = "20.00" AndAlso atLastReport IsNot Nothing Then
+                                            atLastReport(g)
+                                        End If
+                                    End Sub
+        AddHandler f.simulationTime.TextChanged, track
+        Try
+            ClosingModalWindows(Sub() main.mnsrun.PerformClick())
+        Finally
+            RemoveHandler f.simulationTime.TextChanged, track
+        End Try
+        Return g
     End Function
 
     <Fact>
@@ -96,6 +130,111 @@ Public Class RunTests
         Assert.Contains("ACTIVE CONFIGURATION: " & MODULEM.nam, text)
         Assert.Contains("SIMULATION TIME USED (sec): 20.00  REAL TIME USED (sec): " & f.realTimeUsed.Text, text)
         Assert.Contains("ONLINE", text)
+    End Sub
+
+    <Fact>
+    Public Sub TrackingScreenShowsTheRunWindowsBusyFigures()
+        Dim g As sgraphou = TrackedRun()
+        Dim f As Srunfrm2 = MODULEM.srunfrm2_Form
+        ' The run window's general, zAAP and zIIP views in turn.
+        Assert.NotEqual("0.00", g.GCPU.Text)
+        Assert.Equal(f.physicalCPU.Text, g.GCPU.Text)
+        f.zAAPButton.PerformClick()
+        Assert.NotEqual("0.00", g.ZCPU.Text)
+        Assert.Equal(f.physicalCPU.Text, g.ZCPU.Text)
+        f.zIIPButton.PerformClick()
+        Assert.NotEqual("0.00", g.ICPU.Text)
+        Assert.Equal(f.physicalCPU.Text, g.ICPU.Text)
+        f.zIIPButton.PerformClick()
+        Assert.Equal(0, MODULEM.zoutsw)
+    End Sub
+
+    <Fact>
+    Public Sub TrackingScreenDrawsTheTrackedWorkloadsLine()
+        Dim blue As Integer = 0
+        TrackedRun(Sub(g)
+                       ' The screen as shown: the lines drawn at 10 and 15 s, after its first
+                       ' paint, run from x 100 to 120 (times linxa), in the first legend colour,
+                       ' between the axis labels.
+                       Dim area As New System.Drawing.Rectangle(g.PointToScreen(System.Drawing.Point.Empty), g.ClientSize)
+                       Using shot As New System.Drawing.Bitmap(area.Width, area.Height)
+                           Using gr As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(shot)
+                               gr.CopyFromScreen(area.Location, System.Drawing.Point.Empty, area.Size)
+                           End Using
+                           For x As Integer = CInt(100 * MODULEM.linxa) To CInt(120 * MODULEM.linxa)
+                               For y As Integer = g.ylabel(5).Top To g.ylabel(0).Bottom
+                                   If shot.GetPixel(x, y).ToArgb() = g.Line8(0).BackColor.ToArgb() Then blue += 1
+                               Next
+                           Next
+                       End Using
+                   End Sub)
+        Assert.InRange(blue, CInt(10 * MODULEM.linxa), Integer.MaxValue)
+    End Sub
+
+    <Fact>
+    Public Sub UtilizationGraphStacksTheBarsInsideThePlot()
+        Dim f As Srunfrm2 = SingleRun("three.sim")
+        f.utilButton.PerformClick()
+        Dim b As sgrapho2 = Global.RENVOVO.My.MyProject.Forms.sgrapho2
+        ' Each workload's bar, in front of the plot's frame, tops the one below by its busy share of
+        ' the plot's full height.
+        Dim full As Double = MODULEM.g2y2 - MODULEM.g2y1 + 1
+        Dim share As Double = 0
+        For no As Integer = 1 To 3
+            share += MODULEM.fcpuas(no) / (MODULEM.FTIME * MODULEM.NCPU)
+            Assert.InRange(b.pcolor(no - 1).Top, CInt(MODULEM.g2y2 - share * full) - 1, CInt(MODULEM.g2y2 - share * full) + 1)
+            Assert.InRange(b.Controls.GetChildIndex(b.pcolor(no - 1)), 0, b.Controls.GetChildIndex(b.gbox))
+        Next
+        ' The remaining bar fills the rest, up to the plot's top.
+        Assert.Equal(CInt(MODULEM.g2y1), b.pcolorw.Top)
+        b.Return1.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub PrinterShowsEachWorkloadsOwnPageFaultsCpurAndAqlen()
+        Dim f As Srunfrm2 = SingleRun("three.sim")
+        MODULEM.myDateString = Nothing
+        MODULEM.sprintres()
+        Dim text As String = File.ReadAllText("PRINTER.TXT")
+        ' Each workload's row shows the Page Flts, CPUR, NQ and AQLEN (or the batch elongation's
+        ' label) of its row in the run window.
+        For no As Integer = 1 To 3
+            Dim row As DataGridViewRow = f.grid.Rows(no - 1)
+            Dim printed As String() = text.Substring(text.IndexOf(VB6.Format(no, "0#") & " " & row.Cells(1).Value)).Split({" "c, ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+            For column As Integer = 4 To 7
+                Assert.Equal(row.Cells(column).Value.ToString(), printed(column), ignoreCase:=True)
+            Next
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub MultipleRunGoesOnPastAMissingFirstModel()
+        Dim main As mdistart = StartProgram()
+        Dim folder As String = UseFolder("run/two.sim")
+        MODULEM.nam = folder & "\two.sim"
+        Simulator.readsim()
+        MODULEM.CHGSW = 0
+        ' As at the program's start: no run has made the run window yet.
+        MODULEM.srunfrm2_Form = Nothing
+        Dim failure As Exception = Nothing
+        ' The print question and the program's "ERROR OPENING" and "File not found." messages
+        ' are closed as they show.
+        dialogs.Answer(Of smultiru)(Sub(m)
+                                m.mcnames(0).Text = folder & "\missing.sim"
+                                m.mcnames(1).Text = folder & "\two.sim"
+                                ClosingModalWindows(Sub()
+                                                        Try
+                                                            m.Command1.PerformClick()
+                                                        Catch ex As Exception
+                                                            failure = ex
+                                                        End Try
+                                                    End Sub)
+                            End Sub)
+        main.mnmrun.PerformClick()
+        Assert.Equal(0, dialogs.Pending)
+        Assert.Null(failure)
+        Assert.Equal(1, MODULEM.errsw)
+        Assert.False(MODULEM.srunfrm2_Form.Visible)
     End Sub
 
     <Fact>
