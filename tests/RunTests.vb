@@ -33,13 +33,21 @@ Public Class RunTests
         Assert.Equal(nth, seen)
     End Sub
 
+    ' Starts the program and opens the first named model of tests/data/run as File > Open does,
+    ' with the others copied beside it; returns their folder.
+    Private Shared Function OpenModel(ByVal ParamArray models() As String) As String
+        StartProgram()
+        Dim folder As String = UseFolder(Array.ConvertAll(models, Function(m) "run/" & m))
+        MODULEM.nam = folder & "\" & models(0)
+        Simulator.readsim()
+        Return folder
+    End Function
+
     ' Run > Single Run on the two-workload model, or another of tests/data/run (20 s at 0.01 s,
     ' reports every 5 s).
     Private Shared Function SingleRun(Optional ByVal model As String = "two.sim") As Srunfrm2
+        OpenModel(model)
         Dim main As mdistart = StartProgram()
-        Dim folder As String = UseFolder("run/" & model)
-        MODULEM.nam = folder & "\" & model
-        Simulator.readsim()
         Dim f As Srunfrm2 = RunWindow()
         WithStopAt(f.simulationTime, "20.00", 1, Sub() main.mnsrun.PerformClick())
         Return f
@@ -51,10 +59,8 @@ Public Class RunTests
     ' in. The tracking screen hides the run window and its Stop, so the run goes to its end, whose
     ' message box is closed; the end closes the tracking screen, which is returned as it was then.
     Private Shared Function TrackedRun(Optional ByVal atLastReport As Action(Of sgraphou) = Nothing) As sgraphou
+        OpenModel("three.sim")
         Dim main As mdistart = StartProgram()
-        Dim folder As String = UseFolder("run/three.sim")
-        MODULEM.nam = folder & "\three.sim"
-        Simulator.readsim()
         Dim f As Srunfrm2 = RunWindow()
         Dim g As sgraphou = Nothing
         Dim track As EventHandler = Sub(s, e)
@@ -209,10 +215,8 @@ Public Class RunTests
 
     <Fact>
     Public Sub MultipleRunGoesOnPastAMissingFirstModel()
+        Dim folder As String = OpenModel("two.sim")
         Dim main As mdistart = StartProgram()
-        Dim folder As String = UseFolder("run/two.sim")
-        MODULEM.nam = folder & "\two.sim"
-        Simulator.readsim()
         MODULEM.CHGSW = 0
         ' As at the program's start: no run has made the run window yet.
         MODULEM.srunfrm2_Form = Nothing
@@ -239,10 +243,8 @@ Public Class RunTests
 
     <Fact>
     Public Sub MultipleRunPrintsEachModel()
+        Dim folder As String = OpenModel("two.sim", "one.sim")
         Dim main As mdistart = StartProgram()
-        Dim folder As String = UseFolder("run/two.sim", "run/one.sim")
-        MODULEM.nam = folder & "\two.sim"
-        Simulator.readsim()
         MODULEM.CHGSW = 0
         Dim f As Srunfrm2 = RunWindow()
 
@@ -274,10 +276,8 @@ Public Class RunTests
 
     <Fact>
     Public Sub CalibrationRunRescalesPathLengths()
+        Dim folder As String = OpenModel("two.sim")
         Dim main As mdistart = StartProgram()
-        Dim folder As String = UseFolder("run/two.sim")
-        MODULEM.nam = folder & "\two.sim"
-        Simulator.readsim()
         MODULEM.CHGSW = 0
         Dim f As Srunfrm2 = RunWindow()
         MODULEM.mrunsw = 1 ' as a Multiple Run leaves it
