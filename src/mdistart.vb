@@ -278,6 +278,7 @@ L_75:
         MODULEM.screen3s_Form.Text = "LPAR Screen (3 of 3)  Config Filename = " & MODULEM.nam
 
         MODULEM.screen1s_Form.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        MODULEM.screen1s_Form.BringToFront()
 
 
         ' When the control file held any valid section, its directory becomes current, so later

@@ -17,6 +17,9 @@ Public Class StartTests
         Assert.Equal("400", Trim(MODULEM.screen1s_Form.TOTIME.Text))
         Assert.Equal("High", Trim(MODULEM.screen2s_Form.wklname(0).Text))
         Assert.Equal("2084-301", Trim(MODULEM.zconfig_Form.cpudescr.Text))
+        ' Configuration stands in front of the ZIIP LPAR screen, the last screen the start shows.
+        Dim client As Control.ControlCollection = MODULEM.screen1s_Form.Parent.Controls
+        Assert.True(client.GetChildIndex(MODULEM.screen1s_Form) < client.GetChildIndex(MODULEM.ilparscr_Form))
     End Sub
 
     ' A screen menu brings its screen up as the active child, filling the main window.
