@@ -695,6 +695,8 @@ Public Class Bridge
 
         Dim line() As String
 
+        buildValidI = False
+
         line = getLine(sr)
         ' Only this first label is checked. The 18 lines after it are taken purely by position,
         ' and whatever label they carry in field 0 is ignored, so the section is always 19 lines.
