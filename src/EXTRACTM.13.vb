@@ -35,6 +35,7 @@ Partial Module Extractm
                 lin = LineInput(1)
                 If Mid(lin, 61 + offset, 4) = "DATE" Then
                     dat = Mid(lin, 66 + offset, 9)
+                    If EOF(1) Then extmixwglX_READLINE = 1 : Exit Function
                     lin = LineInput(1)
                     tim = Mid(lin, 66 + offset, 8)
                 End If
@@ -201,7 +202,7 @@ wlast:
         If pnt = 1 Or shrsw = 0 Then GoTo wozel
         pertot = 0
 wgetm20:
-        If extmixwglX_READLINE(1) = 1 Then Exit Sub
+        If extmixlparX_READLINE(1) = 1 Then Exit Sub
         If Mid(lin, 12 + offset, 9) <> "PARTITION" Then GoTo wgetm20
         If sysidsw = 1 Then If sysid <> sysidfilt Then GoTo wgetm20
         If shrsw = 1 Then GoTo nosel
@@ -234,7 +235,7 @@ nits:
         GoTo wgetm20
 wozel:
 wgetm30:
-        If extmixwglX_READLINE(1) = 1 Then Exit Sub
+        If extmixlparX_READLINE(1) = 1 Then Exit Sub
         ' This header has two spaces between words, unlike the four in the first search.
         If Mid(lin, 56 + offset, 12) <> "C P U  A C T" Then GoTo wgetm30
         If sysidsw = 1 Then If sysid <> sysidfilt Then GoTo wgetm30
@@ -270,6 +271,7 @@ errclose:
                 If Mid(lin, 61 + offset, 4) = "DATE" Then
                     sysid = UCase(Mid(lin, 46 + offset, 4))
                     dat = Mid(lin, 66 + offset, 10)
+                    If EOF(1) Then MsgBox("Processing Completed", , "") : FileClose() : extmixlparX_READLINE = 1 : Exit Function
                     lin = LineInput(1)
                     tim = Mid(lin, 66 + offset, 8)
                 End If
