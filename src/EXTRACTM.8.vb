@@ -281,7 +281,7 @@ LL5:
             If extmixwgl_READLINE(1, n) = 1 Then Exit Do
             ' If a new PERIOD= heading appears before the APPL line, parsing restarts on that
             ' class and the current one writes nothing.
-            If (Mid(lin, 102 + offset, 7) = "PERIOD=") Then
+            If (Mid(lin, 103 + offset, 7) = "PERIOD=") Then
                 GoTo LL1
             End If
             If (Not (Mid(lin, repc + offset, 4) = "APPL")) Then
@@ -370,7 +370,7 @@ LL10:
             If bqsw = 12 Then
 LL11:
                 If extmixwgl_READLINE(1, n) = 1 Then Exit Do
-                If Not (Mid(lin, 3 + offset, 7) = "EXECUTD") Then
+                If Not (Mid(lin, 4 + offset, 7) = "EXECUTD") Then
                     GoTo LL11
                 End If
                 ft = Val(Mid(lin, 48 + offset, 4))
@@ -387,7 +387,7 @@ LL13:
             If Not (Mid(lin, 4 + offset, 7) = "ACTUALS") Then
                 GoTo LL13
             End If
-            If (Len(lin) < 12 Or Mid(lin, 31 + offset, 4) = "    ") Then
+            If (Len(lin) < 32 + offset + 3 Or Mid(lin, 31 + offset, 4) = "    ") Then
                 If extmixwgl_READLINE(1, n) = 1 Then Exit Do
             End If
             sysid = UCase(Mid(lin, 4 + offset, 4))
@@ -475,8 +475,8 @@ LL15:
 LL16:
         Next
         ' The row that ended the interval is written here and seeds the next group before the loop
-        ' resumes. docontinue stays above 1, so each later change exits again.
-        If Not EOF(4) Then
+        ' resumes. docontinue goes back to 1, so the next change exits again.
+        If docontinue > 1 Then
             srtkey = "A" + VB6.Format(VB6.Format(jh, ""), "000") + at + VB6.Format(ja, "0")
             WriteLine(5, sysid, dat, tim, ip, at, ja, jh, fcpu, fcputot, ab, fmpl, fxrate, jo, ax, by, ft, srtkey)
             mcount = 1
@@ -484,6 +484,7 @@ LL16:
             hx(mcount) = ja
             j = dat
             repclass = tim
+            docontinue = 1
             GoTo LL15
         End If
         FileClose()
@@ -533,7 +534,7 @@ LL17:
             WriteLine(5, sysid, j, repclass, rept(t), 0, 0, 0, 0)
 LL18:
         Next
-        If EOF(4) Then
+        If docontinue <= 1 Then
             extract_Form.Show()
             MsgBox("Processing Completed", MsgBoxStyle.OkOnly, "")
             FileClose()
@@ -545,6 +546,7 @@ LL18:
         r(mcount) = repc2
         j = dat
         repclass = tim
+        docontinue = 1
         GoTo LL17
 errors:
         ' out holds the name of the file being opened when the error occurred. Resume clears the
