@@ -89,7 +89,7 @@ Partial Module Extractm
             End If
         End While
 L12:    If bd = 1 Then GoTo L2
-        For i = 1 To 16 Step 1
+        For i = 1 To UBound(aq) Step 1
             aq(i) = 0
         Next i
 L1:     numrl = 1
@@ -276,7 +276,7 @@ L7:
                 If Mid(lin, 61 + offset, 4) = "DATE" Then
                     sysid = UCase(Mid(lin, 46 + offset, 4))
                     dat = Mid(lin, 66 + offset, 10)
-                    lin = LineInput(1)
+                    If Not EOF(1) Then lin = LineInput(1)
                     tim = Mid(lin, 66 + offset, 8)
                 End If
             End If
