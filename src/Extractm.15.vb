@@ -55,8 +55,8 @@ Partial Module Extractm
         Dim dedizprtn As Integer
         Dim izdedprt As Integer
         Dim cfdedprt As Integer
-        Dim zcfdedsq As Integer
-        Dim icfdedsq As Integer
+        Dim zcfdedsq As Double
+        Dim icfdedsq As Double
         Dim zlpar As lparsel
         Dim ilpar As lparsel
         Dim nums, shrtot As Integer
@@ -190,13 +190,13 @@ db2:
             End If
 
 
-            ' Three layouts of the PHYSICAL line are recognized. j ends as 0 when no per-type
-            ' counts are read, 1 after an ICF line or the parenthesis form, and 2 after a zAAP,
-            ' zIIP or IFL line. It follows the last type line read, so an ICF line after a zAAP
-            ' line sets it back to 1.
+            ' Three layouts of the PHYSICAL line are recognized. j ends as 0 when only a CP type
+            ' line is read, 1 after an ICF line or the parenthesis form, and 2 for the layouts
+            ' without type lines or after a zAAP, zIIP or IFL line. It follows the last type line
+            ' read, so an ICF line after a zAAP line sets it back to 1.
             If (Mid(lin, 27 + offset, 8) = "PHYSICAL") Then
                 nums = Val(Mid(lin, 60 + offset, 2))
-                j = 0
+                j = 2
                 Exit Do
             ElseIf (Mid(lin, 25 + offset, 8) = "PHYSICAL") Then
                 nums = Val(Mid(lin, 51 + offset, 2))
@@ -209,6 +209,8 @@ db2:
                     j = 1
                     imx = numms
                     igcur = numgms
+                    tnumzcps = numgms
+                    zcfshrtot = numgms
                     Exit Do
                 End If
 
@@ -233,10 +235,14 @@ db2:
                     ElseIf Mid(lin, 34 + offset, 4) = "ICF " Then
                         j = 1
                         numgms = Val(Mid(lin, 51 + offset, 2))
+                        tnumzcps = numgms
+                        zcfshrtot = numgms
                     End If
                     If Mid(lin, 34 + offset, 4) = "ZAAP" Then
                         j = 2
                         igcur = Val(Mid(lin, 51 + offset, 2))
+                        tnumzcps = igcur
+                        zcfshrtot = igcur
                     End If
                     If Mid(lin, 34 + offset, 4) = "IFL " Then
                         j = 2
@@ -245,14 +251,17 @@ db2:
                     If Mid(lin, 34 + offset, 4) = "ZIIP" Then
                         j = 2
                         igmx = Val(Mid(lin, 51 + offset, 2))
+                        tnumicps = igmx
+                        zicfshrtot = igmx
                     End If
                 Loop
 
             ElseIf (Mid(lin, 46 + offset, 8) = "PHYSICAL") Then
-                ' This layout carries no per-type counts, so numgms and j are both 0.
+                ' This layout carries no per-type counts, so numgms is 0. j is 2, as the partition
+                ' rows name their own types.
                 nums = Val(Mid(lin, 70 + offset, 2))
                 numgms = 0
-                j = 0
+                j = 2
                 Exit Do
             End If
         Loop
@@ -394,8 +403,6 @@ db21:
                                 zlptype(znumlps) = "SHR"
                                 zshrsw = 1
                             End If
-                            znumlps = znumlps + 1
-                        Else
                             znumlps = znumlps + 1
                         End If
                     Else
@@ -809,7 +816,7 @@ db63:
             ' The flags are reset for each interval so each file's row is ended by one TOTAL only.
             ' dedtsq restarts the dedicated sum.
             dedtprnt = 0 : zcfdedprt = 0 : dedizprtn = 0 : izdedprt = 0 : cfdedprt = 0
-            dedtsq = 0
+            dedtsq = 0 : zcfdedsq = 0 : icfdedsq = 0
             icur = 1
 
 
@@ -876,6 +883,27 @@ db7:
                         If cpq > 100 Then cpq = 100
                     End If
 
+                    ' zAAP (or ICF with j = 1) and zIIP totals use their own dedicated sums and
+                    ' pool factors. IFL and ICF totals with j = 2 go out unscaled, like their rows.
+                    If (pnlp = "IFL " Or pnlp = "ICF ") And j = 2 Then cpq = cpui
+                    If (pnlp = "ZAAP" And j = 2) Or (pnlp = "ICF " And j = 1) Then
+                        If dedntyp = 1 Then
+                            cpq = fzh * (cpui - zcfdedsq)
+                            If cpq > 100 Then cpq = 100
+                        Else
+                            cpq = cpui
+                        End If
+                    End If
+
+                    If pnlp = "ZIIP" And j = 2 Then
+                        If ilaslp = 1 Then
+                            cpq = fih * (cpui - icfdedsq)
+                            If cpq > 100 Then cpq = 100
+                        Else
+                            cpq = cpui
+                        End If
+                    End If
+
                     icur = 1
 
 
@@ -932,12 +960,18 @@ db7:
                 ' Inactive partitions write 0 so the row keeps one value per header column.
                 If Mid(lin, 12 + offset, 5) = "INACT" Then
 
-                    pnlp = Mid(lin, 40 + offset, 4)
+                    pnlp = Mid(lin, 39 + offset, 4)
                     If pnlp = "CP  " Then
                         Print(2, 0 & cma)
                     End If
                     If pnlp = "ICF " And j = 1 Then
                         Print(3, 0 & cma)
+                    End If
+                    If pnlp = "ZAAP" And j = 2 Then
+                        Print(3, 0 & cma)
+                    End If
+                    If pnlp = "ZIIP" And j = 2 Then
+                        Print(4, 0 & cma)
                     End If
                     If pnlp = "IFL " And j = 2 Then
                         If flaslp > 1 Then
