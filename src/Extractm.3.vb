@@ -37,6 +37,7 @@ Partial Module Extractm
                 If Mid(lin, 65 + offset, 4) = "DATE" Then
                     sysid = UCase(Mid(lin, 48 + offset, 4))
                     dat = Mid(lin, 70 + offset, 10)
+                    If EOF(1) Then Return 1
                     lin = LineInput(1)
                     tim = Mid(lin, 70 + offset, 8)
 
@@ -254,6 +255,7 @@ looprd3:
 nextrec:
         cpsw = 1
         If extmixwkl_READLINE(cpsw) = 1 Then GoTo seefx
+        wd1 = lin
         If sysidsw = 1 Then
             If sysid <> sysidfilt Then GoTo nextrec
         End If
@@ -274,20 +276,24 @@ nextrec:
         ' number of lines below the matched line.
         cpsw = 1
         If extmixwkl_READLINE(cpsw) = 1 Then GoTo seefx
+        wd1 = lin
         fmpl = Val(Mid(wd1, 29, 6))
         ' Divides by 1000 to get seconds, so 1500 becomes 1.5.
         rmpl = Val(Mid(wd1, 64, 5)) / 1000 'avg resp (secs)
 
         cpsw = 2
         If extmixwkl_READLINE(cpsw) = 1 Then GoTo seefx
+        wd1 = lin
         fmplx = Val(Mid(wd1, 29, 6))
 
         cpsw = 4
         If extmixwkl_READLINE(cpsw) = 1 Then GoTo seefx
+        wd1 = lin
         fcpu = Val(Mid(wd1, 95, 5))
 
         cpsw = 1
         If extmixwkl_READLINE(cpsw) = 1 Then GoTo seefx
+        wd1 = lin
         jl = Val(Mid(wd1, 95, 5))
 
         ' A PGN that matches a parsed group is a workload row. Otherwise it is a report-class row
@@ -352,6 +358,16 @@ getn:   Next
         GoTo nextrec
 
 seefx:
+        For i = 1 To ncur
+            For j = 1 To nrep
+                If hr(i) = hh(j) And hu(i) = hk(j) Then Exit For
+            Next
+            If j > nrep Then
+                nrep = nrep + 1
+                hh(nrep) = hr(i)
+                hk(nrep) = hu(i)
+            End If
+        Next
         FileClose()
         If outfl = 0 Then
             MsgBox("No records found that matched search criteria!", 0, "Warning")
@@ -424,7 +440,7 @@ seerep1:
             Next
             WriteLine(5, sysid, psid, pcpu, " ", hh(i), hk(i), gc(m, hk(i)), 0, 0, 0, 0, 0, 0, 0)
 getn1:  Next
-        If EOF(4) Then
+        If EOF(4) And dat = psid And tim = pcpu Then
             MsgBox("Processing Completed", 0, "")
             FileClose()
             offset = 0
