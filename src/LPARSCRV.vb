@@ -281,7 +281,7 @@ Partial Friend Class lparscr
             lpnm(curr - 1).Visible = True
             LCPUNUM(curr - 1).Visible = True
             lpwt(curr - 1).Visible = True
-            If curr = 1 Then
+            If k = 1 Then
                 LPMIPS(curr - 1).Visible = False
             Else
                 LPMIPS(curr - 1).Visible = True
@@ -372,7 +372,7 @@ Partial Friend Class lparscr
         ' Key code 112 is F1. It adds the field's name and description to the help list box and
         ' shows it modally.
         If KeyCode = 112 Then
-            st = "Field Name => # OF LCPUs - (LPAR #" & Str((Index + 1)) & ")"
+            st = "Field Name => # OF LCPUs - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
             fieldhlp.helpbox.Items.Add((st))
             st = " "
             fieldhlp.helpbox.Items.Add((st))
@@ -394,8 +394,8 @@ Partial Friend Class lparscr
         Dim Index As Short = LCPUNUM.GetIndex(eventSender)
         LCPUNUM(Index).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
 
-        ' CDbl throws on empty or non-numeric text, so leaving this box blank raises an error.
-        If CDbl(LCPUNUM(Index).Text) > CDbl(build2_Form.numcpus.Text) Then
+        ' Empty or non-numeric text is left as it is.
+        If IsNumeric(LCPUNUM(Index).Text) AndAlso CDbl(LCPUNUM(Index).Text) > CDbl(build2_Form.numcpus.Text) Then
             LCPUNUM(Index).Text = screen1s_Form.numcpus.Text
         End If
     End Sub
@@ -418,7 +418,7 @@ Partial Friend Class lparscr
         Dim st As String
 
         If KeyCode = 112 Then
-            st = "Field Name => MIPS - (LPAR #" & Str((Index + 1)) & ")"
+            st = "Field Name => MIPS - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
             fieldhlp.helpbox.Items.Add((st))
             st = " "
             fieldhlp.helpbox.Items.Add((st))
