@@ -85,6 +85,10 @@ Partial Friend Class mirunwiz1
             MsgBox("Maximum Miss Busy % must be between 1 and 100..Press OK to Continue", MsgBoxStyle.OkOnly, "Value Error")
             Exit Sub
         End If
+        If Not IsNumeric(numgr.Text) Then
+            MsgBox("# of Growth Rates must be between 0 and 12..Press OK to Continue", MsgBoxStyle.OkOnly, "Value Error")
+            Exit Sub
+        End If
         ' Only the first character's code is checked here. The full value is range-checked on
         ' the next lines.
         ascv = Asc(Trim(numgr.Text))
@@ -97,9 +101,17 @@ Partial Friend Class mirunwiz1
             MsgBox("# of Growth Rates must be between 0 and 12..Press OK to Continue", MsgBoxStyle.OkOnly, "Value Error")
             Exit Sub
         End If
-        ascv = Asc(numyr.Text)
-        numintv = CInt(numyr.Text)
+        If Not IsNumeric(numyr.Text) Then
+            MsgBox("Number Of Intervals must be between 0 and 12..Press OK to Continue", MsgBoxStyle.OkOnly, "Value Error")
+            Exit Sub
+        End If
+        ascv = Asc(Trim(numyr.Text))
         If ascv < 48 Or ascv > 60 Then
+            MsgBox("Number Of Intervals must be between 0 and 12..Press OK to Continue", MsgBoxStyle.OkOnly, "Value Error")
+            Exit Sub
+        End If
+        numintv = CInt(numyr.Text)
+        If numintv < 0 Or numintv > 12 Then
             MsgBox("Number Of Intervals must be between 0 and 12..Press OK to Continue", MsgBoxStyle.OkOnly, "Value Error")
             Exit Sub
         End If
@@ -137,7 +149,7 @@ Partial Friend Class mirunwiz1
         ' When control data is valid and the earlier answer was Yes, LPAR lists come from
         ' zCPbr and the per-image selection dialogs and base runs are skipped. Otherwise
         ' aarespec builds the lists interactively.
-        If Not IsNothing(zCPbr) And zCPbr.miValid And ans = vbYes Then
+        If Not IsNothing(zCPbr) AndAlso zCPbr.miValid And ans = vbYes Then
             GoTo zfindex
         Else
             GoTo aarespec
@@ -400,9 +412,15 @@ skpbsin:
             gdtmips(baseimg) = dtmips
             If zaapsw = 1 Then
                 zcalcbsy(gzcpuoh2, gzuseoh2, baseimg)
+            Else
+                gzcpuoh2(baseimg) = 0
+                gzuseoh2(baseimg) = 0
             End If
             If ziipsw = 1 Then
                 Icalcbsy(giipoh2, giuseoh2, baseimg)
+            Else
+                giipoh2(baseimg) = 0
+                giuseoh2(baseimg) = 0
             End If
         Next baseimg
 
@@ -575,7 +593,7 @@ aabbrespec:
                         dlpzhonor(I) = 0
                     End If
                     zmilpname(I) = zdlpname(I)
-                    zcpusw(cpux) = 1
+                    zcpusw(cpux + 1) = 1
                 Next I
                 If zlpcnt > 0 And dlpname(1) <> zdlpname(1) Then
                     For I = 1 To zlpcnt
@@ -617,7 +635,7 @@ aabbrespec:
                         dlpihonor(I) = 0
                     End If
                     imilpname(I) = idlpname(I)
-                    icpusw(cpux) = 1
+                    icpusw(cpux + 1) = 1
                 Next I
                 If ilpcnt > 0 And dlpname(1) <> idlpname(1) Then
                     For I = 1 To ilpcnt
@@ -848,7 +866,7 @@ aabbrespec:
                         zFLMIPS(Q) = 0
                     Next Q
                 End If
-                zhonor = zdhonor(baseimg)
+                zhonor = zdhonor(1)
                 sfillzpscr()
 
                 ziipsw = icpusw(cpux + 1)
