@@ -374,9 +374,11 @@ FNAMESET:
         iconfig_Form.Text = "ZIIP Configuration Screen  Config Filename = " & nam
         iworkl_Form.Text = "ZIIP Workload Screen  Config Filename = " & nam
         ilparscr_Form.Text = "ZIIP LPAR Screen  Config Filename = " & nam
-' Any error while saving jumps here and ends without a message.
+        Exit Sub
+' Any error while saving jumps here, closes the file and reports the error.
 PROBLEM:
-
+        FileClose(1)
+        MsgBox(Str(Err.Number) & " " & ErrorToString(), MsgBoxStyle.OkOnly, "ERROR SAVING " & nam)
         Exit Sub
     End Sub
 
