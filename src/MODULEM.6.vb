@@ -418,7 +418,7 @@ Partial Module MODULEM
         ' This intruduced a problem at very low arrival rates (values like FARRIV = 0.001 FPATH = 0.1 and Fterms =15) as the FRESPC(i) ends with very high values.
         ' therefore a test ensuring that the arrival rates is more than 0.
         If FARRIV(i) <= 0 Then
-
+            ff7 = 0
         Else
             ' This is Double division, so a zero denominator gives Infinity or NaN rather than an
             ' exception.
