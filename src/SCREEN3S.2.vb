@@ -178,7 +178,7 @@ Partial Friend Class screen3s
 		' Key code 112 is F1. The help lines are added to fieldhlp.helpbox and the dialog is shown
 		' modally.
 		If KeyCode = 112 Then
-			tMsg = "Field Name => # OF LCPUs - (LPAR #" & Str(Index + 1) & ")"
+			tMsg = "Field Name => # OF LCPUs - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(tMsg)
 			tMsg = " "
 			fieldhlp.helpbox.Items.Add(tMsg)
@@ -203,8 +203,9 @@ Partial Friend Class screen3s
 		Dim Index As Short = LCPUNUM.GetIndex(eventSender)
 		LCPUNUM(Index).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
 		' Caps the logical CPU count at the CPU count on screen1s_Form, formatted as "##.#0" (8
-		' shows as "8.00"). CDbl raises an error if either box is blank or not numeric.
-		If CDbl(LCPUNUM(Index).Text) > CDbl(screen1s_Form.numcpus.Text) Then
+		' shows as "8.00"). A blank or non-numeric entry here is left as it is. CDbl raises an
+		' error if the CPU count box on screen1s_Form is blank or not numeric.
+		If IsNumeric(LCPUNUM(Index).Text) AndAlso CDbl(LCPUNUM(Index).Text) > CDbl(screen1s_Form.numcpus.Text) Then
 			LCPUNUM(Index).Text = VB6.Format(CDbl(screen1s_Form.numcpus.Text), "##.#0")
 		End If
 	End Sub
@@ -248,7 +249,7 @@ Partial Friend Class screen3s
 		Dim tMsg As String
 		Dim Index As Short = lpdel.GetIndex(eventSender)
 		If KeyCode = 112 Then
-			tMsg = "Field Name => Delete Pushbutton - (LPAR #" & Str(Index + 1) & ")"
+			tMsg = "Field Name => Delete Pushbutton - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(tMsg)
 			tMsg = " "
 			fieldhlp.helpbox.Items.Add(tMsg)
@@ -277,7 +278,7 @@ Partial Friend Class screen3s
 		Dim tMsg As String
 		Dim Index As Short = LPMIPS.GetIndex(eventSender)
 		If KeyCode = 112 Then
-			tMsg = "Field Name => MIPS - (LPAR #" & Str(Index + 1) & ")"
+			tMsg = "Field Name => MIPS - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(tMsg)
 			tMsg = " "
 			fieldhlp.helpbox.Items.Add(tMsg)
