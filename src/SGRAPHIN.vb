@@ -22,26 +22,6 @@ Partial Friend Class sgraphin
 		End If
 	End Sub
 
-	Private Sub Check1_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Check1.KeyUp
-		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		Dim Index As Short = Check1.GetIndex(eventSender)
-		' Only Enter (key code 13) is handled here. Other keys are ignored.
-		If KeyCode <> 13 Then Exit Sub
-		If Check1(Index).CheckState = 1 Then
-			If graphnum = 4 Then
-				graphnum = graphnum + 1
-				Check1(Index).CheckState = 0
-				Beep()
-			Else
-				graphnum = graphnum + 1
-			End If
-		Else
-			graphnum = graphnum - 1
-		End If
-		
-	End Sub
-
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		Me.Close()
 	End Sub
