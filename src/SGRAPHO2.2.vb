@@ -101,6 +101,7 @@ Partial Friend Class sgrapho2
 
 		For x = 0 To 10
 			ylabel(x).Left = ylabel(x).Left * scrxa
+			ylabel(x).Top = g2y2 - 9 - x * yrng
 			ylabel(x).Height = ylabel(x).Height * scrya
 			ylabel(x).Width = ylabel(x).Width * scrxa
 			ylabel(x).Font = VB6.FontChangeSize(ylabel(x).Font, fsize)
