@@ -539,7 +539,7 @@ recalib1:
                         x = zncpu * PTEMP2 / 90
                         If x < 1 Then x = 1
                         fr = x - Int(x)
-                        If zncpu + 1 > nwayeff.Length Then
+                        If Int(x) + 1 > nwayeff.Length Then
                             enwayeffx = nwayeff(Int(x))
                         Else
                             enwayeffx = nwayeff(Int(x)) - fr * (nwayeff(Int(x)) - nwayeff(Int(x) + 1))
@@ -1123,7 +1123,7 @@ noicorder:
                     End If
                     If (icapsw(1) = "Y") Then
                         If ifcputotm / (incpu * (FTIME - 1)) > ilpfwt(1) + 0.01 Then
-                            If (ipcpu > (ilpfwt(1) * incpu)) Then
+                            If (ipcpu > (ilpfwt(1) * incpu / iNLCPUx)) Then
                                 zilpint = 1
                             End If
                         End If
@@ -1626,6 +1626,7 @@ setm8x1:
                             counteri = 1
                             couteri = 1
                         End If
+                        iFCPULEFT = iFCPULEFT - xijk
                         If iFCPULEFT <= 0 Then
                             zilpint = 1
                             counteri = 1
@@ -1766,7 +1767,7 @@ termjobb:
                         NSTATEMT(a, m) = 3
                         Continue For
 setm7xb:
-                        If lpint = 1 And zzlpint = 1 And zzlpint = 1 Then GoTo endicdf2
+                        If lpint = 1 And zzlpint = 1 And zilpint = 1 Then Continue Do
                         If zzlpint = 1 Then Continue For
                         zFSRUMT(a, m) = FSRUMT(a, m) * zcpratio
                         xijk = FAVAILMT(a, m)
@@ -1792,6 +1793,7 @@ setm7xb:
                             zzlpint = 1
                             couterz = 1
                         End If
+                        zFSCPUMT(a, m) = zFSCPUMT(a, m) - xijk
                         If (zFSRUMT(a, m) > 0) Then
                             Call zorgselect(decsw, counterz, zzlpint, a)
                             Select Case decsw
