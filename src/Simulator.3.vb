@@ -250,7 +250,6 @@ zbb:
 
     If incpu < 1 Or incpu > 141 Then Beep() : iconfig_Form.WindowState = FormWindowState.Maximized : MsgBox("Number Of zIIP CPUs Must Be Between 1-" & 141, MsgBoxStyle.OkOnly, "zIIP CONFIG SCREEN ERROR") : errsw = 9 : Exit Sub
 
-    iNLCPU(j) = 1
     gg = 1
     iLASSIGN = 0
     Dim bimips As Double = adjifmips
