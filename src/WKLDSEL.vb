@@ -848,6 +848,7 @@ lprdone:
             seltypeObj = New seltype(rowindex)
             seltypeObj.sizeIt()
             seltypeObj.ShowDialog()
+            seltypeObj.Dispose()
         Else
             dgvWklds.Rows(rowindex).Cells(0).Value = " "
         End If
@@ -895,7 +896,7 @@ lprdone:
 
         On Error GoTo zaaperror
         FileOpen(2, build2_Form.zaaptext.Text, OpenMode.Input)
-        If EOF(2) Then GoTo badread
+        If EOF(2) Then GoTo zaaplp2
 
         bdstr = LineInput(2)
 
@@ -1024,7 +1025,7 @@ readziip:
 
         On Error GoTo ziiperror
         FileOpen(2, build2_Form.ziiptext.Text, OpenMode.Input)
-        If EOF(2) Then GoTo badread
+        If EOF(2) Then GoTo ziiplp2
 
         bdstr = LineInput(2)
 
@@ -1286,6 +1287,7 @@ readargs:
                 ' set.
                 If bzaapsw = 0 And bifa(wcount) > 0 Then
                     MsgBox("No ZAAPs defined while Workloads show IFA/AAP Busy!", MsgBoxStyle.OKOnly, "Error")
+                    FileClose()
                     errsw = 1
                     Exit Sub
                 End If
@@ -1297,6 +1299,7 @@ readargs:
 
                     If bziipsw = 0 And biip(wcount) > 0 Then
                         MsgBox("No ZIIPs defined while Workloads show IIP Busy!", MsgBoxStyle.OKOnly, "Error")
+                        FileClose()
                         errsw = 1
                         Exit Sub
                     End If
@@ -1367,7 +1370,7 @@ readargs:
                 ' 8 exceeds 300.
                 If wcount + 8 > 300 Then
                     MsgBox("# of Workloads Exceeds Size of Grid!", MsgBoxStyle.OKOnly, "Error")
-                    Exit Sub
+                    GoTo ziaperror
                 End If
             Else
                 ' Matching records are taken to be contiguous, so the first non-matching line
