@@ -193,10 +193,13 @@ initialized = True
         Dim J As Integer
         ' Clamps the engine count to 1..141 before the LPAR caps below use it. The " 1" with a
         ' leading space still parses to 1 in CInt and CDbl.
-        If CInt(numcpus.Text) > 141 Then
+        If Not IsNumeric(numcpus.Text) Then
+            numcpus.Text = " 1"
+        End If
+        If CDbl(numcpus.Text) > 141 Then
             numcpus.Text = CStr(141)
         End If
-        If CInt(numcpus.Text) < 1 Then
+        If CDbl(numcpus.Text) < 1 Then
             numcpus.Text = " 1"
         End If
         J = 0
