@@ -696,6 +696,10 @@ DONEOK:
 
 	
     Private Sub selwkl_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles selwkl.Click
+        If Not IsNumeric(build2_Form.CPUSPEED.Text) Or Not IsNumeric(build2_Form.numcpus.Text) Then
+            MsgBox("Enter a numeric CPU Speed and # of CPUs", MsgBoxStyle.OkOnly, "Input Error")
+            Exit Sub
+        End If
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         ' A new WKLDSEL is built on every click, replacing the form held in WKLDSEL_Form. readwkls
         ' runs before errsw is tested.
@@ -716,8 +720,7 @@ DONEOK:
         End If
 
         build2_Result_cpu = cpudescr.Text
-        ' CDbl throws on empty or non-numeric text, so CPU speed and CPU count must hold numbers
-        ' before this step.
+        ' CPU speed and CPU count hold numbers here, as checked at the top.
         build2_Result_fmips = CDbl(build2_Form.CPUSPEED.Text)
         ' CInt rounds halves to even. For example, "4.5" gives 4 and "5.5" gives 6.
         build2_Result_NCPU = CInt(CDbl(build2_Form.numcpus.Text))
