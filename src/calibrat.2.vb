@@ -25,7 +25,7 @@ Partial Friend Class calibrat
 					' index 7.
 					If ctarg(ix - 1).Text <> "" Then
 						zfctarg(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(ctarg(ix - 1).Text)
-						zfmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
+						If maxd(ix - 1).Text <> "" Then zfmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
 						ctarg(ix - 1).Text = VB6.Format(fctarg(CInt(CDbl(wklnum(ix - 1).Text))), "####.#0")
 						maxd(ix - 1).Text = VB6.Format(fmaxd(CInt(CDbl(wklnum(ix - 1).Text))), "####.#0")
 					End If 
@@ -34,7 +34,7 @@ Partial Friend Class calibrat
 				For ix = 1 To 20
 					If ctarg(ix - 1).Text <> "" Then
 						ifctarg(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(ctarg(ix - 1).Text)
-						ifmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
+						If maxd(ix - 1).Text <> "" Then ifmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
 						ctarg(ix - 1).Text = VB6.Format(fctarg(CInt(CDbl(wklnum(ix - 1).Text))), "####.#0")
 						maxd(ix - 1).Text = VB6.Format(fmaxd(CInt(CDbl(wklnum(ix - 1).Text))), "####.#0")
 					End If 
@@ -65,7 +65,7 @@ Partial Friend Class calibrat
 		Dim helpstr As String
 		' Key code 112 is F1.
 		If KeyCode = 112 Then
-			helpstr = "Field Name => Max % Difference - (Workload #" & Str(Index + 1) & ")"""
+			helpstr = "Field Name => Max % Difference - (Workload #" & wklnum(Index).Text & ")"""
 			' The lines are added to the help list box, which is then shown modally.
 			fieldhlp.helpbox.Items.Add(CType(helpstr, Object))
 			helpstr = " "
@@ -124,14 +124,14 @@ Partial Friend Class calibrat
 			If ctarg(ix - 1).Visible Then
 				Select Case gpzpsw
 					Case 1
-						fctarg(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(ctarg(ix - 1).Text)
-						fmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
+						If ctarg(ix - 1).Text <> "" Then fctarg(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(ctarg(ix - 1).Text)
+						If maxd(ix - 1).Text <> "" Then fmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
 					Case 2
-						zfctarg(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(ctarg(ix - 1).Text)
-						zfmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
+						If ctarg(ix - 1).Text <> "" Then zfctarg(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(ctarg(ix - 1).Text)
+						If maxd(ix - 1).Text <> "" Then zfmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
 					Case 3
-						ifctarg(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(ctarg(ix - 1).Text)
-						ifmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
+						If ctarg(ix - 1).Text <> "" Then ifctarg(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(ctarg(ix - 1).Text)
+						If maxd(ix - 1).Text <> "" Then ifmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
 				End Select
 			End If 
 		Next ix
@@ -198,7 +198,7 @@ Partial Friend Class calibrat
 				For ix = 1 To 20
 					If ctarg(ix - 1).Text <> "" Then
 						fctarg(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(ctarg(ix - 1).Text)
-						fmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
+						If maxd(ix - 1).Text <> "" Then fmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
 						ctarg(ix - 1).Text = VB6.Format(zfctarg(CInt(CDbl(wklnum(ix - 1).Text))), "####.#0")
 						maxd(ix - 1).Text = VB6.Format(zfmaxd(CInt(CDbl(wklnum(ix - 1).Text))), "####.#0")
 					End If 
@@ -209,7 +209,7 @@ Partial Friend Class calibrat
 				For ix = 1 To 20
 					If ctarg(ix - 1).Text <> "" Then
 						ifctarg(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(ctarg(ix - 1).Text)
-						ifmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
+						If maxd(ix - 1).Text <> "" Then ifmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
 						ctarg(ix - 1).Text = VB6.Format(zfctarg(CInt(CDbl(wklnum(ix - 1).Text))), "####.#0")
 						maxd(ix - 1).Text = VB6.Format(zfmaxd(CInt(CDbl(wklnum(ix - 1).Text))), "####.#0")
 					End If 
@@ -232,7 +232,7 @@ Partial Friend Class calibrat
 				For ix = 1 To 20
 					If ctarg(ix - 1).Text <> "" Then
 						fctarg(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(ctarg(ix - 1).Text)
-						fmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
+						If maxd(ix - 1).Text <> "" Then fmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
 						ctarg(ix - 1).Text = VB6.Format(ifctarg(CInt(CDbl(wklnum(ix - 1).Text))), "####.#0")
 						maxd(ix - 1).Text = VB6.Format(ifmaxd(CInt(CDbl(wklnum(ix - 1).Text))), "####.#0")
 					End If 
@@ -241,7 +241,7 @@ Partial Friend Class calibrat
 				For ix = 1 To 20
 					If ctarg(ix - 1).Text <> "" Then
 						zfctarg(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(ctarg(ix - 1).Text)
-						zfmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
+						If maxd(ix - 1).Text <> "" Then zfmaxd(CInt(CDbl(wklnum(ix - 1).Text))) = CDbl(maxd(ix - 1).Text)
 						ctarg(ix - 1).Text = VB6.Format(ifctarg(CInt(CDbl(wklnum(ix - 1).Text))), "####.#0")
 						maxd(ix - 1).Text = VB6.Format(ifmaxd(CInt(CDbl(wklnum(ix - 1).Text))), "####.#0")
 					End If 
