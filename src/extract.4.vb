@@ -30,6 +30,7 @@ Partial Friend Class extract
 		If Option5(0).Checked Then
 			
 			timfiltsw = 1
+			If Not (IsNumeric(tim1hh.Text) And IsNumeric(tim1mm.Text) And IsNumeric(tim2hh.Text) And IsNumeric(tim2mm.Text)) Then GoTo numerror
 			' Times become minutes since midnight, so 13:30 gives 13 * 60 + 30 = 810. Only the
 			' combined value is passed on.
 			tim1targ = CInt(tim1hh.Text) * 60 + CInt(tim1mm.Text)
@@ -44,6 +45,7 @@ Partial Friend Class extract
 		If Option6(0).Checked Then
 			
 			datfiltsw = 1
+			If Not (IsNumeric(dat1mm.Text) And IsNumeric(dat1dd.Text) And IsNumeric(dat1yy.Text) And IsNumeric(dat2mm.Text) And IsNumeric(dat2dd.Text) And IsNumeric(dat2yy.Text)) Then GoTo numerror
 			dat1mmtarg = CInt(dat1mm.Text)
 			dat1ddtarg = CInt(dat1dd.Text)
 			dat1yytarg = CInt(dat1yy.Text)
@@ -139,6 +141,7 @@ datfiltok:
 				
 			Case 1
 				
+				If Not IsNumeric(numcptext.Text) Then GoTo numerror
 				numofcps = CInt(numcptext.Text)
 				' Zero general CPUs is refused for cases 1 and 2. The zAAP and zIIP counts may be
 				' zero.
@@ -162,6 +165,7 @@ datfiltok:
 
                 End If
 
+                If Not (IsNumeric(numzaaptext.Text) And IsNumeric(numziiptext.Text)) Then GoTo numerror
                 numofzaaps = CInt(numzaaptext.Text)
                 numofziips = CInt(numziiptext.Text)
                 ipsname = ipsfname.Text
@@ -202,6 +206,7 @@ datfiltok:
 
 			Case 2
 				
+				If Not (IsNumeric(numcptext.Text) And IsNumeric(numzaaptext.Text) And IsNumeric(numziiptext.Text)) Then GoTo numerror
 				numofcps = CInt(numcptext.Text)
 				If numofcps = 0 Then
 					
@@ -229,6 +234,11 @@ datfiltok:
 		End Select
 		
 		' Only the success path reaches this reset; every error path resets the cursor itself.
+		Me.Cursor = System.Windows.Forms.Cursors.Default
+		Exit Sub
+		
+numerror: 
+		MsgBox("Invalid number specified!", MsgBoxStyle.OkOnly, "Format Error")
 		Me.Cursor = System.Windows.Forms.Cursors.Default
 		
 	End Sub
