@@ -864,6 +864,7 @@ Partial Module Extractm
                     If zlpname(n) = lpname(m) Then GoTo 27
                 Next
             Next
+            xfact2 = 1
             GoTo 26
         End If
 27:
@@ -1122,8 +1123,10 @@ Partial Module Extractm
         ' Values are written in lpname order, the same order as the header columns, and the
         ' row ends with the total.
         For n = 1 To numlps - 1
-            Print(2, lpbusy(n) & mixdn2)
-            Print(5, plcp(n) & mixdn2 & pwt(n) & mixdn2 & pcap(n) & mixdn2)
+            If Not (n > 1 And lpname(n) = lpname(n - 1)) Then
+                Print(2, lpbusy(n) & mixdn2)
+                Print(5, plcp(n) & mixdn2 & pwt(n) & mixdn2 & pcap(n) & mixdn2)
+            End If
         Next
         PrintLine(2, totbusn)
         PrintLine(5, "X")
@@ -1297,8 +1300,10 @@ Partial Module Extractm
                     pcap(n) = "NO "
                 Next
                 For n = 1 To znumlps - 1
-                    Print(3, lpbusy(n) & mixdn2)
-                    Print(6, plcp(n) & mixdn2 & pwt(n) & mixdn2 & pcap(n) & mixdn2)
+                    If Not (n > 1 And zlpname(n) = zlpname(n - 1)) Then
+                        Print(3, lpbusy(n) & mixdn2)
+                        Print(6, plcp(n) & mixdn2 & pwt(n) & mixdn2 & pcap(n) & mixdn2)
+                    End If
                 Next
                 PrintLine(3, totbusn)
                 PrintLine(6, "X")
@@ -1486,8 +1491,10 @@ Partial Module Extractm
                     pcap(n) = "NO "
                 Next
                 For n = 1 To inumlps - 1
-                    Print(4, lpbusy(n) & mixdn2)
-                    Print(7, plcp(n) & mixdn2 & pwt(n) & mixdn2 & pcap(n) & mixdn2)
+                    If Not (n > 1 And ilpname(n) = ilpname(n - 1)) Then
+                        Print(4, lpbusy(n) & mixdn2)
+                        Print(7, plcp(n) & mixdn2 & pwt(n) & mixdn2 & pcap(n) & mixdn2)
+                    End If
                 Next
                 PrintLine(4, totbusn)
                 PrintLine(7, "X")
@@ -1587,13 +1594,14 @@ Partial Module Extractm
         If Mid(lin, 3 + offset, 5) = "TOTAL" Then
             ' A TOTAL line while hfv3 is still 1 means no partition row was matched in this
             ' section, so the search moves on to the next PARTITION DATA heading. Otherwise a
-            ' 0 is written for every partition not yet seen, and the row is finished at label
-            ' 43, shared with the general pass.
+            ' 0 is written for every partition not yet seen, and the row is finished with the
+            ' running total.
             If hfv3 = 1 Then GoTo 84
             For n = hfv3 To numlps - 1
                 Print(2, 0 & mixdn2)
             Next
-            GoTo 43
+            PrintLine(2, dupbusy)
+            GoTo 83
         End If
 94:
         ' hfv3 indexes the next expected name in lpname. When a row carries a different name,
@@ -1604,7 +1612,7 @@ Partial Module Extractm
             If hfv3 > 1 Then
                 Print(2, 0 & mixdn2)
                 hfv3 += 1
-                If hfv3 = numlps Then GoTo 94
+                If hfv3 = numlps Then GoTo 87
                 GoTo 86
             End If
         Else
@@ -1633,6 +1641,7 @@ Partial Module Extractm
 88:
         readmode = 1
         If extrlpar_READLINE(readmode, rectyp, reading, eofgcp, eofzcp, eoficp, eoffcp, eofccp) = 1 Then GoTo 89
+87:
         If Mid(lin, 1 + offset, 10) <> "*PHYSICAL*" Then GoTo 88
         ' rx still holds the position computed from the last partition row. The *PHYSICAL*
         ' line's value is read at that position and added to the row total.
@@ -1799,14 +1808,16 @@ Partial Module Extractm
         FileOpen(1, rmfinfn, OpenMode.Input)
         On Error GoTo 0
         ' The SMT pass has no exit from its loop except the Return taken when
-        ' extrlpar_READLINE reports 1. That is why control never falls through into errtrap1
-        ' below.
+        ' extrlpar_READLINE reports 1, which has closed every file by then. That is why control
+        ' never falls through into errtrap1 below. A new CPU activity header goes back to label
+        ' 106, so each section is filtered again.
         rectyp = 6
         PrintLine(11, Chr(34) & "Sysid" & Chr(34) & mixdn2 & Chr(34) & "Date" & Chr(34) & mixdn2 & Chr(34) & "Time" & Chr(34) & mixdn2 & Chr(34) & "SMT Mode" & Chr(34) & mixdn2 & Chr(34) & "SMT Max Factor" & Chr(34))
         WriteLine(11, " ")
 104:
         readmode = 1
         If extrlpar_READLINE(readmode, rectyp, reading, eofgcp, eofzcp, eoficp, eoffcp, eofccp) = 1 Then Return
+106:
         If Mid(lin, 56 + offset, 12) <> "C P U  A C T" Then GoTo 104
         ' The line after each CPU activity header is read with readmode 2, and only that line
         ' decides, through chkfilters, whether this section's SMT data is written.
@@ -1816,10 +1827,12 @@ Partial Module Extractm
         While 1 = 1
             readmode = 1
             If extrlpar_READLINE(readmode, rectyp, reading, eofgcp, eofzcp, eoficp, eoffcp, eofccp) = 1 Then Return
+            If Mid(lin, 56 + offset, 12) = "C P U  A C T" Then GoTo 106
             If Mid(lin, 14 + offset, 15) = "MULTI-THREADING" Then
 105:
                 readmode = 1
                 If extrlpar_READLINE(readmode, rectyp, reading, eofgcp, eofzcp, eoficp, eoffcp, eofccp) = 1 Then Return
+                If Mid(lin, 56 + offset, 12) = "C P U  A C T" Then GoTo 106
                 If Mid(lin, 7 + offset, 3) <> "IIP" Then GoTo 105
                 ' Only the first IIP row after each MULTI-THREADING heading is used. The mode
                 ' is a single character at column 17 and the maximum factor is five characters
