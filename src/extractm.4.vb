@@ -13,6 +13,9 @@ Partial Module Extractm
                 dat = Mid(lin, 67, 10)
                 ' The time is on the following line, which is read here but not counted against
                 ' rnum.
+                If EOF(1) Then
+                    Return (1)
+                End If
                 lin = LineInput(1)
                 tim = Mid(lin, 67, 8)
             End If
