@@ -245,9 +245,9 @@ Partial Friend Class iblparscr
             lpnm(i - 1).Visible = True
             LCPUNUM(i - 1).Visible = True
             lpwt(i - 1).Visible = True
-            ' The first row of every page has its MIPS box hidden. sgetiblpscr still reads that
+            ' LPAR 1 has its MIPS box hidden. sgetiblpscr still reads that
             ' box back, so the value filled here is the one that gets stored.
-            If i = 1 Then
+            If k = 1 Then
                 LPMIPS.Item(i - 1).Visible = False
             Else
                 LPMIPS.Item(i - 1).Visible = True
@@ -331,8 +331,8 @@ Partial Friend Class iblparscr
 		' create list box for help
 		'    ********************
 		If KeyCode = 112 Then
-			' index + 1 is the row's position on the current page.
-			hmsg = "Field Name => # OF LCPUs - (LPAR #" & Str(index + 1) & ")"
+			' The LPAR number is taken from the row's LPAR number field.
+			hmsg = "Field Name => # OF LCPUs - (LPAR #" & Str(CInt(LPNUM(index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(hmsg)
 			hmsg = " "
 			fieldhlp.helpbox.Items.Add(hmsg)
@@ -355,7 +355,7 @@ Partial Friend Class iblparscr
 		' &HFF0000 is blue in BGR, which restores the unfocused color.
 		LCPUNUM(index).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
 		' The limit used here is bincpu, while sgetiblpscr caps at incpu when storing.
-		If LCPUNUM(index).Text > bincpu Then LCPUNUM(index).Text = bincpu
+		If IsNumeric(LCPUNUM(index).Text) AndAlso LCPUNUM(index).Text > bincpu Then LCPUNUM(index).Text = bincpu
 	End Sub
 	
 	Private Sub LPMIPS_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles LPMIPS.TextChanged
@@ -374,7 +374,7 @@ Partial Friend Class iblparscr
 		' create list box for help
 		'    ********************
 		If KeyCode = 112 Then
-			hmsg = "Field Name => MIPS - (LPAR #" & Str(index + 1) & ")"
+			hmsg = "Field Name => MIPS - (LPAR #" & Str(CInt(LPNUM(index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(hmsg)
 			hmsg = " "
 			fieldhlp.helpbox.Items.Add(hmsg)
@@ -459,7 +459,7 @@ Partial Friend Class iblparscr
 		' create list box for help
 		'    ********************
 		If KeyCode = 112 Then
-			hmsg = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(index + 1) & ")"
+			hmsg = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(CInt(LPNUM(index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(hmsg)
 			hmsg = " "
 			fieldhlp.helpbox.Items.Add(hmsg)
