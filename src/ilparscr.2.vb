@@ -278,7 +278,7 @@ Partial Friend Class ilparscr
 		' "LPAR # 3".
 		If KeyCode = 112 Then 'Handle the Help Request
 			'HELP CONTEXT ID 20015
-			fldname = "Field Name => # OF LCPUs - (LPAR #" & Str(index + 1) & ")"
+			fldname = "Field Name => # OF LCPUs - (LPAR #" & Str(CInt(LPNUM(index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add((fldname))
 			fldname = " "
 			fieldhlp.helpbox.Items.Add((fldname))
@@ -301,9 +301,9 @@ Partial Friend Class ilparscr
 		Dim index As Short = LCPUNUM.GetIndex(eventSender)
 		LCPUNUM(index).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
 		' The CPU count is clamped to the configured number of CPUs; for example, 12 entered
-		' against 8 CPUs becomes 8. Both boxes must hold numeric text, because CDbl raises an
-		' exception otherwise.
-		If CDbl(LCPUNUM(index).Text) > CDbl(iconfig_Form.numcpus.Text) Then LCPUNUM(index).Text = VB6.Format(CDbl(iconfig_Form.numcpus.Text), "##.#0")
+		' against 8 CPUs becomes 8. A non-numeric CPU count is left as typed, and the configured
+		' CPUs box must hold numeric text, because CDbl raises an exception otherwise.
+		If IsNumeric(LCPUNUM(index).Text) AndAlso CDbl(LCPUNUM(index).Text) > CDbl(iconfig_Form.numcpus.Text) Then LCPUNUM(index).Text = VB6.Format(CDbl(iconfig_Form.numcpus.Text), "##.#0")
 	End Sub
 	
 	Private Sub lpdel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lpdel.Click
@@ -356,7 +356,7 @@ Partial Friend Class ilparscr
 		Dim index As Short = lpdel.GetIndex(eventSender)
 		If KeyCode = 112 Then 'Handle the Help Request
 			'HELP CONTEXT ID 20020
-			fldname = "Field Name => Delete Pushbutton - (LPAR #" & Str(index + 1) & ")"
+			fldname = "Field Name => Delete Pushbutton - (LPAR #" & Str(CInt(LPNUM(index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add((fldname))
 			fldname = " "
 			fieldhlp.helpbox.Items.Add((fldname))
@@ -389,7 +389,7 @@ Partial Friend Class ilparscr
 		Dim index As Short = LPMIPS.GetIndex(eventSender)
 		If KeyCode = 112 Then 'Handle the Help Request
 			'HELP CONTEXT ID 20036
-			fldname = "Field Name => MIPS - (LPAR #" & Str(index + 1) & ")"
+			fldname = "Field Name => MIPS - (LPAR #" & Str(CInt(LPNUM(index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add((fldname))
 			fldname = " "
 			fieldhlp.helpbox.Items.Add((fldname))
