@@ -29,7 +29,7 @@ Partial Friend Class ilparwiz
             ziipCap(lz) = MODULEM.icapsw(lz)
             combCap(lz) = ziipCap(lz)
             ziipMips(lz) = CStr(MODULEM.iFLMIPS(lz))
-            combMips(lz) = combMips(lz)
+            combMips(lz) = ziipMips(lz)
         Next lz
 
         zaapLparNo = MODULEM.zmlpars
@@ -181,26 +181,29 @@ Partial Friend Class ilparwiz
             Option2(k - 1).Visible = False
         Next k
 
-        ' The paging buttons depend only on imlpars, the zIIP LPAR count, in both views.
-        If MODULEM.imlpars < 16 Then
+        ' The paging buttons depend on the LPAR count of the view shown: combLparNo in the combined
+        ' view and imlpars, the zIIP LPAR count, otherwise.
+        Dim lparCount As Integer
+        If zAAPonzIIPCB.Checked = True Then lparCount = combLparNo Else lparCount = MODULEM.imlpars
+        If lparCount < 16 Then
             Next_Renamed.Visible = False
             back.Visible = False
         Else
-            ' n is the number of rows on this page, at most 15; e.g. imlpars 20 with startw 16
+            ' n is the number of rows on this page, at most 15; e.g. lparCount 20 with startw 16
             ' gives n 5, so the buttons sit just under row 5.
-            n = MODULEM.imlpars - startw + 1
+            n = lparCount - startw + 1
             If n > 15 Then n = 15
             Next_Renamed.Top = VB6.TwipsToPixelsY((VB6.PixelsToTwipsY(CInt(lpnm(n - 1).Top)) + VB6.PixelsToTwipsY(CInt(lpnm(n - 1).Height))))
             back.Top = VB6.TwipsToPixelsY((VB6.PixelsToTwipsY(CInt(lpnm(n - 1).Top)) + VB6.PixelsToTwipsY(CInt(lpnm(n - 1).Height))))
             Next_Renamed.Visible = True
             back.Visible = True
 
-            ' startw 1 is the first page; startw + 14 reaching imlpars is the last, e.g. 16 + 14 =
+            ' startw 1 is the first page; startw + 14 reaching lparCount is the last, e.g. 16 + 14 =
             ' 30 >= 20.
             If startw = 1 Then
                 Next_Renamed.Enabled = True
                 back.Enabled = False
-            ElseIf (startw + 14) >= MODULEM.imlpars Then
+            ElseIf (startw + 14) >= lparCount Then
                 Next_Renamed.Enabled = False
                 back.Enabled = True
             Else
@@ -290,7 +293,7 @@ Partial Friend Class ilparwiz
         Dim Fld As String
         Dim Index As Short = LCPUNUM.GetIndex(eventSender)
         If KeyCode = 112 Then
-            Fld = "Field Name => # OF LCPUs - (LPAR #" & Str(Index + 1) & ")"
+            Fld = "Field Name => # OF LCPUs - (LPAR #" & Str(CDbl(LPNUM(0).Text) + Index) & ")"
             fieldhlp.helpbox.Items.Add(((CObj(Fld))))
             Fld = " "
             fieldhlp.helpbox.Items.Add(((CObj(Fld))))
@@ -311,7 +314,7 @@ Partial Friend Class ilparwiz
         Dim Index As Short = LCPUNUM.GetIndex(eventSender)
         LCPUNUM(Index).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
         ' On leaving, the LCPU count is held to no more than the engine count shown in NUMCPUS.
-        If CDbl(LCPUNUM(Index).Text) > CDbl(NUMCPUS.Text) Then
+        If IsNumeric(LCPUNUM(Index).Text) AndAlso CDbl(LCPUNUM(Index).Text) > CDbl(NUMCPUS.Text) Then
             LCPUNUM(Index).Text = VB6.Format(CDbl(NUMCPUS.Text), "#0.00")
         End If
     End Sub
@@ -366,7 +369,7 @@ Partial Friend Class ilparwiz
         Dim Fld As String
         Dim Index As Short = lpwt.GetIndex(eventSender)
         If KeyCode = 112 Then
-            Fld = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(Index + 1) & ")"
+            Fld = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(CDbl(LPNUM(0).Text) + Index) & ")"
             fieldhlp.helpbox.Items.Add(((CObj(Fld))))
             Fld = " "
             fieldhlp.helpbox.Items.Add(((CObj(Fld))))
@@ -397,8 +400,8 @@ Partial Friend Class ilparwiz
         ' The next page starts 15 LPARs after the first one shown, e.g. 1 becomes 16.
         startw = CDbl(LPNUM(0).Text)
         startw = startw + 15
-        ' Beeps and stays on this page when the new start is greater than zmlpars.
-        If startw > MODULEM.zmlpars Then
+        ' Beeps and stays on this page when the new start is greater than the LPAR count of the view shown.
+        If startw > If(zAAPonzIIPCB.Checked, combLparNo, MODULEM.imlpars) Then
             Beep()
         Else
             Call sfillilpwiz((startw))
@@ -509,6 +512,8 @@ Partial Friend Class ilparwiz
 
             ' The speed is shown again with two decimals, e.g. 250 becomes "250.00".
             CPUSPEED.Text = MODULEM.ifmips.ToString("###0.00")
+            ' A page past the LPAR count of the view now shown goes back to the first page.
+            If pard > If(zAAPonzIIPCB.Checked, combLparNo, MODULEM.imlpars) Then pard = 1
             sfillilpwiz(pard)
         End If
 
