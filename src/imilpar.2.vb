@@ -92,7 +92,7 @@ Partial Friend Class imilpar
 			' The logical processor count is capped at incpu before it is stored.
 			If idlcpu(n) > incpu Then
 				idlcpu(n) = incpu
-				LCPUNUM(i - 1).Text = Str(iTARGNUMCPU)
+				LCPUNUM(i - 1).Text = Str(incpu)
 			End If
 			idlpwt(n) = lpwt(i - 1).Text
 			idlpmips(n) = LPMIPS(i - 1).Text
