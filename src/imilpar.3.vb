@@ -15,7 +15,7 @@ Partial Friend Class imilpar
 		lcpunm.Text = ICPU
 		lcpspeed.Text = VB6.Format(ifmips, "####.#0")
 		lcpnums.Text = CStr(incpu)
-		lpohper.Text = CStr(iFLPAROH)
+		lpohper.Text = CStr(iDLPAROH)
 		' Forces at least one partition so the first row is always filled. This changes the shared
 		' count, not just the display.
 		If (imlpars = 0) Then imlpars = 1
@@ -59,6 +59,7 @@ Partial Friend Class imilpar
 			lpnm(k - 1).Visible = CBool(1)
 			LCPUNUM(k - 1).Visible = CBool(1)
 			lpwt(k - 1).Visible = CBool(1)
+			LPMIPS(k - 1).Visible = CBool(1)
 			Picture1(k - 1).Visible = CBool(1)
 			Option1(k - 1).Visible = CBool(1)
 			Option2(k - 1).Visible = CBool(1)
@@ -194,9 +195,8 @@ Partial Friend Class imilpar
 		Dim index As Short = LCPUNUM.GetIndex(eventSender)
 		Dim helps As String
 		If KeyCode = 112 Then
-			' The number in this text is the row position on the page (index + 1), not the
-			' partition number held in LPNUM.
-			helps = "Field Name => # OF LCPUs - (LPAR #" & Str(index + 1) & ")"
+			' LPNUM(0) holds the first partition on the page, so row index shows LPNUM(0) + index.
+			helps = "Field Name => # OF LCPUs - (LPAR #" & Str(CInt(LPNUM(0).Text) + index) & ")"
 			fieldhlp.helpbox.Items.Add(helps)
 			helps = " "
 			fieldhlp.helpbox.Items.Add(helps)
@@ -224,8 +224,8 @@ Partial Friend Class imilpar
 		Dim index As Short = LCPUNUM.GetIndex(eventSender)
 		LCPUNUM(index).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
 		' Keeps a partition's logical CPUs no higher than the total CPU count. Empty or
-		' non-numeric text in either box makes CDbl throw.
-		If CDbl(LCPUNUM(index).Text) > CDbl(lcpnums.Text) Then
+		' non-numeric text in either box is left as it is.
+		If IsNumeric(LCPUNUM(index).Text) AndAlso IsNumeric(lcpnums.Text) AndAlso CDbl(LCPUNUM(index).Text) > CDbl(lcpnums.Text) Then
 			LCPUNUM(index).Text = lcpnums.Text
 		End If
 	End Sub
@@ -248,7 +248,7 @@ Partial Friend Class imilpar
 		Dim index As Short = LPMIPS.GetIndex(eventSender)
 		Dim helps As String
 		If KeyCode = 112 Then
-			helps = "Field Name => MIPS - (LPAR #" & Str(index + 1) & ")"
+			helps = "Field Name => MIPS - (LPAR #" & Str(CInt(LPNUM(0).Text) + index) & ")"
 			fieldhlp.helpbox.Items.Add(helps)
 			helps = " "
 			fieldhlp.helpbox.Items.Add(helps)
@@ -324,7 +324,7 @@ Partial Friend Class imilpar
 		Dim index As Short = lpwt.GetIndex(eventSender)
 		Dim helps As String
 		If KeyCode = 112 Then
-			helps = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(index + 1) & ")"
+			helps = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(CInt(LPNUM(0).Text) + index) & ")"
 			fieldhlp.helpbox.Items.Add(helps)
 			helps = " "
 			fieldhlp.helpbox.Items.Add(helps)
