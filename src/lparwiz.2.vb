@@ -43,7 +43,7 @@ Partial Friend Class lparwiz
 
 		If KeyCode = 112 Then 'F1
 			' Str gives the 1-based partition number with a leading space.
-			helpstr = "Field Name => # OF LCPUs - (LPAR #" & Str(index + 1) & ")"
+			helpstr = "Field Name => # OF LCPUs - (LPAR #" & Str(CDbl(LPNUM(0).Text) + index) & ")"
 			fieldhlp.helpbox.Items.Add(helpstr)
 			helpstr = " "
 			fieldhlp.helpbox.Items.Add(helpstr)
@@ -71,7 +71,7 @@ Partial Friend Class lparwiz
 		' OLE colours are BGR: &HFF0000 is blue on leave, &HFF is red while focused.
 		LCPUNUM(index).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
 		' Caps the count at the total in lcpnums, formatted to two decimals, for example "8.00".
-		If CDbl(LCPUNUM(index).Text) > CDbl(lcpnums.Text) Then
+		If IsNumeric(LCPUNUM(index).Text) AndAlso CDbl(LCPUNUM(index).Text) > CDbl(lcpnums.Text) Then
 			LCPUNUM(index).Text = Microsoft.VisualBasic.Compatibility.VB6.Format(CDbl(lcpnums.Text), "#0.00")
 		End If
     End Sub
@@ -135,7 +135,7 @@ Partial Friend Class lparwiz
 		Dim helpstr As String
 
 		If KeyCode = 112 Then 'F1
-			helpstr = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(index + 1) & ")"
+			helpstr = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(CDbl(LPNUM(0).Text) + index) & ")"
 			fieldhlp.helpbox.Items.Add(helpstr)
 			helpstr = " "
 			fieldhlp.helpbox.Items.Add(helpstr)
