@@ -300,6 +300,7 @@ L_75:
 		' Closing goes through the same save prompt as Quit. On Yes or No, mnquit_Click ends the
 		' process with End, and this handler does not return.
 		Call mnquit_Click(mnquit, New System.EventArgs())
+		Cancel = True
 		eventArgs.Cancel = Cancel
 	End Sub
 	
