@@ -15,26 +15,26 @@ Partial Friend Class merge
 			Exit Sub
 		End If
 		
-		' The scan stops at the first empty name, so names after a gap are never merged. When all
-		' 50 are filled, the loop exits with mccode = 50, so mccode is always the count of names
-		' before the first gap.
+		' The scan stops at the first non-empty name, so mccode is its row. When all 50 are
+		' empty, the loop exits with mccode = 50.
 		For mccode = 0 To 49
-			If mcnames(CShort(mccode)).Text = "" Then Exit For
+			If mcnames(CShort(mccode)).Text <> "" Then Exit For
 		Next mccode
 		
-		If mccode = 0 Then
+		If mccode = 50 Then
 			MsgBox("Error! No Input Files Selected", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Error")
 			Exit Sub
 		End If
 		
 		Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
 		
-		' Output mode replaces any existing file. This open comes before On Error is set, so a
-		' failure here does not go to err_control.
+		' Output mode replaces any existing file. On Error is set first, so a failure here
+		' goes to err_control.
+		On Error GoTo err_control
 		FileOpen(2, mcout.Text, OpenMode.Output)
 		
-		On Error GoTo err_control
-		For mcnumm = 1 To mccode
+		For mcnumm = mccode + 1 To 50
+			If mcnames(CShort(mcnumm - 1)).Text = "" Then Continue For
 			FileOpen(1, mcnames(CShort(mcnumm - 1)).Text, OpenMode.Input)
 			' LineInput drops each line ending and PrintLine writes a new one, so every input's
 			' last line ends with a line break even if the file did not.
@@ -56,7 +56,12 @@ err_control:
 		Me.Cursor = System.Windows.Forms.Cursors.Default
 		' mcnumm - 1 is the row being read when the error happened. FileClose() with no argument
 		' closes both channels, so the output keeps whatever was written before the error.
-		MsgBox("Error while processing " & mcnames.Item(mcnumm - 1).Text, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Error")
+		' mcnumm is still 0 when the output file could not be opened.
+		If mcnumm = 0 Then
+			MsgBox("Error while processing " & mcout.Text, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Error")
+		Else
+			MsgBox("Error while processing " & mcnames.Item(mcnumm - 1).Text, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Error")
+		End If
 		FileClose()
 		
 		On Error GoTo 0
@@ -262,7 +267,7 @@ err_control:
 			label1.TabStop = True
 			label3.TabStop = True
 		End If
-		VB6.SetDefault(smultiru.Command1, True)
+		VB6.SetDefault(Command1, True)
 		MODULEM.flcount = 0
 
 	End Sub
