@@ -81,7 +81,7 @@ Partial Friend Class milpar
         Dim dresp As String
         Dim iresp As Integer
 
-        ' sfillmilpar resets this box to "0" on every page fill. DLPAROH therefore gets whatever
+        ' sfillmilpar shows the stored DLPAROH in this box on every page fill. DLPAROH therefore gets whatever
         ' the box holds the last time this runs.
         DLPAROH = CDbl(lpohper.Text)
         targnumlpars = mlpars 'set # lpars
@@ -305,7 +305,7 @@ Partial Friend Class milpar
         lcpunm.Text = targcpu
         lcpspeed.Text = VB6.Format(targmips, "####.#0")
         lcpnums.Text = CStr(targnumcpu)
-        lpohper.Text = "0"
+        lpohper.Text = CStr(DLPAROH)
         ' With no LPARs, one row is still shown for LPAR 1.
         If mlpars = 0 Then mlpars = 1
         pnum = startw - 1
@@ -464,8 +464,8 @@ Partial Friend Class milpar
         Dim Index As Short = LCPUNUM.GetIndex(eventSender)
         Dim ans As String
         If KeyCode = 112 Then
-            ' Index + 1 is the row's position on the current page, from 1 to 15.
-            ans = "Field Name => # OF LCPUs - (LPAR #" & Str(Index + 1) & ")"
+            ' LPNUM(0) holds the first LPAR on the page, so row Index shows LPAR LPNUM(0) + Index.
+            ans = "Field Name => # OF LCPUs - (LPAR #" & Str(CInt(LPNUM(0).Text) + Index) & ")"
             fieldhlp.helpbox.Items.Add(ans)
             ans = " "
             fieldhlp.helpbox.Items.Add(ans)
@@ -495,9 +495,9 @@ Partial Friend Class milpar
 
         ' &HFF0000 in BGR order is blue, the colour the field has when not being edited.
         LCPUNUM(Index).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
-        ' Both boxes must hold numeric text, or CInt throws. A value above the machine's CPU count
+        ' The check runs only when both boxes hold numeric text. A value above the machine's CPU count
         ' is replaced by that count.
-        If CInt(LCPUNUM(Index).Text) > CInt(lcpnums.Text) Then
+        If IsNumeric(LCPUNUM(Index).Text) AndAlso IsNumeric(lcpnums.Text) AndAlso CInt(LCPUNUM(Index).Text) > CInt(lcpnums.Text) Then
             LCPUNUM(Index).Text = lcpnums.Text
         End If
 
