@@ -399,6 +399,7 @@ Partial Class mirunwiz1
         Dim frm As New icputablwiz()
         Call frm.sizeIt()
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub maxmiss_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles maxmiss.Enter
@@ -458,6 +459,7 @@ Partial Class mirunwiz1
         Dim frm As New cputablwiz()
         Call frm.sizeIt()
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
 
@@ -476,6 +478,7 @@ Partial Class mirunwiz1
         Dim frm As New zcputablwiz()
         Call frm.sizeIt()
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
 
