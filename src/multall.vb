@@ -74,6 +74,10 @@ Partial Friend Class multall
 		If KeyAscii = 27 Then
 			KeyAscii = 0
 		ElseIf KeyAscii = 13 Then 
+			If Not IsNumeric(multfactor.Text) Then
+				KeyAscii = 0
+				GoTo EventExitSub
+			End If
 			multvalue = CDbl(multfactor.Text)
 			KeyAscii = 0
 			' A zero or negative factor closes the dialog with nothing changed.
@@ -110,6 +114,9 @@ EventExitSub:
 		
 		Dim xinterval As Double
 		Dim i, j, index As Short
+		If Not IsNumeric(multfactor.Text) Then
+			Exit Sub
+		End If
 		multvalue = CDbl(multfactor.Text)
 		If multvalue <= 0 Then
 			Me.Hide()
