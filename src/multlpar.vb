@@ -75,8 +75,13 @@ Friend Class multlpar
 			KeyAscii = 0
 			Me.Hide()
 		ElseIf KeyAscii = 13 Then
-			' CDbl raises an exception when the text is empty or not numeric, so nothing below
-			' runs.
+			' Text that is empty or not numeric keeps the form open with a message, and the
+			' key is marked as handled so no newline is inserted.
+			If Not IsNumeric(multfactor.Text) Then
+				MsgBox("Multiplication Factor must be numeric")
+				eventArgs.Handled = True
+				Exit Sub
+			End If
 			multvalue = CDbl(multfactor.Text)
 			KeyAscii = 0
             If multvalue > 0 Then
@@ -95,6 +100,10 @@ Friend Class multlpar
 	End Sub
 
     Private Sub OK1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OK1.Click
+        If Not IsNumeric(multfactor.Text) Then
+            MsgBox("Multiplication Factor must be numeric")
+            Exit Sub
+        End If
         multvalue = CDbl(multfactor.Text)
         If multvalue > 0 Then
             screen3s_Form.LPMIPS(lpmipsptr).Text = VB6.Format(multvalue * screen3s_Form.LPMIPS(lpmipsptr).Text, "####0.00")
