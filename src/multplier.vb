@@ -79,6 +79,10 @@ Friend Class multplier
 		' Enter scales only the screen text for this workload; unlike OK, it does not update the
 		' arrays, call growwklds or report interval changes.
 		If KeyAscii = 13 Then
+			If Not IsNumeric(multfactor.Text) Then
+				eventArgs.Handled = True
+				Exit Sub
+			End If
 			multvalue = CDbl(multfactor.Text)
 			KeyAscii = 0
 			If multvalue > 0 Then
@@ -100,6 +104,9 @@ Friend Class multplier
 	Private Sub OK1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OK1.Click
 		Dim oldInter As Double
 		Dim nasx As Integer
+		If Not IsNumeric(multfactor.Text) Then
+			Exit Sub
+		End If
 		multvalue = CDbl(multfactor.Text)
 		' A zero or negative factor closes the dialog and leaves the workload unchanged.
 		If multvalue <= 0 Then
