@@ -384,7 +384,7 @@ Partial Friend Class runwizard
     Private Sub numgr_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numgr.TextChanged
         Dim varnum As Integer
         If initialized Then
-            If IsNumeric(numgr.Text) Then
+            If IsNumeric(numgr.Text) AndAlso CDbl(numgr.Text) > Integer.MinValue AndAlso CDbl(numgr.Text) < Integer.MaxValue Then
                 varnum = CInt(numgr.Text)
             Else
                 varnum = -1
