@@ -89,10 +89,14 @@ exitB:
             Exit Sub
         End If
 
-        ' Only the first character's code is checked here.
+        If Not IsNumeric(numyr.Text) Then
+            MsgBox("Number Of Intervals must be between 0 and 12..Press OK to Continue", , "Value Error")
+            Exit Sub
+        End If
+        ' The first character's code and the value are checked here.
         zim = Asc(numyr.Text)
         numyrv = CInt(numyr.Text)
-        If zim < 48 Or zim > 60 Then
+        If zim < 48 Or zim > 60 Or numyrv > 12 Then
             MsgBox("Number Of Intervals must be between 0 and 12..Press OK to Continue", , "Value Error")
             Exit Sub
         End If
@@ -251,7 +255,7 @@ bb:
                 readsim()
                 If errsw = 1 Then
                     nam = namsave
-                    MsgBox("Error Reading " & nmx & " ..Press OK to Continue", , "File Error")
+                    MsgBox("Error Reading " & cpnam(icpuz) & " ..Press OK to Continue", , "File Error")
                     Exit Sub
                 End If
                 For iyrz = 1 To numyrv
@@ -281,16 +285,20 @@ bb:
                             If zlpname(irx) = lpname(ikix) Then GoTo lpfound
                         Next ikix
 lpfound:
-                        grn = (100 + lpgrowth(ikix, igr)) / 100
-                        zFLMIPS(irx) = grn * zFLMIPS(irx)
+                        If ikix <= mlpars Then
+                            grn = (100 + lpgrowth(ikix, igr)) / 100
+                            zFLMIPS(irx) = grn * zFLMIPS(irx)
+                        End If
                     Next irx
                     For irx = 2 To imlpars
                         For ikix = 2 To mlpars
                             If ilpname(irx) = lpname(ikix) Then GoTo lpfound2
                         Next ikix
 lpfound2:
-                        grn = (100 + lpgrowth(ikix, igr)) / 100
-                        iFLMIPS(irx) = grn * iFLMIPS(irx)
+                        If ikix <= mlpars Then
+                            grn = (100 + lpgrowth(ikix, igr)) / 100
+                            iFLMIPS(irx) = grn * iFLMIPS(irx)
+                        End If
                     Next irx
 
                     Call growwklds(99)
