@@ -362,13 +362,12 @@ Friend Class screen1s
 		Dim cpu As Integer
 		
 		numcpus.ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
-		' Empty or non-numeric text makes CInt throw here before any clamping happens.
-		If CInt(numcpus.Text) > 141 Then
+		' Val reads text that is not a number as 0, so these clamps do not throw.
+		If Val(numcpus.Text) > 141 Then
 			numcpus.Text = CStr(141)
 		End If
-		' Under Option Strict Off the text is converted to a number for this comparison. A value
-		' below 1 becomes " 1".
-		If numcpus.Text < 1 Then
+		' A value below 1, and empty or non-numeric text, becomes " 1".
+		If Not IsNumeric(numcpus.Text) OrElse Val(numcpus.Text) < 1 Then
             numcpus.Text = " 1"
 		End If
         changesw = 0
@@ -426,10 +425,10 @@ Friend Class screen1s
 	Private Sub NUMLPARS_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numlpars.Leave
 		numlpars.ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
 		' The count is kept within 0 to 60. For example, "75" becomes "60" and "-3" becomes "00".
-		If CInt(numlpars.Text) > 60 Then
+		If Val(numlpars.Text) > 60 Then
             numlpars.Text = "60"
 		End If
-		If CInt(numlpars.Text) < 0 Then
+		If Not IsNumeric(numlpars.Text) OrElse Val(numlpars.Text) < 0 Then
             numlpars.Text = "00"
 		End If
 	End Sub
@@ -471,10 +470,10 @@ Friend Class screen1s
 		k = nas
 		
 		' The count is kept within 1 to 40, the same range as the list filled in sizeIt.
-		If CInt(numwkl.Text) > 40 Then
+		If Val(numwkl.Text) > 40 Then
             numwkl.Text = "40"
 		End If
-		If CInt(numwkl.Text) < 1 Then
+		If Not IsNumeric(numwkl.Text) OrElse Val(numwkl.Text) < 1 Then
             numwkl.Text = "01"
 		End If
 	End Sub
@@ -593,6 +592,7 @@ Friend Class screen1s
 				HiperN.Checked = False
 			End If
 		End If
+		cpuPicker.Dispose()
 	End Sub
 	
 	Private Sub sel_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles sel.KeyDown
