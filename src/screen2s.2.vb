@@ -73,6 +73,8 @@ Partial Friend Class screen2s
 		' sgetscreen2 runs before the arrays are shifted, so whatever it takes from the rows is
 		' taken while the rows still line up with the old numbering.
 		sgetscreen2()
+		sgetiworkl()
+		sgetzworkl()
 		' k is the workload number shown in the row, not the row index. On the second page, row 0
 		' holds workload 21, so the right entry is removed. Text that is not a number throws here.
 		k = wklnum(Index).Text
@@ -116,9 +118,8 @@ Partial Friend Class screen2s
 		Dim txt As String
 		
 		If KeyCode = 112 Then
-			' The help text numbers the button by its row position, Index + 1, not by the wklnum
-			' shown in that row.
-			txt = "Field Name =>" & " Delete Pushbutton - (Workload #" & Str(Index + 1) & ")"
+			' The help text numbers the button by the wklnum shown in that row.
+			txt = "Field Name =>" & " Delete Pushbutton - (Workload #" & wklnum(Index).Text & ")"
 			fieldhlp.helpbox.Items.Add((txt))
 			txt = " "
 			fieldhlp.helpbox.Items.Add((txt))
@@ -449,7 +450,7 @@ Partial Friend Class screen2s
 		Dim txt As String
 		
 		If KeyCode = 112 Then
-			txt = "Field Name =>" & " Multiply Pushbutton - (Workload #" & Str(Index + 1) & ")"
+			txt = "Field Name =>" & " Multiply Pushbutton - (Workload #" & wklnum(Index).Text & ")"
 			fieldhlp.helpbox.Items.Add((txt))
 			txt = " "
 			fieldhlp.helpbox.Items.Add((txt))
