@@ -377,8 +377,13 @@ Friend Class zaapopt
         ' Fields are copied only when ZAAP is on. When it is off, the earlier bz* values are kept
         ' and the report file on the build screen is cleared.
         If bzaapsw = 1 Then
+            ' CInt and CDbl throw on text that is not numeric, such as an empty field, so such
+            ' input is rejected and the form stays open.
+            If Not IsNumeric(numcpus.Text) Or Not IsNumeric(CPUSPEED.Text) Then
+                MsgBox("Please enter numeric values for # of CPUs and CPU speed.")
+                Exit Sub
+            End If
             bzcpu = cpudescr.Text
-            ' CInt and CDbl throw on text that is not numeric, such as an empty field.
             bzncpu = CInt(numcpus.Text)
             bzfmips = CDbl(CPUSPEED.Text)
             If Option5.Checked Then
