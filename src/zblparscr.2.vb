@@ -202,9 +202,9 @@ Partial Friend Class zblparscr
 			lpnm(ic - 1).Visible = True
 			LCPUNUM(ic - 1).Visible = True
 			lpwt(ic - 1).Visible = True
-			' This test is on the slot position ic, not on the partition number wrk, so the first
-			' row of every page hides its MIPS box.
-			If ic = 1 Then
+			' This test is on the partition number wrk, not on the slot position ic, so only
+			' partition 1 hides its MIPS box.
+			If wrk = 1 Then
 				LPMIPS(ic - 1).Visible = False
 			Else
 				LPMIPS(ic - 1).Visible = True
@@ -284,8 +284,7 @@ Partial Friend Class zblparscr
 		' Key code 112 is F1. The help lines are added to fieldhlp.helpbox before it is shown as a
 		' dialog.
 		If KeyCode = 112 Then
-			' Index + 1 is the row slot on screen, not the partition number shown in LPNUM.
-			i = "Field Name => # OF LCPUs - (LPAR #" & Str(Index + 1) & ")"
+			i = "Field Name => # OF LCPUs - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add((i))
 			i = " "
 			fieldhlp.helpbox.Items.Add((i))
@@ -305,8 +304,8 @@ Partial Friend Class zblparscr
 	Private Sub LCPUNUM_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles LCPUNUM.Leave
 		Dim Index As Short = LCPUNUM.GetIndex(eventSender)
 		LCPUNUM(Index).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
-		' Empty or non-numeric text makes CDbl throw here. A larger value is cut back to bzncpu.
-		If CDbl(LCPUNUM(Index).Text) > bzncpu Then
+		' Empty or non-numeric text is left as it is. A larger value is cut back to bzncpu.
+		If IsNumeric(LCPUNUM(Index).Text) AndAlso CDbl(LCPUNUM(Index).Text) > bzncpu Then
 			LCPUNUM(Index).Text = CStr(bzncpu)
 		End If
 	End Sub
@@ -324,7 +323,7 @@ Partial Friend Class zblparscr
 		Dim i As String
 		Dim Index As Short = LPMIPS.GetIndex(eventSender)
 		If KeyCode = 112 Then
-			i = "Field Name => MIPS - (LPAR #" & Str(Index + 1) & ")"
+			i = "Field Name => MIPS - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add((i))
 			i = " "
 			fieldhlp.helpbox.Items.Add((i))
@@ -399,7 +398,7 @@ Partial Friend Class zblparscr
 		Dim i As String
 		Dim Index As Short = lpwt.GetIndex(eventSender)
 		If KeyCode = 112 Then
-			i = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(Index + 1) & ")"
+			i = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add((i))
 			i = " "
 			fieldhlp.helpbox.Items.Add((i))
