@@ -267,7 +267,7 @@ Partial Friend Class zlparscr
 		Dim Index_Renamed As Short = LCPUNUM.GetIndex(eventSender)
 		' Key code 112 is F1.
 		If KeyCode = 112 Then
-			work = "Field Name => # OF LCPUs" & " - (LPAR #" & Str(Index_Renamed + 1) & ")"
+			work = "Field Name => # OF LCPUs" & " - (LPAR #" & Str(CInt(LPNUM(Index_Renamed).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(work)
 			work = " "
 			fieldhlp.helpbox.Items.Add(work)
@@ -291,7 +291,7 @@ Partial Friend Class zlparscr
 		LCPUNUM(Index).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
 		' Logical CPUs are capped at numcpus from the configuration screen. With 8 CPUs, an entry
 		' of 10 becomes "8.00".
-		If CDbl(LCPUNUM(Index).Text) > CDbl(zconfig_Form.numcpus.Text) Then
+		If IsNumeric(LCPUNUM(Index).Text) AndAlso CDbl(LCPUNUM(Index).Text) > CDbl(zconfig_Form.numcpus.Text) Then
 			LCPUNUM(Index).Text = VB6.Format(CDbl(zconfig_Form.numcpus.Text), "##.#0")
 		End If
 	End Sub
@@ -334,7 +334,7 @@ Partial Friend Class zlparscr
 		Dim work As String
 		Dim Index_Renamed As Short = lpdel.GetIndex(eventSender)
 		If KeyCode = 112 Then
-			work = "Field Name => Delete Pushbutton" & " - (LPAR #" & Str(Index_Renamed + 1) & ")"
+			work = "Field Name => Delete Pushbutton" & " - (LPAR #" & Str(CInt(LPNUM(Index_Renamed).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(work)
 			work = " "
 			fieldhlp.helpbox.Items.Add(work)
@@ -363,11 +363,9 @@ Partial Friend Class zlparscr
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim work As String
-        ' Index_Renamed + 1 is the row on the page, so on later pages the help's LPAR # is not the
-        ' LPAR number.
         Dim Index_Renamed As Short = LPMIPS.GetIndex(eventSender)
         If KeyCode = 112 Then
-            work = "Field Name => MIPS" & " - (LPAR #" & Str(Index_Renamed + 1) & ")"
+            work = "Field Name => MIPS" & " - (LPAR #" & Str(CInt(LPNUM(Index_Renamed).Text)) & ")"
             fieldhlp.helpbox.Items.Add(work)
             work = " "
             fieldhlp.helpbox.Items.Add(work)
