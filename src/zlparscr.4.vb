@@ -37,6 +37,7 @@ Partial Friend Class zlparscr
         zlpname(i + 1) = zlpname(i)
         zNWTS(i + 1) = zNWTS(i)
         zFLMIPS(i + 1) = zFLMIPS(i)
+        zcapsw(i + 1) = zcapsw(i)
 
         zmlpars = zmlpars + 1
         zconfig_Form.numlpars.Text = VB6.Format(zmlpars, "#0")
@@ -54,7 +55,7 @@ Partial Friend Class zlparscr
 
         Dim inst As String
         If KeyCode = System.Windows.Forms.Keys.F1 Then
-            inst = "Field Name => Repeat Pushbutton - (LPAR #" & Str(index + 1) & ")"
+            inst = "Field Name => Repeat Pushbutton - (LPAR #" & Str(CInt(LPNUM(index).Text)) & ")"
             fieldhlp.helpbox.Items.Add((inst))
             inst = " "
             fieldhlp.helpbox.Items.Add((inst))
@@ -99,7 +100,7 @@ Partial Friend Class zlparscr
 
         Dim inst As String
         If KeyCode = System.Windows.Forms.Keys.F1 Then
-            inst = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(index + 1) & ")"
+            inst = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(CInt(LPNUM(index).Text)) & ")"
             fieldhlp.helpbox.Items.Add((inst))
             inst = " "
             fieldhlp.helpbox.Items.Add((inst))
@@ -141,7 +142,7 @@ Partial Friend Class zlparscr
         multForm.Show()
         ' "###.00" forces no leading digit, so 1.5 shows as "1.50" and 0.5 as ".50".
         multForm.multfactor.Text = VB6.Format(multvalue, "###.00")
-        multForm.Text = "MIPS Multiplication Factor for LPAR # " & Str(index + 1)
+        multForm.Text = "MIPS Multiplication Factor for LPAR # " & Str(CInt(LPNUM(index).Text))
         multForm.multfactor.Focus()
 
         ' Set as soon as the screen opens. The form is modeless, so this runs before any value is
@@ -158,7 +159,7 @@ Partial Friend Class zlparscr
 
         Dim inst As String
         If KeyCode = System.Windows.Forms.Keys.F1 Then
-            inst = "Field Name => Multiply Pushbutton - (LPAR #" & Str(index + 1) & ")"
+            inst = "Field Name => Multiply Pushbutton - (LPAR #" & Str(CInt(LPNUM(index).Text)) & ")"
             fieldhlp.helpbox.Items.Add((inst))
             inst = " "
             fieldhlp.helpbox.Items.Add((inst))
