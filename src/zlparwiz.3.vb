@@ -193,8 +193,8 @@ Partial Friend Class zlparwiz
         Dim Index As Short = LCPUNUM.GetIndex(eventSender)
         Dim stitle As String
         If KeyCode = 112 Then
-            ' Index + 1 is the row position on the page.
-            stitle = "Field Name => # OF LCPUs" & " - (LPAR #" & Str(Index + 1) & ")"
+            ' LPNUM(0) holds the page's first LPAR number, so this row shows LPAR LPNUM(0) + Index.
+            stitle = "Field Name => # OF LCPUs" & " - (LPAR #" & Str(CDbl(LPNUM(0).Text) + Index) & ")"
             fieldhlp.helpbox.Items.Add(stitle)
             stitle = " "
             fieldhlp.helpbox.Items.Add(stitle)
@@ -226,8 +226,8 @@ Partial Friend Class zlparwiz
         Dim Index As Short = LCPUNUM.GetIndex(eventSender)
         LCPUNUM(Index).ForeColor = ColorTranslator.FromOle(&HFF0000)
         ' Leaving the box caps the logical CPU count at the CPU count in NUMCPUS. Empty or
-        ' non-numeric text in either box makes CDbl throw here.
-        If CDbl(LCPUNUM(Index).Text) > CDbl(NUMCPUS.Text) Then LCPUNUM(Index).Text = VB6.Format(CDbl(NUMCPUS.Text), "#0.00")
+        ' non-numeric text in the LCPU box is left as it is.
+        If IsNumeric(LCPUNUM(Index).Text) AndAlso CDbl(LCPUNUM(Index).Text) > CDbl(NUMCPUS.Text) Then LCPUNUM(Index).Text = VB6.Format(CDbl(NUMCPUS.Text), "#0.00")
 
     End Sub
 
@@ -303,7 +303,7 @@ Partial Friend Class zlparwiz
         Dim Index As Short = lpwt.GetIndex(eventSender)
         Dim stitle As String
         If KeyCode = 112 Then
-            stitle = "Field Name => WEIGHTING FACTOR" & " - (LPAR #" & Str(Index + 1) & ")"
+            stitle = "Field Name => WEIGHTING FACTOR" & " - (LPAR #" & Str(CDbl(LPNUM(0).Text) + Index) & ")"
             fieldhlp.helpbox.Items.Add(stitle)
             stitle = " "
             fieldhlp.helpbox.Items.Add(stitle)
