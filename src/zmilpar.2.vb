@@ -88,7 +88,7 @@ Partial Friend Class zmilpar
             If zdlcpu(i) > zncpu Then
 
                 zdlcpu(i) = zncpu
-                LCPUNUM(lastindex - 1).Text = Str(ZTARGNUMCPU)
+                LCPUNUM(lastindex - 1).Text = Str(zncpu)
 
             End If
 
@@ -357,7 +357,7 @@ Partial Friend Class zmilpar
         lcpunm.Text = ZCPU
         lcpspeed.Text = VB6.Format(zfmips, "####.#0")
         lcpnums.Text = CStr(zncpu)
-        lpohper.Text = CStr(zFLPAROH)
+        lpohper.Text = CStr(zDLPAROH)
 
         ' With no partitions one row is still shown. The change to 1 stays in the shared count
         ' after the dialog closes.
