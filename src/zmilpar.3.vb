@@ -55,9 +55,9 @@ Partial Friend Class zmilpar
         Dim Index As Short = LCPUNUM.GetIndex(eventSender)
         Dim temp As String
         If KeyCode = System.Windows.Forms.Keys.F1 Then
-            ' Str puts a leading space before a non-negative number, and Index is zero-based, so
-            ' control 0 reads "LPAR # 1".
-            temp = "Field Name => # OF LCPUs - (LPAR #" & Str(Index + 1) & ")"
+            ' Str puts a leading space before a non-negative number. Index is zero-based and LPNUM(0)
+            ' holds the first partition on the page, so control 0 on the page starting at 16 reads "LPAR # 16".
+            temp = "Field Name => # OF LCPUs - (LPAR #" & Str(CInt(LPNUM(0).Text) + Index) & ")"
             fieldhlp.helpbox.Items.Add((temp))
             temp = " "
             fieldhlp.helpbox.Items.Add((temp))
@@ -86,9 +86,9 @@ Partial Friend Class zmilpar
 
 		' &HFF0000 is blue in OLE order, the colour a field returns to when focus leaves.
 		LCPUNUM(Index).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
-		' CDbl throws on empty or non-numeric text in either box, so leaving this field blank
-		' raises an error rather than being capped. Example: 8 typed with 6 in lcpnums becomes 6.
-		If CDbl(LCPUNUM(Index).Text) > CDbl(lcpnums.Text) Then
+		' The cap applies only when both boxes hold numbers, so a blank or non-numeric entry is
+		' left as typed. Example: 8 typed with 6 in lcpnums becomes 6.
+		If IsNumeric(LCPUNUM(Index).Text) AndAlso IsNumeric(lcpnums.Text) AndAlso CDbl(LCPUNUM(Index).Text) > CDbl(lcpnums.Text) Then
 			' Setting Text fires LCPUNUM_TextChanged, so a capped value also sets CHGSW.
 			LCPUNUM(Index).Text = lcpnums.Text
 		End If
@@ -113,7 +113,7 @@ Partial Friend Class zmilpar
         Dim Index As Short = LPMIPS.GetIndex(eventSender)
         Dim temp As String
         If KeyCode = System.Windows.Forms.Keys.F1 Then
-            temp = "Field Name => MIPS - (LPAR #" & Str(Index + 1) & ")"
+            temp = "Field Name => MIPS - (LPAR #" & Str(CInt(LPNUM(0).Text) + Index) & ")"
             fieldhlp.helpbox.Items.Add((temp))
             temp = " "
             fieldhlp.helpbox.Items.Add((temp))
@@ -199,7 +199,7 @@ Partial Friend Class zmilpar
         Dim Index As Short = lpwt.GetIndex(eventSender)
         Dim temp As String
         If KeyCode = System.Windows.Forms.Keys.F1 Then
-            temp = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(Index + 1) & ")"
+            temp = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(CInt(LPNUM(0).Text) + Index) & ")"
             fieldhlp.helpbox.Items.Add((temp))
             temp = " "
             fieldhlp.helpbox.Items.Add((temp))
