@@ -214,6 +214,22 @@ Public Class RunTests
     End Sub
 
     <Fact>
+    Public Sub NumericResultsGiveAGroupWithoutArrivalsNoResponse()
+        Dim f As Srunfrm2 = SingleRun("idle.sim")
+        ' Print's numeric results to SIM.NUM, whose closing message box is closed: the last group
+        ' column is IDLE's response, with no arrivals 0, not the response of ONLINE before it.
+        dialogs.Answer(Of printquest)(Sub(p)
+                                  p.proption(2).Checked = True
+                                  ClosingModalWindows(Sub() p.Command1.PerformClick())
+                              End Sub)
+        f.PrintButton.PerformClick()
+        Assert.Equal(0, dialogs.Pending)
+        Dim values As String() = File.ReadAllLines("SIM.NUM").Last(Function(l) l.StartsWith("""IDLE WORKLOAD""")).Split(","c)
+        Assert.NotEqual(0.0, MODULEM.FRESPC(1))
+        Assert.Equal("0", values(values.Length - 2))
+    End Sub
+
+    <Fact>
     Public Sub MultipleRunGoesOnPastAMissingFirstModel()
         Dim folder As String = OpenModel("two.sim")
         Dim main As mdistart = StartProgram()
