@@ -94,4 +94,27 @@ Public Class WizardTests
         Assert.True(File.Exists(Path.Combine(folder, "IMGA.BASE1.2094-702#1.SIM")))
     End Sub
 
+    ' An emptied Number Of Intervals box is refused with a message in both wizards; Run does not
+    ' end in an exception and writes no model.
+    <Fact>
+    Public Sub WizardsRefuseAnEmptyIntervalCount()
+        Dim main As mdistart = StartProgram()
+        Dim folder As String = UseFolder("wizard/IMGA.SIM")
+        MODULEM.nam = Path.Combine(folder, "IMGA.SIM")
+        Simulator.readsim()
+        MODULEM.CHGSW = 0
+
+        main.mnmiwiz.PerformClick()
+        Dim miwiz As mirunwiz1 = MODULEM.mirunwiz1_Form
+        miwiz.numyr.Text = ""
+        ClosingModalWindows(Sub() miwiz.Run.PerformClick())
+
+        main.mnuwiz.PerformClick()
+        Dim wiz As runwizard = MODULEM.runwizard_Form
+        wiz.numyr.Text = ""
+        ClosingModalWindows(Sub() wiz.Run.PerformClick())
+
+        Assert.Equal({"IMGA.SIM"}, Directory.GetFiles(folder).Select(Function(f) Path.GetFileName(f)).Where(Function(f) f.EndsWith(".SIM")))
+    End Sub
+
 End Class
