@@ -264,6 +264,35 @@ Public Class ModelTests
         Assert.Equal(CheckState.Unchecked, MODULEM.iconfig_Form.zAAPonzIIPCB.CheckState)
     End Sub
 
+    ' Boxes cleared and left: the Configuration screen's number of LPARs and the LPAR screen's
+    ' logical CPUs; then OK on an empty multiply-all factor.
+    <Fact>
+    Public Sub ClearedBoxesAreLeftWithoutAnError()
+        Dim main As mdistart = StartProgram()
+        OpenModel3(main)
+        Dim s1 As screen1s = MODULEM.screen1s_Form
+        s1.ActiveControl = s1.numlpars
+        s1.numlpars.Text = ""
+        s1.ActiveControl = s1.numwkl
+        Assert.Equal("00", s1.numlpars.Text)
+        MODULEM.chkchg()
+        Assert.Equal(1, MODULEM.mlpars)
+
+        Dim s3 As screen3s = MODULEM.screen3s_Form
+        s3.ActiveControl = s3.LCPUNUM(0)
+        s3.LCPUNUM(0).Text = ""
+        s3.ActiveControl = s3.lpwt(0)
+        Assert.Equal("", s3.LCPUNUM(0).Text)
+
+        Dim f As New multall
+        f.Show()
+        f.multfactor.Text = ""
+        f.OK1.PerformClick()
+        Assert.True(f.Visible)
+        Assert.Equal(10.0, MODULEM.FARRIV(1))
+        f.Close()
+    End Sub
+
     ' S on the Configuration screen, then a mouse click on the 2827-704 row of the processor table;
     ' the grid goes on handling the click after the dialog has taken the row.
     <Fact>

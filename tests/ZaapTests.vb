@@ -41,6 +41,13 @@ Public Class ZaapTests
         Assert.Equal(7.0, MODULEM.zFLPAROH)
         Assert.Equal(150.5, MODULEM.zFLMIPS(2))
         Assert.Equal("Y", MODULEM.zcapsw(1))
+
+        ' Repeat on the capped ZMAIN row: the copy below it is capped too.
+        zl.lprep(0).PerformClick()
+        Assert.Equal(3, MODULEM.zmlpars)
+        Assert.Equal("Y", MODULEM.zcapsw(2))
+        Assert.Equal("N", MODULEM.zcapsw(3))
+        Assert.True(zl.Option1(1).Checked)
     End Sub
 
 End Class
