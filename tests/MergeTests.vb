@@ -12,8 +12,12 @@ Public Class MergeTests
         frm.mcout.Text = "out.txt"
         ' The "Merge Successfully Completed" box is closed as it opens.
         ClosingModalWindows(Sub() frm.Command1.PerformClick())
+        ' Each row's S button fills only its own row, so the rows may have gaps.
+        frm.mcnames(1).Text = "" : frm.mcnames(2).Text = "b.txt" : frm.mcout.Text = "gap.txt"
+        ClosingModalWindows(Sub() frm.Command1.PerformClick())
         frm.Close()
         Assert.Equal({"A1", "A2", "B1"}, File.ReadAllLines("out.txt"))
+        Assert.Equal({"A1", "A2", "B1"}, File.ReadAllLines("gap.txt"))
     End Sub
 
     ' A file picked with a row's S button goes into that row, and its folder is kept for the next pick.

@@ -117,4 +117,37 @@ Public Class WizardTests
         Assert.Equal({"IMGA.SIM"}, Directory.GetFiles(folder).Select(Function(f) Path.GetFileName(f)).Where(Function(f) f.EndsWith(".SIM")))
     End Sub
 
+    ' The multi-image wizard's LPAR dialogs, with 16 LPARs: an overhead typed on page 1 stays
+    ' through Next and OK, and a logical CPU count above the CPU count is stored as that count.
+    <Fact>
+    Public Sub MultiImageLparDialogsKeepOverheadAcrossPagesAndCapLogicalCpus()
+        StartProgram()
+        MODULEM.targnumcpu = 2 : MODULEM.mlpars = 16
+        MODULEM.zncpu = 2 : MODULEM.zmlpars = 16
+        MODULEM.incpu = 2 : MODULEM.imlpars = 16
+        Dim m As New milpar
+        m.Show()
+        m.lpohper.Text = "5"
+        m.Next_Renamed.PerformClick()
+        m.Command1.PerformClick()
+        Assert.Equal(5.0, MODULEM.DLPAROH)
+        Dim z As New zmilpar
+        z.Show()
+        z.lpohper.Text = "5"
+        z.LCPUNUM(0).Text = "3"
+        z.Next_Renamed.PerformClick()
+        z.Command1.PerformClick()
+        Assert.Equal(5.0, MODULEM.zDLPAROH)
+        Assert.Equal(2.0, MODULEM.zdlcpu(1))
+        Dim i As New imilpar With {.zAAPonzIIPCheckedV = False}
+        i.Show()
+        i.lpohper.Text = "5"
+        i.LCPUNUM(0).Text = "3"
+        i.Next_Renamed.PerformClick()
+        i.Command1.PerformClick()
+        Assert.Equal(5.0, MODULEM.iDLPAROH)
+        Assert.Equal(2.0, MODULEM.idlcpu(1))
+        MODULEM.DLPAROH = 0 : MODULEM.zDLPAROH = 0 : MODULEM.iDLPAROH = 0
+    End Sub
+
 End Class
