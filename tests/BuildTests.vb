@@ -148,4 +148,28 @@ Public Class BuildTests
         Assert.Matches("Uncaptured +4\.00", text)
     End Sub
 
+    ' Past 15 LPARs the zAAP and zIIP LPAR screens page on: only LPAR 1 hides its MIPS box, so
+    ' LPAR 16 at the top of the second page shows its one; a cleared # of LCPUs box is left as is.
+    <Fact>
+    Public Sub ZaapAndZiipLparScreensPageOnWithMipsBoxes()
+        StartProgram()
+        Dim leave As MethodInfo = GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim zm As Integer = MODULEM.zmlpars, im As Integer = MODULEM.imlpars
+        MODULEM.zmlpars = 20 : MODULEM.imlpars = 20
+        Dim z As New zblparscr, i As New iblparscr
+        Try
+            z.Show() : z.sfillzblp(16)
+            i.Show() : i.sfilliblp(16)
+            Assert.Equal({"16", "16"}, {z.LPNUM(0).Text, i.LPNUM(0).Text})
+            Assert.True(z.LPMIPS(0).Visible)
+            Assert.True(i.LPMIPS(0).Visible)
+            z.LCPUNUM(0).Text = "" : leave.Invoke(z.LCPUNUM(0), New Object() {EventArgs.Empty})
+            i.LCPUNUM(0).Text = "" : leave.Invoke(i.LCPUNUM(0), New Object() {EventArgs.Empty})
+            Assert.Equal({"", ""}, {z.LCPUNUM(0).Text, i.LCPUNUM(0).Text})
+        Finally
+            z.Close() : i.Close()
+            MODULEM.zmlpars = zm : MODULEM.imlpars = im
+        End Try
+    End Sub
+
 End Class
