@@ -8,7 +8,8 @@ Partial Module MODULEM
 		ff5 = fcpuas(i) * FINTER / (FXRTOT(i) + 1)
 		ff6 = FQLEN(i) / FTIME
 		Dim cpuwork As Double
-		' Without a positive arrival rate, ff7 keeps its value from the previous call.
+		' Without a positive arrival rate there is no response, so ff7 is 0.
+		ff7 = 0
 		If Not (FARRIV(i) <= 0) Then
 			ff7 = FRESPC(i) * FINTER / (FXRTOT(i) + NQTOT(i))
 		End If
