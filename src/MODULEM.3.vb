@@ -428,7 +428,7 @@ L920:
         ff5i = ifcpuas(i) * FINTER / (FXRTOT(i) + 1)
         ' check
 
-        If FARRIV(i) <= 0 Then GoTo L899
+        If FARRIV(i) <= 0 Then GoTo L898
 
         ' No completed or queued work gives a response of 0.
         If FXRTOT(i) + NQTOT(i) = 0 Then GoTo L898
