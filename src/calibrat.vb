@@ -45,15 +45,15 @@ Partial Friend Class calibrat
                     Case 1
                         ' Rows are stored under the workload number typed in wklnum, not by row
                         ' position. Option Strict Off converts the texts implicitly, so a
-                        ' non-numeric entry throws here.
-                        fctarg(wklnum(e - 1).Text) = ctarg(e - 1).Text
-                        fmaxd(wklnum(e - 1).Text) = maxd(e - 1).Text
+                        ' non-numeric entry throws here. An emptied box keeps the stored value.
+                        If ctarg(e - 1).Text <> "" Then fctarg(wklnum(e - 1).Text) = ctarg(e - 1).Text
+                        If maxd(e - 1).Text <> "" Then fmaxd(wklnum(e - 1).Text) = maxd(e - 1).Text
                     Case 2
-                        zfctarg(wklnum(e - 1).Text) = ctarg(e - 1).Text
-                        zfmaxd(wklnum(e - 1).Text) = maxd(e - 1).Text
+                        If ctarg(e - 1).Text <> "" Then zfctarg(wklnum(e - 1).Text) = ctarg(e - 1).Text
+                        If maxd(e - 1).Text <> "" Then zfmaxd(wklnum(e - 1).Text) = maxd(e - 1).Text
                     Case 3
-                        ifctarg(wklnum(e - 1).Text) = ctarg(e - 1).Text
-                        ifmaxd(wklnum(e - 1).Text) = maxd(e - 1).Text
+                        If ctarg(e - 1).Text <> "" Then ifctarg(wklnum(e - 1).Text) = ctarg(e - 1).Text
+                        If maxd(e - 1).Text <> "" Then ifmaxd(wklnum(e - 1).Text) = maxd(e - 1).Text
                 End Select
             End If
         Next e
