@@ -354,6 +354,10 @@ Friend Class ziipopt
   ''' </summary>
   Private Sub OK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OK.Click
     If bziipsw = 1 Then
+      If Not IsNumeric(numcpus.Text) Or Not IsNumeric(CPUSPEED.Text) Then
+        MsgBox("Please enter numeric values for # of CPUs and CPU speed.")
+        Exit Sub
+      End If
       bicpu = cpudescr.Text
       bincpu = numcpus.Text
       bifmips = CPUSPEED.Text
