@@ -922,7 +922,7 @@ Partial Class icputablwiz
 		Me._CPUSPEED_6.ForeColor = System.Drawing.Color.Blue
 		Me.CPUSPEED.SetIndex(Me._CPUSPEED_6, CType(6, Short))
 		Me._CPUSPEED_6.Location = New System.Drawing.Point(366, 255)
-		Me._CPUSPEED_6.MaxLength = 6
+		Me._CPUSPEED_6.MaxLength = 8
 		Me._CPUSPEED_6.Name = "_CPUSPEED_6"
 		Me._CPUSPEED_6.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me._CPUSPEED_6.Size = New System.Drawing.Size(65, 25)
@@ -1010,7 +1010,7 @@ Partial Class icputablwiz
 		Me._CPUSPEED_4.ForeColor = System.Drawing.Color.Blue
 		Me.CPUSPEED.SetIndex(Me._CPUSPEED_4, CType(4, Short))
 		Me._CPUSPEED_4.Location = New System.Drawing.Point(366, 207)
-		Me._CPUSPEED_4.MaxLength = 6
+		Me._CPUSPEED_4.MaxLength = 8
 		Me._CPUSPEED_4.Name = "_CPUSPEED_4"
 		Me._CPUSPEED_4.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me._CPUSPEED_4.Size = New System.Drawing.Size(65, 25)
