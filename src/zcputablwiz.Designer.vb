@@ -1063,7 +1063,7 @@ Partial Class zcputablwiz
         Me._CPUSPEED_6.ForeColor = System.Drawing.Color.Blue
         Me.CPUSPEED.SetIndex(Me._CPUSPEED_6, CType(6, Short))
         Me._CPUSPEED_6.Location = New System.Drawing.Point(496, 272)
-        Me._CPUSPEED_6.MaxLength = 6
+        Me._CPUSPEED_6.MaxLength = 8
         Me._CPUSPEED_6.Name = "_CPUSPEED_6"
         Me._CPUSPEED_6.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me._CPUSPEED_6.Size = New System.Drawing.Size(65, 25)
@@ -1169,7 +1169,7 @@ Partial Class zcputablwiz
         Me._CPUSPEED_4.ForeColor = System.Drawing.Color.Blue
         Me.CPUSPEED.SetIndex(Me._CPUSPEED_4, CType(4, Short))
         Me._CPUSPEED_4.Location = New System.Drawing.Point(496, 224)
-        Me._CPUSPEED_4.MaxLength = 6
+        Me._CPUSPEED_4.MaxLength = 8
         Me._CPUSPEED_4.Name = "_CPUSPEED_4"
         Me._CPUSPEED_4.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me._CPUSPEED_4.Size = New System.Drawing.Size(65, 25)
