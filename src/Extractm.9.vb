@@ -18,7 +18,7 @@ Partial Module Extractm
                     dat = (Mid(lin, (66 + offset), 9))
                     ' The time sits on the line after the DATE header, so this extra read is not
                     ' counted against rnum.
-                    lin = LineInput(1)
+                    If Not EOF(1) Then lin = LineInput(1)
                     tim = (Mid(lin, (66 + offset), 8))
                 End If
             End If
