@@ -12,7 +12,7 @@ Partial Module Extractm
             If Mid(lin, 65 + offset, 4) = "DATE" Then
                 sysid = UCase(Mid(lin, 48 + offset, 4))
                 dat = Mid(lin, 70 + offset, 10)
-                lin = LineInput(1)
+                If Not EOF(1) Then lin = LineInput(1)
                 tim = Mid(lin, 70 + offset, 8)
             End If
         End If
@@ -114,7 +114,7 @@ Partial Module Extractm
                     dat = Mid(lin, 70 + offset, 10)
                     ' In DATE layout the time is on the following line. This extra read does not
                     ' count toward rnum.
-                    lin = LineInput(1)
+                    If Not EOF(1) Then lin = LineInput(1)
                     tim = Mid(lin, 70 + offset, 8)
                 End If
             End If
