@@ -12,7 +12,7 @@ Partial Friend Class screen3s
 		If KeyCode = System.Windows.Forms.Keys.F1 Then
 			' Str puts a leading space before positive numbers, so the label reads "LPAR # 3".
 			' Help lines are added to helpbox and not cleared here.
-			myString = "Field Name => Repeat Pushbutton - (LPAR #" & Str(Index + 1) & ")"
+			myString = "Field Name => Repeat Pushbutton - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(myString)
 			myString = " "
 			fieldhlp.helpbox.Items.Add(myString)
@@ -58,7 +58,7 @@ Partial Friend Class screen3s
 		Dim Index As Short = lpsel.GetIndex(eventSender)
 		Dim myString As String
 		If KeyCode = System.Windows.Forms.Keys.F1 Then
-			myString = "Field Name => Select Pushbutton - (LPAR #" & Str(Index + 1) & ")"
+			myString = "Field Name => Select Pushbutton - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(myString)
 			myString = " "
 			fieldhlp.helpbox.Items.Add(myString)
@@ -99,7 +99,7 @@ Partial Friend Class screen3s
 		Dim Index As Short = lpwt.GetIndex(eventSender)
 		Dim myString As String
 		If KeyCode = System.Windows.Forms.Keys.F1 Then
-			myString = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(Index + 1) & ")"
+			myString = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(myString)
 			myString = " "
 			fieldhlp.helpbox.Items.Add(myString)
@@ -145,7 +145,7 @@ Partial Friend Class screen3s
 		With mymultform
 			' For example, a multvalue of 2.5 shows as "2.50".
 			.multfactor.Text = VB6.Format(multvalue, "###.00")
-			.Text = "MIPS Multiplication Factor for LPAR # " & Str(Index + 1)
+			.Text = "MIPS Multiplication Factor for LPAR # " & Str(CInt(LPNUM(Index).Text))
 			.multfactor.Focus()
 		End With
 	End Sub
@@ -157,7 +157,7 @@ Partial Friend Class screen3s
 		Dim Index As Short = mult.GetIndex(eventSender)
 		Dim myString As String
 		If KeyCode = System.Windows.Forms.Keys.F1 Then
-			myString = "Field Name => Multiply Pushbutton - (LPAR #" & Str(Index + 1) & ")"
+			myString = "Field Name => Multiply Pushbutton - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(myString)
 			myString = " "
 			fieldhlp.helpbox.Items.Add(myString)
