@@ -40,8 +40,7 @@ Partial Friend Class lparscr
 		Dim Index As Short = lpwt.GetIndex(eventSender)
 		Dim tstr As String
 		If KeyCode = System.Windows.Forms.Keys.F1 Then
-            ' Shows the row position on this screen, counting from 1.
-            tstr = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(Index + 1) & ")"
+            tstr = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
             fieldhlp.helpbox.Items.Add(CType(tstr, Object))
             tstr = " "
             fieldhlp.helpbox.Items.Add(CType(tstr, Object))
