@@ -14,9 +14,8 @@ Partial Friend Class milpar
 		Dim Index As Short = LPMIPS.GetIndex(eventSender)
 		Dim hlpstrng As String
 		If iKeyCode = System.Windows.Forms.Keys.F1 Then
-			' Index is zero-based, so the first box is LPAR 1. Str puts a leading space before a
-			' positive number, giving "LPAR # 3" for Index 2.
-			hlpstrng = "Field Name => MIPS - (LPAR #" & Str(Index + 1) & ")"
+			' Str puts a leading space before a positive number, giving "LPAR # 3".
+			hlpstrng = "Field Name => MIPS - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add((hlpstrng))
 			hlpstrng = " "
 			fieldhlp.helpbox.Items.Add((hlpstrng))
@@ -107,7 +106,7 @@ Partial Friend Class milpar
 		Dim Index As Short = lpwt.GetIndex(eventSender)
 		Dim hlpstrng As String
 		If iKeyCode = System.Windows.Forms.Keys.F1 Then
-			hlpstrng = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(Index + 1) & ")"
+			hlpstrng = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add((hlpstrng))
 			hlpstrng = " "
 			fieldhlp.helpbox.Items.Add((hlpstrng))
