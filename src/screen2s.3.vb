@@ -196,9 +196,7 @@ Partial Friend Class screen2s
 		Dim Index As Short
 		Index = rep.GetIndex(CType(eventSender, System.Windows.Forms.Button))
 		If KeyCode = System.Windows.Forms.Keys.F1 Then
-			' The title uses the row position (Index + 1), not the number in wklnum as the
-			' text-field help does.
-			msg = "Field Name => Repeat Pushbutton - (Workload #" & Str(Index + 1) & ")"
+			msg = "Field Name => Repeat Pushbutton - (Workload #" & wklnum(Index).Text & ")"
 			fieldhlp.helpbox.Items.Add((msg))
 			msg = " "
 			fieldhlp.helpbox.Items.Add((msg))
@@ -251,8 +249,7 @@ Partial Friend Class screen2s
 		Dim Index As Short
 		Index = sel.GetIndex(CType(eventSender, System.Windows.Forms.Button))
 		If KeyCode = System.Windows.Forms.Keys.F1 Then
-			' Like the Repeat help, this shows the row position rather than wklnum.
-			msg = "Field Name => Select Pushbutton - (Workload #" & Str(Index + 1) & ")"
+			msg = "Field Name => Select Pushbutton - (Workload #" & wklnum(Index).Text & ")"
 			fieldhlp.helpbox.Items.Add((msg))
 			msg = " "
 			fieldhlp.helpbox.Items.Add((msg))
