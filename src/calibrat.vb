@@ -96,8 +96,7 @@ Partial Friend Class calibrat
         Dim Index As Short = ctarg.GetIndex(eventSender)
         Dim lit As String
         If KeyCode = System.Windows.Forms.Keys.F1 Then
-            ' Str puts a leading space before a positive number, so the third row reads "# 3".
-            lit = "Field Name => Single CPU % Busy Target - (Workload #" & Str(Index + 1) & ")"""
+            lit = "Field Name => Single CPU % Busy Target - (Workload #" & wklnum(Index).Text & ")"""
             fieldhlp.helpbox.Items.Add((lit))
             lit = " "
             fieldhlp.helpbox.Items.Add((lit))
