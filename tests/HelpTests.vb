@@ -37,6 +37,14 @@ Public Class HelpTests
         Assert.Equal({"Field Name =>CPU DESCRIPTION", " ", "Description => Description of CPU being modeled"}, seen)
         ' The next F1 adds to an empty list.
         Assert.Equal(0, dialog.helpbox.Items.Count)
+        ' On the second page of LPARs the first row shows LPAR 16, and its help names LPAR 16.
+        Dim lpnum As TextBox = MODULEM.screen3s_Form.LPNUM(0)
+        Dim was As String = lpnum.Text
+        lpnum.Text = "16"
+        closer.Start()
+        keyDown.Invoke(MODULEM.screen3s_Form.LCPUNUM(0), {New KeyEventArgs(Keys.F1)})
+        lpnum.Text = was
+        Assert.Equal("Field Name => # OF LCPUs - (LPAR # 16)", seen(0))
     End Sub
 
 End Class
