@@ -39,33 +39,33 @@ Partial Friend Class imilpar
 			' Only an exact "Y" selects Option1. Any other value, including lowercase or empty,
 			' selects Option2.
 			If idlpcap(j) = "Y" Then
-				Option1(k - 1).Checked = CBool(1)
-				Option2(k - 1).Checked = CBool(0)
+				Option1(k - 1).Checked = True
+				Option2(k - 1).Checked = False
 			Else
-				Option1(k - 1).Checked = CBool(0)
-				Option2(k - 1).Checked = CBool(1)
+				Option1(k - 1).Checked = False
+				Option2(k - 1).Checked = True
 			End If
 			
 			' Only the value 1 selects Option5. Every other value selects Option6.
 			If dlpihonor(j) = 1 Then
-				Option5(k - 1).Checked = CBool(1)
-				Option6(k - 1).Checked = CBool(0)
+				Option5(k - 1).Checked = True
+				Option6(k - 1).Checked = False
 			Else
-				Option5(k - 1).Checked = CBool(0)
-				Option6(k - 1).Checked = CBool(1)
+				Option5(k - 1).Checked = False
+				Option6(k - 1).Checked = True
 			End If
 			
-			LPNUM(k - 1).Visible = CBool(1)
-			lpnm(k - 1).Visible = CBool(1)
-			LCPUNUM(k - 1).Visible = CBool(1)
-			lpwt(k - 1).Visible = CBool(1)
-			LPMIPS(k - 1).Visible = CBool(1)
-			Picture1(k - 1).Visible = CBool(1)
-			Option1(k - 1).Visible = CBool(1)
-			Option2(k - 1).Visible = CBool(1)
-			Picture3(k - 1).Visible = CBool(1)
-			Option5(k - 1).Visible = CBool(1)
-			Option6(k - 1).Visible = CBool(1)
+			LPNUM(k - 1).Visible = True
+			lpnm(k - 1).Visible = True
+			LCPUNUM(k - 1).Visible = True
+			lpwt(k - 1).Visible = True
+			LPMIPS(k - 1).Visible = True
+			Picture1(k - 1).Visible = True
+			Option1(k - 1).Visible = True
+			Option2(k - 1).Visible = True
+			Picture3(k - 1).Visible = True
+			Option5(k - 1).Visible = True
+			Option6(k - 1).Visible = True
 			
 			k = k + 1
 			' Stops after the 15th row, because each page has exactly 15 sets of controls.
@@ -75,24 +75,24 @@ Partial Friend Class imilpar
 		' Hides the rows left unused on a short last page. k continues from where the fill loop
 		' stopped.
 		For k = k To 15
-			LPNUM(k - 1).Visible = CBool(0)
-			LCPUNUM(k - 1).Visible = CBool(0)
-			lpnm(k - 1).Visible = CBool(0)
-			lpwt(k - 1).Visible = CBool(0)
-			LPMIPS(k - 1).Visible = CBool(0)
-			Picture1(k - 1).Visible = CBool(0)
-			Option1(k - 1).Visible = CBool(0)
-			Option2(k - 1).Visible = CBool(0)
-			Picture3(k - 1).Visible = CBool(0)
-			Option5(k - 1).Visible = CBool(0)
-			Option6(k - 1).Visible = CBool(0)
+			LPNUM(k - 1).Visible = False
+			LCPUNUM(k - 1).Visible = False
+			lpnm(k - 1).Visible = False
+			lpwt(k - 1).Visible = False
+			LPMIPS(k - 1).Visible = False
+			Picture1(k - 1).Visible = False
+			Option1(k - 1).Visible = False
+			Option2(k - 1).Visible = False
+			Picture3(k - 1).Visible = False
+			Option5(k - 1).Visible = False
+			Option6(k - 1).Visible = False
 		Next k
 		
 		' With 15 or fewer partitions everything fits on one page, so the paging buttons are
 		' hidden.
 		If imlpars < 16 Then
-			Next_Renamed.Visible = CBool(0)
-			back.Visible = CBool(0)
+			Next_Renamed.Visible = False
+			back.Visible = False
 		Else
 			' i is the number of rows on this page, so the buttons sit just below the last visible
 			' name box. For example, imlpars = 20 and startw = 16 give i = 5.
@@ -100,17 +100,17 @@ Partial Friend Class imilpar
 			If i > 15 Then i = 15
 			Next_Renamed.Top = VB6.TwipsToPixelsY(VB6.PixelsToTwipsY(lpnm(i - 1).Top) + VB6.PixelsToTwipsY(lpnm(i - 1).Height))
 			back.Top = VB6.TwipsToPixelsY(VB6.PixelsToTwipsY(lpnm(i - 1).Top) + VB6.PixelsToTwipsY(lpnm(i - 1).Height))
-			Next_Renamed.Visible = CBool(1)
-			back.Visible = CBool(1)
+			Next_Renamed.Visible = True
+			back.Visible = True
 			If startw = 1 Then
-				Next_Renamed.Enabled = CBool(1)
-				back.Enabled = CBool(0)
+				Next_Renamed.Enabled = True
+				back.Enabled = False
 			ElseIf startw + 14 >= imlpars Then 
-				Next_Renamed.Enabled = CBool(0)
-				back.Enabled = CBool(1)
+				Next_Renamed.Enabled = False
+				back.Enabled = True
 			Else
-				Next_Renamed.Enabled = CBool(1)
-				back.Enabled = CBool(1)
+				Next_Renamed.Enabled = True
+				back.Enabled = True
 			End If
 		End If
 		' Restores the checkbox from the stored value that the caller keeps.
