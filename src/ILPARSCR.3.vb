@@ -9,8 +9,8 @@ Partial Friend Class ilparscr
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
 		Dim tmpstr As String
-		' KeyCode 112 is F1; it shows help text for this field.
-		If KeyCode = 112 Then
+		' F1 shows help text for this field.
+		If KeyCode = Keys.F1 Then
 			tmpstr = "Field Name => LPAR OVERHEAD (%)"
 			fieldhlp.helpbox.Items.Add((tmpstr))
 			tmpstr = " "
@@ -67,7 +67,7 @@ Partial Friend Class ilparscr
 		
 		Dim tmpstr As String
 		Dim i As Short = lprep.GetIndex(eventSender)
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			tmpstr = "Field Name => Repeat Pushbutton - (LPAR #" & Str(i + 1) & ")"
 			fieldhlp.helpbox.Items.Add((tmpstr))
 			tmpstr = " "
@@ -100,7 +100,7 @@ Partial Friend Class ilparscr
 
 		Dim tmpstr As String
 		Dim i As Short = lpwt.GetIndex(eventSender)
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			tmpstr = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(i + 1) & ")"
 			fieldhlp.helpbox.Items.Add((tmpstr))
 			tmpstr = " "
@@ -147,7 +147,7 @@ Partial Friend Class ilparscr
 
 		Dim tmpstr As String
 		Dim i As Short = mult.GetIndex(eventSender)
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			tmpstr = "Field Name => Multiply Pushbutton - (LPAR #" & Str(i + 1) & ")"
 			fieldhlp.helpbox.Items.Add((tmpstr))
 			tmpstr = " "

@@ -103,8 +103,8 @@ Partial Friend Class ilparwiz
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim a As String
-        ' Key code 112 is F1, which shows field help through the fieldhlp dialog.
-        If KeyCode = 112 Then
+        ' F1 shows field help through the fieldhlp dialog.
+        If KeyCode = Keys.F1 Then
             a = "Field Name =>ZAAP CPU DESCRIPTION"
             fieldhlp.helpbox.Items.Add((a))
             a = " "
@@ -131,7 +131,7 @@ Partial Friend Class ilparwiz
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim a As String
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             a = "Field Name =>CPU SPEED (mips)"
             fieldhlp.helpbox.Items.Add((a))
             a = " "

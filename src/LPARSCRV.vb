@@ -369,9 +369,9 @@ Partial Friend Class lparscr
 
         Dim st As String
 
-        ' Key code 112 is F1. It adds the field's name and description to the help list box and
+        ' F1 adds the field's name and description to the help list box and
         ' shows it modally.
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             st = "Field Name => # OF LCPUs - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
             fieldhlp.helpbox.Items.Add((st))
             st = " "
@@ -417,7 +417,7 @@ Partial Friend Class lparscr
 
         Dim st As String
 
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             st = "Field Name => MIPS - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
             fieldhlp.helpbox.Items.Add((st))
             st = " "

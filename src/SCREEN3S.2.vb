@@ -175,9 +175,9 @@ Partial Friend Class screen3s
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim tMsg As String
 		Dim Index As Short = LCPUNUM.GetIndex(eventSender)
-		' Key code 112 is F1. The help lines are added to fieldhlp.helpbox and the dialog is shown
+		' The help lines are added to fieldhlp.helpbox and the dialog is shown
 		' modally.
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			tMsg = "Field Name => # OF LCPUs - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(tMsg)
 			tMsg = " "
@@ -248,7 +248,7 @@ Partial Friend Class screen3s
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim tMsg As String
 		Dim Index As Short = lpdel.GetIndex(eventSender)
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			tMsg = "Field Name => Delete Pushbutton - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(tMsg)
 			tMsg = " "
@@ -277,7 +277,7 @@ Partial Friend Class screen3s
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim tMsg As String
 		Dim Index As Short = LPMIPS.GetIndex(eventSender)
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			tMsg = "Field Name => MIPS - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(tMsg)
 			tMsg = " "
@@ -322,7 +322,7 @@ Partial Friend Class screen3s
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim tMsg As String
 		Dim Index As Short = lpnm.GetIndex(eventSender)
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			tMsg = "Field Name =>LPAR Name - (LPAR #" & LPNUM(Index).Text & ")"
 			fieldhlp.helpbox.Items.Add(tMsg)
 			tMsg = " "
@@ -360,7 +360,7 @@ Partial Friend Class screen3s
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim tMsg As String
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			tMsg = "Field Name => LPAR OVERHEAD (%)"
 			fieldhlp.helpbox.Items.Add(tMsg)
 			tMsg = " "

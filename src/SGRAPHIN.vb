@@ -182,8 +182,7 @@ Partial Friend Class sgraphin
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim Index As Short = wklname.GetIndex(eventSender)
 		Dim tmpstr As String
-		' Key code 112 is F1.
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			tmpstr = "Field Name => Workload Name - (Workload #" & Str((Index + 1)) & ")"
 			fieldhlp.helpbox.Items.Add((tmpstr))
 			tmpstr = " "

@@ -207,7 +207,7 @@ Partial Friend Class seltype
 	Private Sub swklname_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles swklname.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
-		If KeyCode = 112 Then ' F1 = Help
+		If KeyCode = Keys.F1 Then
 
 			Dim xmsg As String = "Field Name =>Workload Name"
 			fieldhlp.helpbox.Items.Add(xmsg)

@@ -24,9 +24,9 @@ Friend Class zconfig
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim lineii As String '* 80
 
-        ' KeyCode 112 is Keys.F1. Each field's KeyDown adds its own three help lines to
+        ' Each field's KeyDown adds its own three help lines to
         ' fieldhlp.helpbox before showing it modally.
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             lineii = "Field Name =>ZAAP CPU DESCRIPTION"
             fieldhlp.helpbox.Items.Add((lineii))
             lineii = " "
@@ -52,7 +52,7 @@ Friend Class zconfig
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim lineii As String '* 80
 
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             lineii = "Field Name =>CPU SPEED (mips)"
             fieldhlp.helpbox.Items.Add((lineii))
             lineii = " "
@@ -177,7 +177,7 @@ initialized = True
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim lineii As String '* 80
 
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             lineii = "Field Name =># OF CPUs (1-" & CStr(141) & ")"
             fieldhlp.helpbox.Items.Add((lineii))
             lineii = " "
@@ -235,7 +235,7 @@ initialized = True
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim lineii As String '* 80
 
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             lineii = "Field Name =># OF LPARS (0-60)"
             fieldhlp.helpbox.Items.Add((lineii))
             lineii = " "

@@ -63,8 +63,7 @@ Partial Friend Class calibrat
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim Index As Short = maxd.GetIndex(eventSender)
 		Dim helpstr As String
-		' Key code 112 is F1.
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			helpstr = "Field Name => Max % Difference - (Workload #" & wklnum(Index).Text & ")"""
 			' The lines are added to the help list box, which is then shown modally.
 			fieldhlp.helpbox.Items.Add(CType(helpstr, Object))
@@ -91,7 +90,7 @@ Partial Friend Class calibrat
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim helpstr As String
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			helpstr = "Field Name => Number of Simulated Seconds per Calibration"
 			fieldhlp.helpbox.Items.Add(CType(helpstr, Object))
 			helpstr = " "

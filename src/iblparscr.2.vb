@@ -330,7 +330,7 @@ Partial Friend Class iblparscr
 		Dim index As Short = LCPUNUM.GetIndex(eventSender)
 		' create list box for help
 		'    ********************
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			' The LPAR number is taken from the row's LPAR number field.
 			hmsg = "Field Name => # OF LCPUs - (LPAR #" & Str(CInt(LPNUM(index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(hmsg)
@@ -373,7 +373,7 @@ Partial Friend Class iblparscr
 		Dim index As Short = LPMIPS.GetIndex(eventSender)
 		' create list box for help
 		'    ********************
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			hmsg = "Field Name => MIPS - (LPAR #" & Str(CInt(LPNUM(index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(hmsg)
 			hmsg = " "
@@ -426,7 +426,7 @@ Partial Friend Class iblparscr
 		Dim hmsg As String
 		' create list box for help
 		'    ********************
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			hmsg = "Field Name => LPAR OVERHEAD (%)"
 			fieldhlp.helpbox.Items.Add(hmsg)
 			hmsg = " "
@@ -458,7 +458,7 @@ Partial Friend Class iblparscr
 		Dim index As Short = lpwt.GetIndex(eventSender)
 		' create list box for help
 		'    ********************
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			hmsg = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(CInt(LPNUM(index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(hmsg)
 			hmsg = " "

@@ -274,9 +274,9 @@ Partial Friend Class ilparscr
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim fldname As String
 		Dim index As Short = LCPUNUM.GetIndex(eventSender)
-		' Key code 112 is F1. Str adds a leading space to positive numbers, so the text reads
+		' Str adds a leading space to positive numbers, so the text reads
 		' "LPAR # 3".
-		If KeyCode = 112 Then 'Handle the Help Request
+		If KeyCode = Keys.F1 Then 'Handle the Help Request
 			'HELP CONTEXT ID 20015
 			fldname = "Field Name => # OF LCPUs - (LPAR #" & Str(CInt(LPNUM(index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add((fldname))
@@ -354,7 +354,7 @@ Partial Friend Class ilparscr
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim fldname As String
 		Dim index As Short = lpdel.GetIndex(eventSender)
-		If KeyCode = 112 Then 'Handle the Help Request
+		If KeyCode = Keys.F1 Then 'Handle the Help Request
 			'HELP CONTEXT ID 20020
 			fldname = "Field Name => Delete Pushbutton - (LPAR #" & Str(CInt(LPNUM(index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add((fldname))
@@ -387,7 +387,7 @@ Partial Friend Class ilparscr
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim fldname As String
 		Dim index As Short = LPMIPS.GetIndex(eventSender)
-		If KeyCode = 112 Then 'Handle the Help Request
+		If KeyCode = Keys.F1 Then 'Handle the Help Request
 			'HELP CONTEXT ID 20036
 			fldname = "Field Name => MIPS - (LPAR #" & Str(CInt(LPNUM(index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add((fldname))

@@ -236,9 +236,9 @@ Partial Friend Class ilparwiz
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim Fld As String
-        ' 112 is the F1 key code; each press adds three lines to the shared help list and then
+        ' Each F1 press adds three lines to the shared help list and then
         ' shows it modally.
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             Fld = "Field Name =># OF CPUs (1-" & 141 & ")"
             fieldhlp.helpbox.Items.Add(((CObj(Fld))))
             Fld = " "
@@ -252,7 +252,7 @@ Partial Friend Class ilparwiz
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim Fld As String
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             Fld = "Field Name =>CPU SPEED (mips)"
             fieldhlp.helpbox.Items.Add(((CObj(Fld))))
             Fld = " "
@@ -266,7 +266,7 @@ Partial Friend Class ilparwiz
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim Fld As String
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             Fld = "Field Name =>CPU DESCRIPTION"
             fieldhlp.helpbox.Items.Add(((CObj(Fld))))
             Fld = " "
@@ -292,7 +292,7 @@ Partial Friend Class ilparwiz
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim Fld As String
         Dim Index As Short = LCPUNUM.GetIndex(eventSender)
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             Fld = "Field Name => # OF LCPUs - (LPAR #" & Str(CDbl(LPNUM(0).Text) + Index) & ")"
             fieldhlp.helpbox.Items.Add(((CObj(Fld))))
             Fld = " "
@@ -340,7 +340,7 @@ Partial Friend Class ilparwiz
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim Fld As String
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             Fld = "Field Name => LPAR OVERHEAD (%)"
             fieldhlp.helpbox.Items.Add(((CObj(Fld))))
             Fld = " "
@@ -368,7 +368,7 @@ Partial Friend Class ilparwiz
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim Fld As String
         Dim Index As Short = lpwt.GetIndex(eventSender)
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             Fld = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(CDbl(LPNUM(0).Text) + Index) & ")"
             fieldhlp.helpbox.Items.Add(((CObj(Fld))))
             Fld = " "
@@ -416,7 +416,7 @@ Partial Friend Class ilparwiz
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim Fld As String
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             Fld = "Field Name =># OF CPUs (1-" & 141 & ")"
             fieldhlp.helpbox.Items.Add(((CObj(Fld))))
             Fld = " "

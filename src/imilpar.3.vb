@@ -127,9 +127,9 @@ Partial Friend Class imilpar
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim helps As String
-		' Key code 112 is F1. Each help line is added to the shared help list, which is then shown
+		' Each help line is added to the shared help list, which is then shown
 		' modally.
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			helps = "Field Name =># OF CPUs (1-" & CStr(141) & ")"
 			fieldhlp.helpbox.Items.Add(helps)
 			helps = " "
@@ -145,7 +145,7 @@ Partial Friend Class imilpar
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
 		Dim helps As String
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			helps = "Field Name =>CPU SPEED (mips)"
 			fieldhlp.helpbox.Items.Add(helps)
 			helps = " "
@@ -161,7 +161,7 @@ Partial Friend Class imilpar
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
 		Dim helps As String
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			helps = "Field Name =>CPU DESCRIPTION"
 			fieldhlp.helpbox.Items.Add(helps)
 			helps = " "
@@ -194,7 +194,7 @@ Partial Friend Class imilpar
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim index As Short = LCPUNUM.GetIndex(eventSender)
 		Dim helps As String
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			' LPNUM(0) holds the first partition on the page, so row index shows LPNUM(0) + index.
 			helps = "Field Name => # OF LCPUs - (LPAR #" & Str(CInt(LPNUM(0).Text) + index) & ")"
 			fieldhlp.helpbox.Items.Add(helps)
@@ -247,7 +247,7 @@ Partial Friend Class imilpar
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim index As Short = LPMIPS.GetIndex(eventSender)
 		Dim helps As String
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			helps = "Field Name => MIPS - (LPAR #" & Str(CInt(LPNUM(0).Text) + index) & ")"
 			fieldhlp.helpbox.Items.Add(helps)
 			helps = " "
@@ -291,7 +291,7 @@ Partial Friend Class imilpar
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim helps As String
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			helps = "Field Name => LPAR OVERHEAD (%)"
 			fieldhlp.helpbox.Items.Add(helps)
 			helps = " "
@@ -323,7 +323,7 @@ Partial Friend Class imilpar
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim index As Short = lpwt.GetIndex(eventSender)
 		Dim helps As String
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			helps = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(CInt(LPNUM(0).Text) + index) & ")"
 			fieldhlp.helpbox.Items.Add(helps)
 			helps = " "

@@ -195,9 +195,9 @@ Partial Friend Class lparsel
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ 65536
         Index = lpnames.GetIndex(eventSender)
-        ' 112 is F1. Str puts a leading space before a positive number, so row 3 reads "(LPAR #
+        ' Str puts a leading space before a positive number, so row 3 reads "(LPAR #
         ' 3)".
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             helpText = "Field Name => LPAR Name - (LPAR #" & Str(Index + 1) & ")"
             My.Forms.fieldhlp.helpbox.Items.Add(helpText)
             helpText = " "

@@ -8,9 +8,9 @@ Partial Friend Class lparwiz
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim helpstr As String
 		
-		' Key code 112 is F1. Each help line is added to fieldhlp.helpbox before the dialog is
+		' Each help line is added to fieldhlp.helpbox before the dialog is
 		' shown.
-		If KeyCode = 112 Then 'F1
+		If KeyCode = Keys.F1 Then
 			helpstr = "Field Name =>CPU DESCRIPTION"
 			fieldhlp.helpbox.Items.Add(helpstr)
 			helpstr = " "
@@ -41,7 +41,7 @@ Partial Friend Class lparwiz
 		Dim index As Short = LCPUNUM.GetIndex(eventSender)
 		Dim helpstr As String
 
-		If KeyCode = 112 Then 'F1
+		If KeyCode = Keys.F1 Then
 			' Str gives the 1-based partition number with a leading space.
 			helpstr = "Field Name => # OF LCPUs - (LPAR #" & Str(CDbl(LPNUM(0).Text) + index) & ")"
 			fieldhlp.helpbox.Items.Add(helpstr)
@@ -100,7 +100,7 @@ Partial Friend Class lparwiz
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim helpstr As String
 
-		If KeyCode = 112 Then 'F1
+		If KeyCode = Keys.F1 Then
 			helpstr = "Field Name => LPAR OVERHEAD (%)"
 			fieldhlp.helpbox.Items.Add(helpstr)
 			helpstr = " "
@@ -134,7 +134,7 @@ Partial Friend Class lparwiz
 		Dim index As Short = lpwt.GetIndex(eventSender)
 		Dim helpstr As String
 
-		If KeyCode = 112 Then 'F1
+		If KeyCode = Keys.F1 Then
 			helpstr = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(CDbl(LPNUM(0).Text) + index) & ")"
 			fieldhlp.helpbox.Items.Add(helpstr)
 			helpstr = " "

@@ -142,8 +142,7 @@ err_control:
 
 		Dim text As String
 
-		' 112 is the F1 key code.
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			text = "Field Name => Select Pushbutton - (File #" & Str(Index + 1) & ")"
 			fieldhlp.helpbox.Items.Add((text))
 			text = " "
@@ -286,7 +285,7 @@ err_control:
 
 		Dim text As String
 
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			text = "Field Name => Input File Name - (File #" & Str(Index + 1) & ")"
 			fieldhlp.helpbox.Items.Add((text))
 			text = " "
@@ -317,7 +316,7 @@ err_control:
 
 		Dim text As String
 
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			text = "Field Name => Output File Name"
 			fieldhlp.helpbox.Items.Add((text))
 			text = " "
@@ -393,7 +392,7 @@ err_control:
 
 		Dim text As String
 
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			text = "Field Name => Select Pushbutton"
 			fieldhlp.helpbox.Items.Add((text))
 			text = " "

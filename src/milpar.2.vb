@@ -402,8 +402,7 @@ Partial Friend Class milpar
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim foundsw As Short
 		Dim filnam As String
-		' 112 is the F1 key code.
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			filnam = "Field Name =># OF CPUs (1-" & CStr(141) & ")"
 			fieldhlp.helpbox.Items.Add(filnam)
 			filnam = " "
@@ -419,7 +418,7 @@ Partial Friend Class milpar
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim foundsw As Short
 		Dim filnam As String
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			filnam = "Field Name =>CPU SPEED (mips)"
 			fieldhlp.helpbox.Items.Add(filnam)
 			filnam = " "
@@ -435,7 +434,7 @@ Partial Friend Class milpar
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim foundsw As Short
 		Dim filnam As String
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			filnam = "Field Name =>CPU DESCRIPTION"
 			fieldhlp.helpbox.Items.Add(filnam)
 			filnam = " "
@@ -463,7 +462,7 @@ Partial Friend Class milpar
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim Index As Short = LCPUNUM.GetIndex(eventSender)
         Dim ans As String
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             ' LPNUM(0) holds the first LPAR on the page, so row Index shows LPAR LPNUM(0) + Index.
             ans = "Field Name => # OF LCPUs - (LPAR #" & Str(CInt(LPNUM(0).Text) + Index) & ")"
             fieldhlp.helpbox.Items.Add(ans)

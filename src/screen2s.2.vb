@@ -29,8 +29,8 @@ Partial Friend Class screen2s
 		Dim Index As Short = arriv.GetIndex(eventSender)
 		Dim txt As String
 		
-		' Key code 112 is F1. The help lines go into fieldhlp, which is then shown modally.
-		If KeyCode = 112 Then 'F1 KEY
+		' The help lines go into fieldhlp, which is then shown modally.
+		If KeyCode = Keys.F1 Then
 			txt = "Field Name =>" & "Arrival Rate" & " - (Workload #" & wklnum(Index).Text & ")"
 			fieldhlp.helpbox.Items.Add((txt))
 			txt = " "
@@ -117,7 +117,7 @@ Partial Friend Class screen2s
 		Dim Index As Short = del.GetIndex(eventSender)
 		Dim txt As String
 		
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			' The help text numbers the button by the wklnum shown in that row.
 			txt = "Field Name =>" & " Delete Pushbutton - (Workload #" & wklnum(Index).Text & ")"
 			fieldhlp.helpbox.Items.Add((txt))
@@ -145,7 +145,7 @@ Partial Friend Class screen2s
 		Dim Index As Short = dskrate.GetIndex(eventSender)
 		Dim txt As String
 		
-		If KeyCode = 112 Then 'F1 KEY
+		If KeyCode = Keys.F1 Then
 			txt = "Field Name =>" & " Disk Resp." & " - (Workload #" & wklnum(Index).Text & ")"
 			fieldhlp.helpbox.Items.Add((txt))
 			txt = " "
@@ -187,7 +187,7 @@ Partial Friend Class screen2s
 		Dim Index As Short = erate.GetIndex(eventSender)
 		Dim txt As String
 		
-		If KeyCode = 112 Then 'F1 KEY
+		If KeyCode = Keys.F1 Then
 			txt = "Field Name =>" & " E-Stor Rate" & " - (Workload #" & wklnum(Index).Text & ")"
 			fieldhlp.helpbox.Items.Add((txt))
 			txt = " "
@@ -404,7 +404,7 @@ Partial Friend Class screen2s
 		Dim Index As Short = iorate.GetIndex(eventSender)
 		Dim txt As String
 		
-		If KeyCode = 112 Then 'F1 KEY
+		If KeyCode = Keys.F1 Then
 			txt = "Field Name =>" & "I/O Rate" & " - (Workload #" & wklnum(Index).Text & ")"
 			fieldhlp.helpbox.Items.Add((txt))
 			txt = " "
@@ -449,7 +449,7 @@ Partial Friend Class screen2s
 		Dim Index As Short = mult.GetIndex(eventSender)
 		Dim txt As String
 		
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			txt = "Field Name =>" & " Multiply Pushbutton - (Workload #" & wklnum(Index).Text & ")"
 			fieldhlp.helpbox.Items.Add((txt))
 			txt = " "
@@ -511,7 +511,7 @@ Partial Friend Class screen2s
 		Dim Index As Short = numterm.GetIndex(eventSender)
 		Dim txt As String
 		
-		If KeyCode = 112 Then 'F1 KEY
+		If KeyCode = Keys.F1 Then
 			txt = "Field Name =>" & " # of Users" & " - (Workload #" & wklnum(Index).Text & ")"
 			fieldhlp.helpbox.Items.Add((txt))
 			txt = " "

@@ -21,8 +21,8 @@ Friend Class zaapopt
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim fieldname As String
-        ' 112 is the F1 key code; F1 fills the shared help list and shows it modally.
-        If KeyCode = 112 Then
+        ' F1 fills the shared help list and shows it modally.
+        If KeyCode = Keys.F1 Then
             fieldname = "Field Name =>ZAAP DESCRIPTION"
             fieldhlp.helpbox.Items.Add((fieldname))
             fieldname = " "
@@ -42,7 +42,7 @@ Friend Class zaapopt
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim fieldname As String
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             fieldname = "Field Name =>CPU SPEED (mips)"
             fieldhlp.helpbox.Items.Add((fieldname))
             fieldname = " "
@@ -360,7 +360,7 @@ Friend Class zaapopt
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim fieldname As String
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             fieldname = "Field Name =># OF CPUs (1-" & CStr(141) & ")"
             fieldhlp.helpbox.Items.Add((fieldname))
             fieldname = " "
@@ -475,7 +475,7 @@ Friend Class zaapopt
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim fieldname As String
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             fieldname = "Field Name => ZAAP Report File Name"
             fieldhlp.helpbox.Items.Add((fieldname))
             fieldname = " "

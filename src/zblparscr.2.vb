@@ -281,9 +281,9 @@ Partial Friend Class zblparscr
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim i As String
 		Dim Index As Short = LCPUNUM.GetIndex(eventSender)
-		' Key code 112 is F1. The help lines are added to fieldhlp.helpbox before it is shown as a
+		' The help lines are added to fieldhlp.helpbox before it is shown as a
 		' dialog.
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			i = "Field Name => # OF LCPUs - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add((i))
 			i = " "
@@ -322,7 +322,7 @@ Partial Friend Class zblparscr
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim i As String
 		Dim Index As Short = LPMIPS.GetIndex(eventSender)
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			i = "Field Name => MIPS - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add((i))
 			i = " "
@@ -369,7 +369,7 @@ Partial Friend Class zblparscr
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim i As String
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			i = "Field Name => LPAR OVERHEAD (%)"
 			fieldhlp.helpbox.Items.Add((i))
 			i = " "
@@ -397,7 +397,7 @@ Partial Friend Class zblparscr
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim i As String
 		Dim Index As Short = lpwt.GetIndex(eventSender)
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			i = "Field Name => WEIGHTING FACTOR - (LPAR #" & Str(CInt(LPNUM(Index).Text)) & ")"
 			fieldhlp.helpbox.Items.Add((i))
 			i = " "

@@ -18,9 +18,9 @@ Friend Class ziipopt
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim fname As String
-        ' Key code 112 is F1. The three lines are added to the shared help list box before it is
+        ' The three lines are added to the shared help list box before it is
         ' shown.
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             fname = "Field Name =>ZAAP DESCRIPTION"
             fieldhlp.helpbox.Items.Add(fname)
             fname = " "
@@ -40,7 +40,7 @@ Friend Class ziipopt
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim fname As String
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			fname = "Field Name =>CPU SPEED (mips)"
 			fieldhlp.helpbox.Items.Add(fname)
 			fname = " "
@@ -334,7 +334,7 @@ Friend Class ziipopt
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim fname As String
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			fname = "Field Name =># OF CPUs (1-" & 141 & ")"
 			fieldhlp.helpbox.Items.Add(fname)
 			fname = " "

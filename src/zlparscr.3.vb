@@ -265,8 +265,7 @@ Partial Friend Class zlparscr
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim work As String
 		Dim Index_Renamed As Short = LCPUNUM.GetIndex(eventSender)
-		' Key code 112 is F1.
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			work = "Field Name => # OF LCPUs" & " - (LPAR #" & Str(CInt(LPNUM(Index_Renamed).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(work)
 			work = " "
@@ -333,7 +332,7 @@ Partial Friend Class zlparscr
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim work As String
 		Dim Index_Renamed As Short = lpdel.GetIndex(eventSender)
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			work = "Field Name => Delete Pushbutton" & " - (LPAR #" & Str(CInt(LPNUM(Index_Renamed).Text)) & ")"
 			fieldhlp.helpbox.Items.Add(work)
 			work = " "
@@ -364,7 +363,7 @@ Partial Friend Class zlparscr
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim work As String
         Dim Index_Renamed As Short = LPMIPS.GetIndex(eventSender)
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             work = "Field Name => MIPS" & " - (LPAR #" & Str(CInt(LPNUM(Index_Renamed).Text)) & ")"
             fieldhlp.helpbox.Items.Add(work)
             work = " "
@@ -418,7 +417,7 @@ Partial Friend Class zlparscr
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim work As String
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			work = "Field Name => LPAR OVERHEAD (%)"
 			fieldhlp.helpbox.Items.Add(work)
 			work = " "

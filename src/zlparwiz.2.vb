@@ -50,9 +50,9 @@ Partial Friend Class zlparwiz
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim hmessage As String
-		' 112 is the F1 key code. Each press adds three more lines to fieldhlp.helpbox before
+		' Each F1 press adds three more lines to fieldhlp.helpbox before
 		' showing it modally.
-		If KeyCode = 112 Then 'F1
+		If KeyCode = Keys.F1 Then
 			hmessage = "Field Name =>ZAAP CPU DESCRIPTION"
 			fieldhlp.helpbox.Items.Add((CStr(hmessage)))
 			hmessage = " "
@@ -75,7 +75,7 @@ Partial Friend Class zlparwiz
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Dim hmessage As String
-		If KeyCode = 112 Then 'F1
+		If KeyCode = Keys.F1 Then
 			hmessage = "Field Name =>CPU SPEED (mips)"
 			fieldhlp.helpbox.Items.Add((CStr(hmessage)))
 			hmessage = " "

@@ -123,9 +123,9 @@ Partial Friend Class zlparwiz
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim stitle As String
-        ' Key code 112 is F1. Each field's F1 handler lists its help lines in fieldhlp and shows
+        ' Each field's F1 handler lists its help lines in fieldhlp and shows
         ' that dialog modally.
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             stitle = "Field Name =># OF CPUs (1-" & 141 & ")"
             fieldhlp.helpbox.Items.Add(stitle)
             stitle = " "
@@ -141,7 +141,7 @@ Partial Friend Class zlparwiz
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim stitle As String
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             stitle = "Field Name =>CPU SPEED (mips)"
             fieldhlp.helpbox.Items.Add(stitle)
             stitle = " "
@@ -159,7 +159,7 @@ Partial Friend Class zlparwiz
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim stitle As String
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             stitle = "Field Name =>CPU DESCRIPTION"
             fieldhlp.helpbox.Items.Add(stitle)
             stitle = " "
@@ -192,7 +192,7 @@ Partial Friend Class zlparwiz
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim Index As Short = LCPUNUM.GetIndex(eventSender)
         Dim stitle As String
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             ' LPNUM(0) holds the page's first LPAR number, so this row shows LPAR LPNUM(0) + Index.
             stitle = "Field Name => # OF LCPUs" & " - (LPAR #" & Str(CDbl(LPNUM(0).Text) + Index) & ")"
             fieldhlp.helpbox.Items.Add(stitle)
@@ -263,7 +263,7 @@ Partial Friend Class zlparwiz
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim stitle As String
 
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             stitle = "Field Name => LPAR OVERHEAD (%)"
             fieldhlp.helpbox.Items.Add(stitle)
             stitle = " "
@@ -302,7 +302,7 @@ Partial Friend Class zlparwiz
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim Index As Short = lpwt.GetIndex(eventSender)
         Dim stitle As String
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             stitle = "Field Name => WEIGHTING FACTOR" & " - (LPAR #" & Str(CDbl(LPNUM(0).Text) + Index) & ")"
             fieldhlp.helpbox.Items.Add(stitle)
             stitle = " "
@@ -368,7 +368,7 @@ Partial Friend Class zlparwiz
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim stitle As String
-        If KeyCode = 112 Then
+        If KeyCode = Keys.F1 Then
             stitle = "Field Name =># OF CPUs (1-" & 141 & ")"
             fieldhlp.helpbox.Items.Add(stitle)
             stitle = " "

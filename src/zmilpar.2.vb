@@ -500,8 +500,8 @@ Partial Friend Class zmilpar
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         Dim msg As String
 
-        ' Key code 112 is F1, which shows the field help for the CPU count in a modal dialog.
-        If KeyCode = 112 Then
+        ' F1 shows the field help for the CPU count in a modal dialog.
+        If KeyCode = Keys.F1 Then
 
             msg = "Field Name =># OF CPUs" & " (1-" & 141 & ")"
             fieldhlp.helpbox.Items.Add(msg)

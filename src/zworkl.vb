@@ -174,8 +174,7 @@ Partial Friend Class zworkl
 		Dim Index As Short = plnth.GetIndex(eventSender)
 		Dim hold_string As String
 
-		' Key code 112 is F1.
-		If KeyCode = 112 Then
+		If KeyCode = Keys.F1 Then
 			hold_string = "Field Name =>Path Length - (Workload #" & wklnum(Index).Text & ")"
 			fieldhlp.helpbox.Items.Add((hold_string))
             hold_string = " "
