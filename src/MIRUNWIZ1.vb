@@ -117,14 +117,14 @@ Partial Friend Class mirunwiz1
         End If
         If numgrowv > 0 And numintv = 0 Then
             contans = MsgBox("You selected at least 1 Growth Rate but 0 Time Intervals, Continue Processing?", MsgBoxStyle.YesNo, "??")
-            ' A MsgBox result of 7 is No. Only a No answer stops the run.
-            If contans = 7 Then
+            ' Only a No answer stops the run.
+            If contans = vbNo Then
                 Exit Sub
             End If
         End If
         If numgrowv = 0 And numintv > 0 Then
             contans = MsgBox("You selected at least 1 Time Interval but 0 Growth Rates, Continue Processing?", MsgBoxStyle.YesNo, "??")
-            If contans = 7 Then
+            If contans = vbNo Then
                 Exit Sub
             End If
         End If
@@ -514,7 +514,7 @@ aabbrespec:
         End If
         If numgrowv > 0 And numintv = 0 Then
             contans = MsgBox("You selected at least 1 Growth Rate but 0 Time Intervals, Continue Processing?", MsgBoxStyle.YesNo, "??")
-            If contans = 7 Then
+            If contans = vbNo Then
                 ' From here on, a No also hides the run form and shows the wizard again,
                 ' unlike the checks made before the dialogs.
                 srunfrm2_Form.Hide()
@@ -525,7 +525,7 @@ aabbrespec:
         End If
         If numgrowv = 0 And numintv > 0 Then
             contans = MsgBox("You selected at least 1 Time Interval but 0 Growth Rates, Continue Processing?", MsgBoxStyle.YesNo, "??")
-            If contans = 7 Then
+            If contans = vbNo Then
                 srunfrm2_Form.Hide()
                 flagRunSimFormShown = 0
                 Me.Show()

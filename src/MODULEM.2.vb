@@ -157,8 +157,7 @@ NOMODAL:
 			flagRunSimFormShown = 1
             Beep()
             resp = MsgBox("Processing Completed, Delete Temporary Config Files?", MsgBoxStyle.YesNo, "End Of Processing")
-            ' 6 is the Yes answer.
-            If resp = 6 Then
+            If resp = vbYes Then
                 ' A failed deletion skips the rest of the list instead of stopping the program.
                 On Error GoTo KILLERR1
                 For i = 1 To nruns
@@ -187,7 +186,7 @@ MULTIRUNDONE:
             flagRunSimFormShown = 1
             minrun = 0
             resp = MsgBox("Processing Stopped, Delete Temporary Config Files?", MsgBoxStyle.YesNo, "End Of Processing")
-            If resp = 6 Then
+            If resp = vbYes Then
                 On Error GoTo KILLERR2
                 For i = 1 To nruns
                     Kill(mrunnam(i - 1))

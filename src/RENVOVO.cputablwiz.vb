@@ -355,7 +355,7 @@ Partial Friend Class cputablwiz
 
         ' When this condition holds, the saved settings are overwritten with the values from zCPbr
         ' for every row up to the current count.
-        If (zCPbr.miValid = True And ans = 6) Then
+        If (zCPbr.miValid = True And ans = vbYes) Then
             For tloop = 1 To cputablwiz_number
                 rep(tloop - 1).Visible = True
                 del(tloop - 1).Visible = True

@@ -238,9 +238,9 @@ Partial Friend Class icputablwiz
 		Next idx
 		
 		
-		' Only when zCPbr.miValid is true and ans equals 6 is each slot's state taken from zCPbr's
+		' Only when zCPbr.miValid is true and ans equals vbYes is each slot's state taken from zCPbr's
 		' availability flags. Otherwise it comes from the stored icputablwiz_ arrays.
-		If zCPbr.miValid And ans = 6 Then
+		If zCPbr.miValid And ans = vbYes Then
 			
 			For i = 1 To cputablwiz_number
 				sel(i - 1).Visible = True

@@ -88,7 +88,7 @@ Partial Friend Class ilparwiz
         ' The extra parentheses pass a copy of startw, so the ByRef parameter cannot change it.
         Call sfillilpwiz((startw))
 
-        If MODULEM.zCPbr.rwValid And MODULEM.ans = 6 Then
+        If MODULEM.zCPbr.rwValid And MODULEM.ans = vbYes Then
             ' icpuz counts from 1 while the rw_ arrays count from 0, hence icpuz - 1.
             cpudescr.Text = MODULEM.zCPbr.rw_ziipCpuDescr(MODULEM.icpuz - 1)
             CPUSPEED.Text = MODULEM.zCPbr.rw_ziipCpuSpeed(MODULEM.icpuz - 1).ToString("#####.00")

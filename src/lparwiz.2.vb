@@ -206,10 +206,10 @@ Partial Friend Class lparwiz
 		wizswi = 1
 		Dim ik As String
 		ik = ""
-		' Only when rwValid and ans equals 6 (the value of MsgBoxResult.Yes), the specialty
+		' Only when rwValid and ans equals vbYes, the specialty
 		' partitions are loaded from zCPbr. Its lists are 0-based and are copied into 1-based
 		' arrays.
-		If (zCPbr.rwValid And ans = 6) Then
+		If (zCPbr.rwValid And ans = vbYes) Then
 			zmlpars = zCPbr.rw_numberOfZaapLpars(icpuz - 1)
 			For j = 0 To zmlpars - 1
 				zlpname(j + 1) = zCPbr.rw_zaapLparName(icpuz - 1)(j)

@@ -268,7 +268,7 @@ Partial Class mirunwiz1
         ' With the control file accepted, mnmiwiz_Click has already shown its image rows, set
         ' numimages and filled the processor table. Otherwise the wizard starts with one image row,
         ' and processor 1 is the processor entered on screen1s_Form.
-        If Not (zCPbr.miValid And ans = 6) Then
+        If Not (zCPbr.miValid And ans = vbYes) Then
             numimages = 1
             For i = 1 To 9
                 inpimage(i).Visible = False

@@ -245,9 +245,9 @@ Partial Friend Class runwizard
 			HiperRB(i).Visible = False
 		Next 
 		
-		' 6 is the value of MsgBoxResult.Yes. Unless the saved wizard data is valid and ans is
+		' Unless the saved wizard data is valid and ans is
 		' Yes, start with one processor row.
-		If zCPbr.rwValid = False Or ans <> 6 Then
+		If zCPbr.rwValid = False Or ans <> vbYes Then
 			numcpsel = 1
 		End If
 		' Only rows 0 to 7 exist, so any count outside 1 to 8 falls back to 1.
@@ -290,7 +290,7 @@ Partial Friend Class runwizard
 		
 		
 		
-		If zCPbr.rwValid = True And ans = 6 Then
+		If zCPbr.rwValid = True And ans = vbYes Then
 			' This overwrites row 0, which was copied from screen1s_Form, with the saved values.
 			For i = 1 To numcpsel
 				CPUDESCR(i - 1).Text = zCPbr.rw_cpuDescr(i - 1)

@@ -184,7 +184,7 @@ bb:
             Else
                 hypthr = "N"
             End If
-            If zCPbr.rwValid And ans = 6 Then
+            If zCPbr.rwValid And ans = vbYes Then
                 If zCPbr.rw_zaapAvailable(icpuz - 1) = "Y" Then
                     ja = 1
                 Else : ja = 0
@@ -194,7 +194,7 @@ bb:
                 Else : ia = 0
                 End If
             End If
-            If zCPbr.rwValid And ans = 6 Then ' override
+            If zCPbr.rwValid And ans = vbYes Then ' override
                 nlpars = zCPbr.rw_numberofCPLpars(icpuz - 1)
                 For irx = 0 To nlpars - 1
                     lpname(irx + 1) = zCPbr.rw_cpLparName(icpuz - 1)(irx)

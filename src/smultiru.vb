@@ -7,12 +7,12 @@ Friend Class smultiru
 		Dim response As Integer
 		Dim snam As Integer
 		Dim k As Integer
-		' MsgBox returns 2 for Cancel and 6 for Yes. Answering No clears the changed flag without
+		' MsgBox returns 2 for Cancel. Answering No clears the changed flag without
 		' saving.
 		If CHGSW = 1 Then
 			response = MsgBox("Model has changed. Save Model first? ", MsgBoxStyle.YesNoCancel, "Open New Model")
 			If response = 2 Then Exit Sub ' Cancel
-			If response = 6 Then saveas()
+			If response = vbYes Then saveas()
 			CHGSW = 0
 		End If
 		mrunsw = 1 ' go thru multiple run process

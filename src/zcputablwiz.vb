@@ -214,7 +214,7 @@ Friend Class zcputablwiz
 			Option1(l1).Visible = False
 			Option2(l1).Visible = False
 		Next 
-		If zCPbr.miValid = True And ans = 6 Then
+		If zCPbr.miValid = True And ans = vbYes Then
 			Dim l2 As Short
 			For l2 = 1 To cputablwiz_number
 				sel(l2 - 1).Visible = True

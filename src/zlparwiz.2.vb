@@ -298,7 +298,7 @@ Partial Friend Class zlparwiz
 		' to the fields.
 		sfillzlpwiz(1)
 		'If Branch is valid then read in data
-		If zCPbr.rwValid = True And ans = 6 Then
+		If zCPbr.rwValid = True And ans = vbYes Then
 			cpudescr.Text = zCPbr.rw_zaapCpuDescr(icpuz - 1)
 			' "#####.00" always shows two decimals and no forced leading zero: 1234.5 gives
 			' "1234.50" and 0.5 gives ".50".
