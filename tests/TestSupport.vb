@@ -66,6 +66,9 @@ End Module
 Friend Class DialogAnswers
     Private ReadOnly steps As New Queue(Of Tuple(Of Type, Action(Of Form)))
     Private WithEvents answerer As New Timer With {.Interval = 50}
+    ' The form last acted on. A closed dialog can stay visible for a tick or two, and it must not
+    ' take the next step, so it is passed over until it has been hidden.
+    Private answered As Form
 
     Public Sub Answer(Of T As Form)(ByVal act As Action(Of T))
         steps.Enqueue(Tuple.Create(Of Type, Action(Of Form))(GetType(T), Sub(f) act(DirectCast(f, T))))
@@ -84,9 +87,12 @@ Friend Class DialogAnswers
             answerer.Stop()
             Return
         End If
+        If answered IsNot Nothing AndAlso Not answered.Visible Then answered = Nothing
         For Each f As Form In Application.OpenForms
-            If f.Visible AndAlso f.Modal AndAlso f.GetType() Is steps.Peek().Item1 Then
+            If f IsNot answered AndAlso f.Visible AndAlso f.Modal AndAlso f.GetType() Is steps.Peek().Item1 Then
                 Dim act As Action(Of Form) = steps.Dequeue().Item2
+                answered = f
+                AddHandler f.VisibleChanged, Sub(o, a) If Not f.Visible AndAlso f Is answered Then answered = Nothing
                 f.BeginInvoke(Sub() act(f))
                 Return
             End If
