@@ -5,13 +5,21 @@ Public Class WizardTests
 
     Private ReadOnly dialogs As New DialogAnswers
 
-    <Fact>
-    Public Sub RunWizardWritesBaseAndGrowthModels()
-        Dim main As mdistart = StartProgram()
-        Dim folder As String = UseFolder("wizard/IMGA.SIM")
+    ' Starts the program with IMGA.SIM of tests/data/wizard read as the unchanged current model, and
+    ' the other named files copied beside it; returns their folder.
+    Private Shared Function OpenImga(ByVal ParamArray others() As String) As String
+        StartProgram()
+        Dim folder As String = UseFolder({"IMGA.SIM"}.Concat(others).Select(Function(m) "wizard/" & m).ToArray())
         MODULEM.nam = Path.Combine(folder, "IMGA.SIM")
         Simulator.readsim()
         MODULEM.CHGSW = 0
+        Return folder
+    End Function
+
+    <Fact>
+    Public Sub RunWizardWritesBaseAndGrowthModels()
+        Dim folder As String = OpenImga()
+        Dim main As mdistart = StartProgram()
 
         main.mnuwiz.PerformClick()
         Dim wiz As runwizard = MODULEM.runwizard_Form
@@ -51,11 +59,8 @@ Public Class WizardTests
 
     <Fact>
     Public Sub MultiImageRunWizardWritesAModelPerImage()
+        Dim folder As String = OpenImga("IMGB.SIM")
         Dim main As mdistart = StartProgram()
-        Dim folder As String = UseFolder("wizard/IMGA.SIM", "wizard/IMGB.SIM")
-        MODULEM.nam = Path.Combine(folder, "IMGA.SIM")
-        Simulator.readsim()
-        MODULEM.CHGSW = 0
 
         main.mnmiwiz.PerformClick()
         Dim wiz As mirunwiz1 = MODULEM.mirunwiz1_Form
@@ -98,11 +103,8 @@ Public Class WizardTests
     ' end in an exception and writes no model.
     <Fact>
     Public Sub WizardsRefuseAnEmptyIntervalCount()
+        Dim folder As String = OpenImga()
         Dim main As mdistart = StartProgram()
-        Dim folder As String = UseFolder("wizard/IMGA.SIM")
-        MODULEM.nam = Path.Combine(folder, "IMGA.SIM")
-        Simulator.readsim()
-        MODULEM.CHGSW = 0
 
         main.mnmiwiz.PerformClick()
         Dim miwiz As mirunwiz1 = MODULEM.mirunwiz1_Form
