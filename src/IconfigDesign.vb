@@ -236,8 +236,8 @@ Partial Friend Class iconfig
 	''' </summary>
 	Private Sub NUMCPUS_Leave(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles numcpus.Leave
 		numcpus.ForeColor = System.Drawing.Color.Blue
-		If CInt(numcpus.Text) > 141 Then numcpus.Text = CStr(141)
-		If CInt(numcpus.Text) < 1 Then numcpus.Text = " 1"
+		If Val(numcpus.Text) > 141 Then numcpus.Text = CStr(141)
+		If Not IsNumeric(numcpus.Text) OrElse Val(numcpus.Text) < 1 Then numcpus.Text = " 1"
 		' Becomes 1 only when at least one iNLCPU entry was actually lowered. The LPAR screen is
 		' then refilled only when its data changed.
 		Dim setlp As Short = 0

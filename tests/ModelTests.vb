@@ -264,8 +264,8 @@ Public Class ModelTests
         Assert.Equal(CheckState.Unchecked, MODULEM.iconfig_Form.zAAPonzIIPCB.CheckState)
     End Sub
 
-    ' Boxes cleared and left: the Configuration screen's number of LPARs and the LPAR screen's
-    ' logical CPUs; then OK on an empty multiply-all factor.
+    ' Boxes cleared and left: the Configuration screen's number of LPARs, the LPAR screen's
+    ' logical CPUs and the zIIP number of CPUs; then OK on an empty multiply-all factor.
     <Fact>
     Public Sub ClearedBoxesAreLeftWithoutAnError()
         Dim main As mdistart = StartProgram()
@@ -283,6 +283,12 @@ Public Class ModelTests
         s3.LCPUNUM(0).Text = ""
         s3.ActiveControl = s3.lpwt(0)
         Assert.Equal("", s3.LCPUNUM(0).Text)
+
+        Dim ic As iconfig = MODULEM.iconfig_Form
+        ic.ActiveControl = ic.numcpus
+        ic.numcpus.Text = ""
+        ic.ActiveControl = ic.CPUSPEED
+        Assert.Equal(" 1", ic.numcpus.Text)
 
         Dim f As New multall
         f.Show()
