@@ -54,21 +54,30 @@ Partial Module Extractm
         Dim dupbusy, pctchg, totbusn As Double
         Dim mixdn1 As String
         ' For example, "CPU.RPT" gives a companion file "CPU.LPR" on file 5, which holds LCP,
-        ' weight and capping columns.
+        ' weight and capping columns. Another name gets ".LPR" added, as "CPU.CSV.LPR".
         If Right(rmfout1f, 4) = ".RPT" Then
             Dim rptlprpt = Left(rmfout1f, Len(rmfout1f) - 3) & "LPR"
             ERRLOC = rptlprpt
             FileOpen(5, rptlprpt, OpenMode.Output)
+        Else
+            ERRLOC = rmfout1f & ".LPR"
+            FileOpen(5, rmfout1f & ".LPR", OpenMode.Output)
         End If
         If Right(rmfout2f, 4) = ".RPT" Then
             Dim zrptlprpt = Left(rmfout2f, Len(rmfout2f) - 3) & "LPR"
             ERRLOC = zrptlprpt
             FileOpen(6, zrptlprpt, OpenMode.Output)
+        Else
+            ERRLOC = rmfout2f & ".LPR"
+            FileOpen(6, rmfout2f & ".LPR", OpenMode.Output)
         End If
         If Right(rmfout3f, 4) = ".RPT" Then
             Dim irptlprpt = Left(rmfout3f, Len(rmfout3f) - 3) & "LPR"
             ERRLOC = irptlprpt
             FileOpen(7, irptlprpt, OpenMode.Output)
+        Else
+            ERRLOC = rmfout3f & ".LPR"
+            FileOpen(7, rmfout3f & ".LPR", OpenMode.Output)
         End If
         ERRLOC = "IFL Report File"
         FileOpen(8, rmfout4f, OpenMode.Output)
