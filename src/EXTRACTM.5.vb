@@ -258,6 +258,7 @@ SETPRTY:
             Else
                 pgdary(pgncnt, percnt) = apg
             End If
+            GoTo FINDDP
 NEXTIPS:
         Loop
 

@@ -192,8 +192,8 @@ pgngot:
                 End If
             Next j
 nopgngot:
-            ' The DP= search continues after the PGN number on the same line. A line without
-            ' PGN= is searched from column 2.
+            ' The DP= search continues after the PGN number, and after each DP= value, on the same
+            ' line. A line without PGN= is searched from column 2.
             For j = j + 1 To x - 2
                 If Mid(lin, j, 3) = "DP=" Then GoTo dpgot
             Next j
@@ -260,6 +260,7 @@ endpri:
             Else
                 frppl(k, l) = replacetxt
             End If
+            GoTo nopgngot
 nodpgot:
         Loop
 
